@@ -1,0 +1,61 @@
+Partial Class F_HensyuGak7
+    Inherits TsutiSubForm
+
+
+    Friend WithEvents pnlGakusyuYosu As System.Windows.Forms.Panel
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents lblTitleGakusyu As System.Windows.Forms.Label
+    Friend WithEvents lbl5 As System.Windows.Forms.Label
+    Friend WithEvents cmbGakNen As ComControl.ComClassicComboBox
+    Friend WithEvents cmbGakGaki As ComControl.ComClassicComboBox
+    Friend WithEvents lbl6 As System.Windows.Forms.Label
+    Friend WithEvents btnGakKyokaNarabi As ComControl.ComButtonStandard
+    Friend WithEvents pnlGakZengaki As System.Windows.Forms.Panel
+    Friend WithEvents btnGakZengaki As ComControl.ComButtonStandard
+    Friend WithEvents btnGakExSave As ComControl.ComButtonStandard
+    Friend WithEvents sprGakusyu As ComSpread.ComSpread
+    Friend WithEvents sprGakusyu_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents chkGakSubjectHyoji As PRJ_TsutiSakusei.TsutiCheckBox
+    Friend WithEvents chkGakHyokaHyoji As PRJ_TsutiSakusei.TsutiCheckBox
+    Friend WithEvents pnlGakTitle As System.Windows.Forms.Panel
+    Friend WithEvents lblHyoGakunenKumiTitle As System.Windows.Forms.Label
+    Friend WithEvents lblHyoGakunenKumiTitleFontSizeUnit As System.Windows.Forms.Label
+    Friend WithEvents txtGakTitleFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents lblHyoGakunenKumiTitleFontSize As System.Windows.Forms.Label
+    Friend WithEvents txtGakTitle As PRJ_TsutiSakusei.TsutiTextString
+    Friend WithEvents pnlGakTitleAll As System.Windows.Forms.Panel
+    Friend WithEvents chkGakTitle As PRJ_TsutiSakusei.TsutiCheckBox
+    Friend WithEvents gpbGakHyojiKomoku As System.Windows.Forms.GroupBox
+    Friend WithEvents chkGakHyojiKomoku As PRJ_TsutiSakusei.TsutiCheckBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents pnlGakSubject As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtGakSubjectTitleFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtGakSubjectTitle As PRJ_TsutiSakusei.TsutiTextString
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtGakSubjectFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents pnlGakKomoku As System.Windows.Forms.Panel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtGakKomokuFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtGakKomokuTitleFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtGakKomokuTitle As PRJ_TsutiSakusei.TsutiTextString
+    Friend WithEvents btnClose As ComControl.ComButtonStandard
+    Friend WithEvents pnlGakSyoken As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtGakSyokenFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtGakSyokenTitleFontSize As PRJ_TsutiSakusei.TsutiFontSize
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtGakSyokenTitle As PRJ_TsutiSakusei.TsutiTextString
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+End Class
