@@ -2,8 +2,6 @@ Partial Public Class F_HensyuHyo1
     Inherits TsutiSubForm
 
 #Region " 変数定義 "
-    'パターン判別用
-    Public Property パターン As EnumPattern
 
 #End Region
 

@@ -4,9 +4,6 @@ Imports FarPoint.Win.Spread
 Partial Public Class F_HensyuSei1
     Inherits TsutiSubForm
 
-    '固定列番号(性格所見)
-    Private ReadOnly _ColRenban, _ColHyoji, _ColTsuikaRenban, _ColKanten, _ColKomoku, _
-                    _ColFontSize As Integer
 
 #Region "クラス関数 (共通)"
 #Region "Spread設定"

@@ -88,7 +88,7 @@ Public Class TsutiKateiRenraku
     '==========================================================================================
     '       罫線設定
     '==========================================================================================
-    Private Sub SetKeisen(prmENT As xlsCreator.Entity, intStartRow As Integer, intCol As Integer, Optional intCount As Integer = -1)
+    Private Sub SetKeisen(prmENT As Entity, intStartRow As Integer, intCol As Integer, Optional intCount As Integer = -1)
         ' With the default intCount of -1, the ruling runs down to the sheet's last row, index
         ' Rows - 1. Otherwise it covers intCount rows from intStartRow: start 2 and count 3 cover
         ' rows 2 to 4. A count of 0 leaves the loop empty.

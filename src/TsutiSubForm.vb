@@ -110,4 +110,7 @@ Public Class TsutiSubForm
         Next
     End Sub
 
+    Public Overridable Function GetSyosikiObject(ByVal intNen As Integer, ByVal intPageNo As Integer) As Object
+        Return G_Page(intNen, intPageNo)
+    End Function
 End Class

@@ -1,4 +1,4 @@
-Module mdlDefine
+Public Module mdlDefine
 
     Public Const C_GridSize As Integer = 8
     ''' <summary>
