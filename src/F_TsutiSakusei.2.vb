@@ -29,7 +29,7 @@ Partial Public Class F_TsutiSakusei
 #Region " 非共有メソッド  "
 
     '●戻る
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 
         pnlPreview1.ClearSelection()
 
@@ -93,14 +93,14 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnUndo_Click(sender As Object, e As EventArgs)
+    Private Sub btnUndo_Click(sender As Object, e As EventArgs) Handles btnUndo.Click
         ' The undo button is disabled after a single undo.
         pnlPreview1.Undo()
         btnUndo.Enabled = False
     End Sub
 
     '●項目追加
-    Private Sub btnKomokuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKomokuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKomokuAdd1.Click, btnKomokuAdd2.Click, btnKomokuAdd3.Click, btnKomokuAdd4.Click
 
         pnlPreview1.ClearSelection()
 
@@ -154,7 +154,7 @@ Partial Public Class F_TsutiSakusei
 
 #Region "表紙編集ボタン"
 
-    Private Sub btnHyoHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHyoHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHyoHensyu1.Click
 
         pnlPreview1.ClearSelection()
 
@@ -172,7 +172,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnHyoHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHyoHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHyoHensyu2.Click
 
         pnlPreview1.ClearSelection()
 
@@ -208,7 +208,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnHyoHensyu3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHyoHensyu3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHyoHensyu3.Click
 
         pnlPreview1.ClearSelection()
 
@@ -228,7 +228,7 @@ Partial Public Class F_TsutiSakusei
 #End Region
 
 #Region "報告編集ボタン"
-    Private Sub btnGakHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGakHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGakHensyu1.Click
 
         Using frm As New F_HensyuGak1
 
@@ -251,7 +251,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnGakHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGakHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGakHensyu2.Click
 
         ' The option button decides which editor opens. Both branches end with the same page 2
         ' update.
@@ -289,7 +289,7 @@ Partial Public Class F_TsutiSakusei
         pnlPreview1.DrawEntity(New System.Drawing.Point(0, 0))
     End Sub
 
-    Private Sub btnGakHensyu4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGakHensyu4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGakHensyu4.Click
 
         Using frm As New F_HensyuGak5
 
@@ -305,7 +305,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnGakHensyu5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGakHensyu5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGakHensyu5.Click
 
         ' When the findings option is not chosen, the daily-life editor F_HensyuSei3 is reused for
         ' page 2 with the learning findings shape name.
@@ -331,7 +331,7 @@ Partial Public Class F_TsutiSakusei
         End If
     End Sub
 
-    Private Sub btnGakHensyu7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGakHensyu7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGakHensyu7.Click
 
         Using frm As New F_HensyuCom4
 
@@ -346,7 +346,7 @@ Partial Public Class F_TsutiSakusei
         End Using
     End Sub
 
-    Private Sub btnGakHensyu8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGakHensyu8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGakHensyu8.Click
 
         Using frm As New F_HensyuGak7
             Dim i As Integer = G_Gakunen
@@ -363,7 +363,7 @@ Partial Public Class F_TsutiSakusei
 
 #Region "生活編集ボタン"
 
-    Private Sub btnSeiHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu1.Click
 
         Using frm As New F_HensyuSei1
             Dim i As Integer = G_Gakunen
@@ -385,7 +385,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu2.Click
 
         Using frm As New F_HensyuSei2
 
@@ -398,7 +398,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu3.Click
 
         Using frm As New F_HensyuSei3
             frm.ページ番号 = 3
@@ -414,7 +414,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu4.Click
 
         ''開き直した学期の情報をグローバルにセット'
         Using frm As New F_HensyuSei4
@@ -436,7 +436,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu5.Click
 
         Using frm As New F_HensyuSei5
 
@@ -449,7 +449,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu6.Click
 
         Using frm As New F_HensyuCom5
             frm.ページ番号 = 3
@@ -461,7 +461,7 @@ Partial Public Class F_TsutiSakusei
         End Using
     End Sub
 
-    Private Sub btnseiHensyu7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnseiHensyu7_Click(sender As System.Object, e As System.EventArgs) Handles btnSeiHensyu7.Click
 
         Using frm As New F_HensyuCom2
 
@@ -486,7 +486,7 @@ Partial Public Class F_TsutiSakusei
         End Using
     End Sub
 
-    Private Sub btnSeiHensyu8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu8.Click
 
         Using frm As New F_HensyuCom3
 
@@ -501,7 +501,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu9.Click
 
         Using frm As New F_HensyuSei6
 
@@ -514,7 +514,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu10.Click
 
         Using frm As New F_HensyuCom4
 
@@ -530,7 +530,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu11.Click
 
         Using frm As New F_HensyuSei7
 
@@ -544,7 +544,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSeiHensyu12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSeiHensyu12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeiHensyu12.Click
 
         Using frm As New F_HensyuSei8
 
@@ -562,7 +562,7 @@ Partial Public Class F_TsutiSakusei
 
 #Region "終了式編集ボタン"
 
-    Private Sub btnSyuHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu1.Click
 
         Using frm As New F_HensyuSyu1
 
@@ -576,7 +576,7 @@ Partial Public Class F_TsutiSakusei
         End Using
     End Sub
 
-    Private Sub btnSyuHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu2.Click
 
         Using frm As New F_HensyuSyu3
 
@@ -592,7 +592,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSyuHensyu3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu3.Click
 
         Using frm As New F_HensyuSyu2
 
@@ -607,7 +607,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSyuHensyu4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu4.Click
 
         Using frm As New F_HensyuSyu4
             frm.ShowDialog(Me)
@@ -622,7 +622,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSyuHensyu5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu5.Click
 
         Using frm As New F_HensyuCom2
 
@@ -645,7 +645,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSyuHensyu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu6.Click
 
         Using frm As New F_HensyuCom5
 
@@ -661,7 +661,7 @@ Partial Public Class F_TsutiSakusei
         End Using
     End Sub
 
-    Private Sub btnSyuHensyu7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu7.Click
 
         Using frm As New F_HensyuCom3
 
@@ -675,7 +675,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSyuHensyu8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyuHensyu8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyuHensyu8.Click
 
         Using frm As New F_HensyuCom4
 
@@ -701,7 +701,7 @@ Partial Public Class F_TsutiSakusei
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <history></history>
-    Private Sub btnSyoshikiSave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyoshikiSave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyoshikiSave1.Click, btnSyoshikiSave2.Click
 
         pnlPreview1.ClearSelection()
         ' The grid display state of the preview is stored so the saved format keeps it.
@@ -816,7 +816,7 @@ Partial Public Class F_TsutiSakusei
 
 #Region " 共有メソッド  "
 
-    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
 
         Try
 
@@ -851,7 +851,7 @@ Partial Public Class F_TsutiSakusei
 
     End Sub
 
-    Private Sub btnSyoshikiCopy_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnSyoshikiCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSyoshikiCopy.Click
 
         Using frmCopy As New F_SyoshikiCopy
 

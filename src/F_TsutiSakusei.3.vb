@@ -10,7 +10,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '========================================================================================
     '　処理概要　: 書式印刷処理
     '========================================================================================
-    Private Sub btnSyoshikiHaifu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSyoshikiHaifu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSyoshikiHaifu.Click
 
         ' The selection is cleared before the checks, so it is cleared even when the dialog is not
         ' shown.
@@ -49,7 +49,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '　戻値　:なし
     '　備考　:
     '========================================================================================
-    Private Sub pnlPreview_EntityModified()
+    Private Sub pnlPreview_EntityModified() Handles pnlPreview1.EntityModified
         ' Any change to an entity makes the last change undoable.
         btnUndo.Enabled = True
     End Sub
@@ -60,7 +60,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '　戻値　:なし
     '　備考　:
     '========================================================================================
-    Private Sub pnlPreview_SelectionChanged()
+    Private Sub pnlPreview_SelectionChanged() Handles pnlPreview1.SelectionChanged
         ' Changing the selection discards undo.
         btnUndo.Enabled = False
     End Sub
@@ -71,7 +71,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '　戻値　:なし
     '　備考　:
     '========================================================================================
-    Private Sub pnlPreview_OpenEditor(ByVal prmRow As Integer, ByVal prmCol As Integer)
+    Private Sub pnlPreview_OpenEditor(ByVal prmRow As Integer, ByVal prmCol As Integer) Handles pnlPreview1.OpenEditor
 
         ' Callers must have at least one entity selected; only the first is edited, and an empty
         ' selection throws here.
@@ -222,7 +222,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '========================================================================================
     '　処理概要　: 位置設定画面を開く
     '========================================================================================
-    Private Sub EntityMove()
+    Private Sub EntityMove() Handles pnlPreview1.EntityMove
 
         Using frm As New F_PointSet
             Dim selectedEntities As Entity() = Me.pnlPreview1.選択図形
@@ -253,7 +253,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '　戻値　: なし
     '　備考　:
     '========================================================================================
-    Private Sub EntityUnvisible(ByVal prmRow As Integer, ByVal prmCol As Integer)
+    Private Sub EntityUnvisible(ByVal prmRow As Integer, ByVal prmCol As Integer) Handles pnlPreview1.EntityUnvisible
 
         ' Requires at least one selected entity; only the first is hidden.
         Dim selectedEntities As Entity() = Me.pnlPreview1.選択図形
@@ -302,7 +302,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '　戻値　: なし
     '　備考　:
     '========================================================================================
-    Private Sub EntityPaste(ByVal p As Point)
+    Private Sub EntityPaste(ByVal p As Point) Handles pnlPreview1.EntityPaste
 
         Dim entityOrg As Entity
         Dim tSrc As TsutiTsuikaDetail
@@ -364,7 +364,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '　戻値　: なし
     '　備考　:
     '========================================================================================
-    Private Sub CancelUndo()
+    Private Sub CancelUndo() Handles pnlPreview1.CancelUndo
         btnUndo.Enabled = False
     End Sub
 
@@ -372,7 +372,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
     '========================================================================================
     '　処理概要　: 書式を選択する
     '========================================================================================
-    Private Sub tcrShoshiki_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tcrShoshiki_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcrShoshiki.SelectedIndexChanged
 
         ' Tabs are 0-based and pages 1-based: page 1 is the cover (HYOSHI), page 4 the completion
         ' certificate (SYURYOSYO).
@@ -431,7 +431,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
 
     End Sub
     
-    Private Sub sprKakutei_SelectionChanged(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.SelectionChangedEventArgs)
+    Private Sub sprKakutei_SelectionChanged(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.SelectionChangedEventArgs) Handles sprKakutei.SelectionChanged
 
         ' Ignores selection changes made while controls are being loaded.
         If _LoadFlag = True Then
@@ -505,7 +505,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
 
     End Sub
 
-    Private Sub cmbTGaki_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbTGaki_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTGaki.SelectedIndexChanged
 
         If _LoadFlag = True Then
             Exit Sub
@@ -532,7 +532,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
 
     End Sub
 
-    Private Sub rdbReport1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdbReport1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbHyoReportGakki.CheckedChanged, rdbHyoReportNenkan.CheckedChanged
         If _LoadFlag Then Exit Sub
 
         Dim rdb As ComControl.ComRadioButton = CType(sender, ComControl.ComRadioButton)
@@ -567,7 +567,7 @@ Partial Public Class F_TsutiSakusei : Inherits TsutiMainForm
 
     End Sub
 
-    Private Sub rdbReport2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdbReport2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbGakReportGakki.CheckedChanged, rdbGakReportNenkan.CheckedChanged
 
         Dim rdb As ComControl.ComRadioButton = CType(sender, ComControl.ComRadioButton)
         If rdb.Checked = False Then

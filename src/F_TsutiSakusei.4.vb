@@ -14,7 +14,7 @@ Partial Public Class F_TsutiSakusei
     '　備考：
     '
     '********************************************************************************
-    Private Sub rdbReport3_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub rdbReport3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbSeiReportGakki.CheckedChanged, rdbSeiReportNenkan.CheckedChanged
         ' DirectCast throws if the sender is not this radio type, so the handler must be attached
         ' only to ComRadioButton controls.
         Dim r As ComControl.ComRadioButton = DirectCast(sender, ComControl.ComRadioButton)
@@ -111,7 +111,7 @@ Partial Public Class F_TsutiSakusei
     '　備考：
     '
     '********************************************************************************
-    Private Sub rdbReport4_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub rdbReport4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbSyuReportGakki.CheckedChanged, rdbSyuReportNenkan.CheckedChanged
         ' Here the load check comes first, because unlike the daily-life handler this one changes
         ' no control state that must be applied during load.
         If _LoadFlag = True Then
@@ -161,7 +161,7 @@ Partial Public Class F_TsutiSakusei
     '　備考：
     '
     '********************************************************************************
-    Private Sub rdbHyoPattern_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub rdbHyoPattern_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbHyoPatternA.CheckedChanged, rdbHyoPatternB.CheckedChanged, rdbHyoPatternC.CheckedChanged
         If _LoadFlag = True Then
             Exit Sub
         End If

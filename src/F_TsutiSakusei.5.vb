@@ -16,7 +16,7 @@ Partial Public Class F_TsutiSakusei
 
 
 #Region "修了所パターンA 計算対象学年"
-    Private Sub rdbSyuPattern_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdbSyuPattern_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbSyuPatternA.CheckedChanged, rdbSyuPatternB.CheckedChanged, rdbSyuPatternC.CheckedChanged
 
         ' Radios re-checked in code during load, revert or InitializeSet would re-enter here.
         ' _LoadFlag suppresses that.
@@ -208,7 +208,7 @@ Partial Public Class F_TsutiSakusei
     ''' <summary>
     ''' [Edit]2012/05/14 表示列数切り替え制御追加
     ''' </summary>
-    Private Sub rdbGakGakusyuHyoka1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdbGakGakusyuHyoka1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbGakGakusyuHyoka1.CheckedChanged
 
         If _LoadFlag Then Exit Sub
 
@@ -250,7 +250,7 @@ Partial Public Class F_TsutiSakusei
 
 
 #Region "確定"
-    Private Sub chkKakutei_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkKakutei_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkKakutei.CheckedChanged
 
         ' Locking and the red/black colouring run before the _LoadFlag check, so restoring a saved
         ' locked state at load still disables the panels. Only the flag writes below are skipped
@@ -283,7 +283,7 @@ Partial Public Class F_TsutiSakusei
     End Sub
 #End Region
 
-    Private Sub lblDummy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub lblDummy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lblDummy.KeyDown
         pnlPreview1.KeyDownProc(e)
         ' Undo is disabled after any key passed to the preview.
         btnUndo.Enabled = False

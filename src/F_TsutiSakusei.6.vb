@@ -15,7 +15,7 @@ Partial Public Class F_TsutiSakusei
     ''' Applies the font in cmbFont to pages 1 to 6: header items, every added item and each cell of
     ''' added tables.
     ''' </summary>
-    Private Sub btnApplyTsuika_Click(sender As Object, e As EventArgs)
+    Private Sub btnApplyTsuika_Click(sender As Object, e As EventArgs) Handles btnApplyTsuika.Click
         ' Does nothing while _LoadFlag is set.
         If _LoadFlag = True Then
             Exit Sub

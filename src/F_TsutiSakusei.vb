@@ -390,7 +390,7 @@ Partial Public Class F_TsutiSakusei
 		MyBase.OnFormClosed(e)
 	End Sub
 
-	Private Sub cmbFont_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmbFont_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbFont.SelectedIndexChanged
 		If Me._LoadFlag Then Exit Sub
 
 		G_System.SYSTEM.FontName = Me.cmbFont.Text
@@ -404,7 +404,7 @@ Partial Public Class F_TsutiSakusei
 	''' The print dialog may change the current year and term. They are saved and restored so the
 	''' designer comes back to the same view.
 	''' </summary>
-	Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 		Me.pnlPreview1.ClearSelection()
 		Using displayForm As New F_Insatsu()
 			Dim gakunen As Integer = G_Gakunen
@@ -416,7 +416,7 @@ Partial Public Class F_TsutiSakusei
 
 	End Sub
 
-	Private Sub btnZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZoom.Click
 		Try
 			Cursor.Current = Cursors.WaitCursor
 
@@ -437,7 +437,7 @@ Partial Public Class F_TsutiSakusei
 		End Try
 	End Sub
 
-	Private Sub btnEnhanc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnEnhanc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnhanc.Click
 		Try
 			Cursor.Current = Cursors.WaitCursor
 
@@ -464,7 +464,7 @@ Partial Public Class F_TsutiSakusei
 		End Try
 	End Sub
 
-	Private Sub btnMasDisp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnMasDisp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMasDisp.Click
 		Try
 			Cursor.Current = Cursors.WaitCursor
 
