@@ -225,7 +225,7 @@ Public Module mdlExcel
                                     Finally
                                         ' Each sheet reference is released as soon as it is used,
                                         ' so the Excel instance can exit when Quit is called.
-                                        Marshal.ReleaseComObject(objXlsSheet)
+                                        If Marshal.IsComObject(objXlsSheet) Then Marshal.ReleaseComObject(objXlsSheet)
                                     End Try
                                 Next
 
@@ -251,8 +251,8 @@ Public Module mdlExcel
                 ' Books are closed and Excel quit before the COM references are released.
                 objBooks.Close()
                 obj.Quit()
-                Marshal.ReleaseComObject(objBooks)
-                Marshal.ReleaseComObject(obj)
+                If Marshal.IsComObject(objBooks) Then Marshal.ReleaseComObject(objBooks)
+                If Marshal.IsComObject(obj) Then Marshal.ReleaseComObject(obj)
 
                 Dim ProcessIds2 As ArrayList = clsExcel.GetProcessIdList
 
@@ -420,7 +420,7 @@ Public Module mdlExcel
                 Catch ex As Exception
                 End Try
             Next
-            Marshal.ReleaseComObject(objXlsSheet)
+            If Marshal.IsComObject(objXlsSheet) Then Marshal.ReleaseComObject(objXlsSheet)
         Next
     End Sub
 
