@@ -486,7 +486,7 @@ Partial Public Class F_HensyuGak7
         sprGakusyu.VerticalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.Always
         sprGakusyu.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.Never
 
-        sprGakusyu.Font = New Font("ＭＳ ゴシック", 9, FontStyle.Regular)
+        sprGakusyu.Font = New Font("ＭＳ ゴシック", 9, System.Drawing.FontStyle.Regular)
 
         'カラムの大きさ
         sprGakusyu.ActiveSheet.Columns(_ColHyoji).Width = 48

@@ -36,6 +36,7 @@ Namespace AdvanceSoftware.ExcelCreator
         Vertical = 101
     End Enum
     <Flags> Public Enum FontStyle
+        Regular = 0
         Bold = 1
         Italic = 2
     End Enum

@@ -50,17 +50,20 @@ Namespace ComControl
         End Function
         ''' <summary>Copies sheet Source to position Dest under the name.</summary>
         Public Sub CopySheet(Source As Integer, Dest As Integer, Name As String)
+            Bk.Flush()
             Bk.Book.CloneSheet(Source)
             Bk.Book.SetSheetName(SheetCount - 1, Name)
             Bk.Book.SetSheetOrder(Name, Math.Min(Dest, SheetCount - 1))
         End Sub
         Public Sub DeleteSheet(Index As Integer, Count As Integer)
+            Bk.Flush()
             For i As Integer = 1 To Count
                 Bk.Book.RemoveSheetAt(Index)
             Next
         End Sub
         ''' <summary>Removes Count columns from the 0-based column Index of the current sheet; the rest move left.</summary>
         Public Sub ColumnDelete(Index As Integer, Count As Integer)
+            Bk.Flush()
             Dim sh As NS.ISheet = Bk.Book.GetSheetAt(SheetNo)
             For m As Integer = sh.NumMergedRegions - 1 To 0 Step -1
                 Dim a As CellRangeAddress = sh.GetMergedRegion(m)

@@ -37,6 +37,7 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Owner As List(Of Workbook)
         Private ReadOnly FileName As String
         Private ReadOnly Styles As New Dictionary(Of String, ICellStyle)
+        Private ReadOnly Pending As New Dictionary(Of ICell, List(Of KeyValuePair(Of String, Action(Of ICellStyle))))
 
         Friend Sub New(path As String)
             FileName = path
@@ -48,6 +49,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
         Public Sub Save()
+            Flush()
             For i As Integer = 0 To Book.NumberOfSheets - 1
                 Book.GetSheetAt(i).IsSelected = (i = 0)
             Next
@@ -59,16 +61,30 @@ Namespace Microsoft.Office.Interop.Excel
         Public Sub Close()
             If Owner IsNot Nothing Then Owner.Remove(Me)
         End Sub
-        ''' <summary>Gives the cell a copy of its style changed by edit; equal changes share one copy.</summary>
+        ''' <summary>Queues a style change of the cell; Flush gives each changed cell one copy of its
+        ''' style with all its changes (equal changes share a copy: an .xls holds at most 4000 styles).</summary>
         Friend Sub Restyle(c As ICell, key As String, edit As Action(Of ICellStyle))
-            Dim k As String = c.CellStyle.Index & "|" & key, s As ICellStyle = Nothing
-            If Not Styles.TryGetValue(k, s) Then
-                s = Book.CreateCellStyle()
-                s.CloneStyleFrom(c.CellStyle)
-                edit(s)
-                Styles(k) = s
+            Dim l As List(Of KeyValuePair(Of String, Action(Of ICellStyle))) = Nothing
+            If Not Pending.TryGetValue(c, l) Then
+                l = New List(Of KeyValuePair(Of String, Action(Of ICellStyle)))
+                Pending(c) = l
             End If
-            c.CellStyle = s
+            l.Add(New KeyValuePair(Of String, Action(Of ICellStyle))(key, edit))
+        End Sub
+        Friend Sub Flush()
+            For Each p In Pending
+                Dim k As String = p.Key.CellStyle.Index & "|" & String.Join("|", p.Value.Select(Function(e) e.Key)), s As ICellStyle = Nothing
+                If Not Styles.TryGetValue(k, s) Then
+                    s = Book.CreateCellStyle()
+                    s.CloneStyleFrom(p.Key.CellStyle)
+                    For Each e In p.Value
+                        e.Value.Invoke(s)
+                    Next
+                    Styles(k) = s
+                End If
+                p.Key.CellStyle = s
+            Next
+            Pending.Clear()
         End Sub
         Friend Shared Function GetCell(sh As ISheet, r As Integer, c As Integer) As ICell
             Dim row As IRow = If(sh.GetRow(r), sh.CreateRow(r))
