@@ -44,6 +44,8 @@ Namespace FarPoint.Win.Spread
             Controls.AddRange(New Control() {TextEditor, ComboEditor, HorizontalScrollBar, VerticalScrollBar})
             AddHandler TextEditor.TextChanged, Sub() If _ed IsNot Nothing AndAlso Not _loading Then RaiseEvent EditChange(Me, EventArgs.Empty)
             AddHandler TextEditor.KeyPress, Sub(o, e) e.Handled = _ed IsNot Nothing AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not _ed.Kind.Accepts(e.KeyChar)
+            AddHandler TextEditor.KeyDown, AddressOf KeyDownCmd
+            AddHandler ComboEditor.KeyDown, AddressOf KeyDownCmd
             AddHandler TextEditor.Leave, Sub() EndEdit(True, False)
             AddHandler ComboEditor.Leave, Sub() EndEdit(True, False)
             AddHandler ComboEditor.SelectionChangeCommitted, Sub() If _ed IsNot Nothing Then Commit(_ed, EdText())
@@ -264,7 +266,7 @@ Namespace FarPoint.Win.Spread
             Using grid As New Pen(Color.LightGray), hl As New SolidBrush(Color.FromArgb(70, SystemColors.Highlight))
                 For r = 0 To s.RowCount - 1
                     For c = 0 To s.ColumnCount - 1
-                        If px(c) < 0 OrElse py(r) < 0 OrElse cov.Contains(s.Cells(r, c)) Then Continue For
+                        If px(c) < 0 OrElse py(r) < 0 OrElse px(c) >= a.Right OrElse py(r) >= a.Bottom OrElse cov.Contains(s.Cells(r, c)) Then Continue For
                         Dim cl = s.Cells(r, c), b = CellBox(cl, px, py), ir As New Rectangle(b.X, b.Y, b.Width - 1, b.Height - 1)
                         g.DrawLine(grid, b.Right - 1, b.Top, b.Right - 1, b.Bottom - 1)
                         g.DrawLine(grid, b.Left, b.Bottom - 1, b.Right - 1, b.Bottom - 1)
@@ -413,15 +415,27 @@ Namespace FarPoint.Win.Spread
 #End Region
 
 #Region "Input"
+        ''' <summary>Runs a key by the input maps, then by the grid's own keys; True when used.</summary>
+        Friend Function KeyCmd(k As Keys) As Boolean
+            If ActiveSheet Is Nothing OrElse ComboEditor.DroppedDown Then Return False
+            Dim a As Object = Nothing
+            For Each m In _maps.Values
+                If m.Map.TryGetValue(k, a) AndAlso DoAction(a) Then Return True
+            Next
+            Return KeyAction(k)
+        End Function
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-            If ActiveSheet IsNot Nothing AndAlso Not ComboEditor.DroppedDown Then
-                Dim a As Object = Nothing
-                For Each m In _maps.Values
-                    If m.Map.TryGetValue(keyData, a) AndAlso DoAction(a) Then Return True
-                Next
-                If KeyAction(keyData) Then Return True
-            End If
-            Return MyBase.ProcessCmdKey(msg, keyData)
+            Return KeyCmd(keyData) OrElse MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+        ''' <summary>Keys reaching the grid or its editors as KeyDown (Mono sends them there, not to ProcessCmdKey).</summary>
+        Private Sub KeyDownCmd(o As Object, e As KeyEventArgs)
+            If Not e.Handled AndAlso KeyCmd(e.KeyData) Then e.Handled = True : e.SuppressKeyPress = True
+        End Sub
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e) : KeyDownCmd(Me, e)
+        End Sub
+        Protected Overrides Function IsInputKey(k As Keys) As Boolean
+            Return {Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Tab, Keys.Tab Or Keys.Shift, Keys.Enter}.Contains(k) OrElse MyBase.IsInputKey(k)
         End Function
         ''' <summary>Runs an input-map action; False lets the key go on.</summary>
         Friend Overridable Function DoAction(a As Object) As Boolean
