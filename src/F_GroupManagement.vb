@@ -143,7 +143,7 @@ Public Class F_GroupManagement
 
             If X.SYSTEM.IsGroup = 1 Then
                 Dim vals = X.SYSTEM.Children.Split(ControlChars.Tab)
-                For Each val In vals
+                For Each val As String In vals
                     ' Children is tab-separated and may repeat a name, so each member file is
                     ' rewritten once.
                     If list.Contains(val) = False Then
@@ -151,7 +151,7 @@ Public Class F_GroupManagement
                     End If
                 Next
 
-                For Each val In list
+                For Each val As String In list
                     ' Empty entries, such as one left by a trailing tab, name no file.
                     If String.IsNullOrEmpty(val) Then
                         Continue For

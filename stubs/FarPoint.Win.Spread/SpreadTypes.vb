@@ -26,7 +26,9 @@ Namespace FarPoint.Win.Spread
         End Sub
     End Class
 
-    Public Class DefaultScrollBarRenderer : End Class
+    Public Class DefaultScrollBarRenderer
+        Public Property Buttons As FpScrollBarButtonCollection
+    End Class
     Public Class FpScrollBarButtonCollection
         Public Sub New(buttons As String) : End Sub
     End Class
