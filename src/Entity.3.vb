@@ -325,6 +325,12 @@ Partial Public Class Entity
         End Using
     End Sub
 
+    Private Sub DrawRectangle(g As Graphics, prmOffset As Point)
+        Using objPen As Pen = CreatePen(LineWeight, False)
+            g.DrawRectangle(objPen, New Rectangle(Location.X + prmOffset.X, Location.Y + prmOffset.Y, Size.Width, Size.Height))
+        End Using
+    End Sub
+
     Private Sub DrawRectangleR(g As Graphics, prmOffset As Point)
         Dim rect As New Rectangle(Location.X + prmOffset.X, Location.Y + prmOffset.Y, Size.Width, Size.Height)
         Dim intLeft, intRight, intTop, intBottom As Integer

@@ -421,6 +421,65 @@ Partial Public Class Entity
             CalculateCellSize()
         End Sub
 
+        '''<summary>行高・列幅から描画サイズを求める(-1の行列は残りを等分)。各セルの枠種別も設定する</summary>
+        Public Sub CalculateCellSize()
+            DrawHeight.Clear() : DrawWidth.Clear() : TextHeight.Clear() : TextWidth.Clear()
+            SetPercentTypeHeight()
+            SetPercentTypeWidth()
+            SetRestSize(DrawHeight, _Size.Height, True)
+            SetRestSize(DrawWidth, _Size.Width, False)
+            TextHeight.AddRange(DrawHeight)
+            TextWidth.AddRange(DrawWidth)
+            For intRow As Integer = 0 To _Rows - 1
+                For intCol As Integer = 0 To _Cols - 1
+                    SetFrameType(intRow, intCol)
+                Next
+            Next
+            Calculated = True
+        End Sub
+
+        Private Sub SetRestSize(ByVal lst As List(Of Integer), ByVal intTotal As Integer, ByVal blnRow As Boolean)
+            Dim intCount As Integer = 0
+            For i As Integer = 0 To lst.Count - 1
+                If Not If(blnRow, Me(i), ColVisible(i)) Then Continue For
+                If lst(i) = -1 Then intCount += 1 Else intTotal -= lst(i)
+            Next
+            For i As Integer = 0 To lst.Count - 1
+                If lst(i) <> -1 Then Continue For
+                If If(blnRow, Me(i), ColVisible(i)) AndAlso intCount > 0 Then
+                    lst(i) = Math.Max(0, intTotal \ intCount)
+                    intTotal -= lst(i)
+                    intCount -= 1
+                Else
+                    lst(i) = 0
+                End If
+            Next
+        End Sub
+
+        '''<summary>行の表示/非表示(RowVisibleと同じ)</summary>
+        Public Property Visible(ByVal intRow As Integer) As Boolean
+            Get
+                Return Me(intRow)
+            End Get
+            Set(value As Boolean)
+                Me(intRow) = value
+            End Set
+        End Property
+
+        '''<summary>行の表示/非表示</summary>
+        Public ReadOnly Property Item(ByVal intRow As Integer) As Boolean
+            Get
+                Return Me(intRow)
+            End Get
+        End Property
+
+        '''<summary>指定した行列番号のセル</summary>
+        Default Public ReadOnly Property RowVisible(ByVal intRow As Integer, ByVal intCol As Integer) As CellInfo
+            Get
+                Return Item(intRow, intCol)
+            End Get
+        End Property
+
         '''<summary>パーセントタイプの行幅の再計算</summary>
         Private Sub SetPercentTypeHeight()
             Dim Sum_Height_NonPercent As Integer = 0

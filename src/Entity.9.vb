@@ -415,6 +415,10 @@ Partial Public Class Entity
             左下
             内側
             外側
+            上 = セル上辺
+            右 = セル右辺
+            下 = セル下辺
+            左 = セル左辺
         End Enum
         Public Property Position As マウス位置 = マウス位置.外側
         Public Property Row As Integer
@@ -481,6 +485,15 @@ Partial Public Class Entity
         円
         リンク画像
         Ｒ四角
+        罫線 = 線
+        楕円 = 線
+        直線 = 四角
+        角丸四角 = Ｒ四角
+        角丸オブジェクト = Ｒ四角
+        丸オブジェクト = 円
+        ノーマル四角 = 8
+        斜線
+        右傾斜線
     End Enum
     Public Delegate Sub EntityUpdatedEventHandler()
 End Class

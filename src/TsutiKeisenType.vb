@@ -118,6 +118,26 @@ Partial Public Class TsutiKeisenType
 
     End Sub
 
+    ''' <summary>
+    ''' 色は上・右・下・左の順。Noneの辺とColor.Emptyの辺は描かない。blnHoseiなら右辺・下辺を1内側に描く
+    ''' </summary>
+    Public Sub Draw(g As Graphics, prmColor As Color(), prmRect As Rectangle, prmColorChange As Boolean, Optional blnHosei As Boolean = True)
+        Dim intR As Integer = prmRect.Right - If(blnHosei, 1, 0)
+        Dim intB As Integer = prmRect.Bottom - If(blnHosei, 1, 0)
+        Dim objLine()() As Integer = {New Integer() {prmRect.Left, prmRect.Top, intR, prmRect.Top}, New Integer() {intR, prmRect.Top, intR, intB}, _
+                                      New Integer() {prmRect.Left, intB, intR, intB}, New Integer() {prmRect.Left, prmRect.Top, prmRect.Left, intB}, _
+                                      New Integer() {prmRect.Left, intB, intR, prmRect.Top}, New Integer() {prmRect.Left, prmRect.Top, intR, intB}}
+        Dim objWeight() As mdlDefine.EnumLineWeight = {Top, Right, Bottom, Left, LeftBottomToRightTop, LeftTopToRightBottom}
+        For i As Integer = 0 To 5
+            If objWeight(i) = mdlDefine.EnumLineWeight.None Then Continue For
+            If i < 4 AndAlso prmColor(i) = Color.Empty Then Continue For
+            Using objPen As Pen = Entity.CreatePen(objWeight(i), prmColorChange)
+                If i < 4 AndAlso Not (prmColorChange AndAlso objWeight(i) = mdlDefine.EnumLineWeight.HairLine) Then objPen.Color = prmColor(i)
+                g.DrawLine(objPen, objLine(i)(0), objLine(i)(1), objLine(i)(2), objLine(i)(3))
+            End Using
+        Next
+    End Sub
+
     '==========================================================================================
     '       XML書き込み処理
     '==========================================================================================

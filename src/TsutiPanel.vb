@@ -256,6 +256,28 @@ Partial Public Class TsutiPanel
 #Region "再計算"
 
     ''' <summary>
+    ''' 図形1～4を囲む範囲から描画サイズとオフセットを求め、パネル(と背景パネル)を表示サイズに合わせる
+    ''' </summary>
+    Private Sub Calculate(ByVal blnInitialize As Boolean)
+        If _Entity1 Is Nothing Then Exit Sub
+        Dim rect As New Rectangle(_Entity1.Location, _Entity1.Size)
+        For Each ent As Entity In New Entity() {_Entity2, _Entity3, _Entity4}
+            If ent IsNot Nothing AndAlso ent.Visible Then rect = Rectangle.Union(rect, New Rectangle(ent.Location, ent.Size))
+        Next
+        _Offset = New Point(-rect.X, -rect.Y)
+        _Size = rect.Size
+        Dim intW As Integer = _Size.Width + 2, intH As Integer = _Size.Height + 2
+        If _Rate = 2 Then intW = CInt(intW / 2) : intH = CInt(intH / 2)
+        Dim newSize As New Size(Math.Max(_InitialSize.Width, intW), Math.Max(_InitialSize.Height, intH))
+        If blnInitialize OrElse newSize <> Me.Size Then
+            Dim intDW As Integer = newSize.Width - Me.Size.Width, intDH As Integer = newSize.Height - Me.Size.Height
+            Me.Size = newSize
+            If _BackgroundPanel IsNot Nothing Then _BackgroundPanel.Size = New Size(_BackgroundPanel.Width + intDW, _BackgroundPanel.Height + intDH)
+        End If
+        _DisplayPosition = New Point((newSize.Width - intW) \ 2, (newSize.Height - intH) \ 2)
+    End Sub
+
+    ''' <summary>
     ''' An update from any of the four entities recalculates and repaints synchronously.
     ''' </summary>
     Private Sub _Entity_EntityUpdated() Handles _Entity1.EntityUpdated, _Entity2.EntityUpdated, _Entity3.EntityUpdated, _Entity4.EntityUpdated

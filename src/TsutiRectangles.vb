@@ -6,7 +6,7 @@ Public Class TsutiRectangles
             Add(New TsutiRectanglePage)
         Next i
     End Sub
-    Default Public ReadOnly Property Page(ByVal intGakunen As Integer, ByVal intPage As Integer) As TsutiRectangleControl
+    Default Public Overloads ReadOnly Property Page(ByVal intGakunen As Integer, ByVal intPage As Integer) As TsutiRectangleControl
         Get
             Dim list As TsutiRectangleControl = Nothing
             ' Page numbers outside 1–4 return Nothing.
@@ -21,6 +21,11 @@ Public Class TsutiRectangles
                     list = MyBase.Item(intGakunen).SYURYOSYO
             End Select
             Return list
+        End Get
+    End Property
+    Default Public Overloads ReadOnly Property Page(ByVal intGakunen As Integer) As TsutiRectanglePage
+        Get
+            Return MyBase.Item(intGakunen)
         End Get
     End Property
 
@@ -189,6 +194,13 @@ Public Class TsutiRectangeList
 End Class
 
 Public Class TsutiRectangle
+    '区分(ページ番号)
+    Public Enum Sec
+        表紙 = 1
+        学習
+        生活
+        修了証
+    End Enum
     Private _Name As String
     Public Property Converted As Boolean = False
     Public Property Size As Drawing.Size

@@ -11,6 +11,11 @@ Public Module mdlDefine
         Gakki3
         Gakki2_FS
         Gakki2_12
+        Gakki1 = Gakki2_FS
+        Gakki2 = Gakki2_12
+        Mune_3Gakki = Gakki3
+        Mune_Zenkouki = Gakki2_FS
+        Mune_Zenki = Gakki2_12
     End Enum
 
     Public Enum EnumExecuteType
@@ -22,6 +27,10 @@ Public Module mdlDefine
         A4_4
         A4_3
         A3_1
+        バインダー = A4_4
+        シングル = A4_3
+        A4_2 = A4_3
+        シングル_SS = A3_1
     End Enum
 
     Public Enum EnumSyoshikiKbn
@@ -49,6 +58,14 @@ Public Module mdlDefine
         ''' </summary>
         DoubleLine2
         DoubleLine3
+        実線 = Normal
+        太線 = BoldLine
+        点線 = DotLine
+        二重線 = DoubleLine
+        破線 = DashLine
+        極細線 = HairLine
+        太細線 = DoubleLine2
+        細太線 = DoubleLine3
 
         ''' <summary>
         ''' Each shape base is a multiple of 1000 and each member adds a line style to it. So value
@@ -132,6 +149,7 @@ Public Module mdlDefine
         Rectangle = 5
         Circle = 6
         RectangleR = 7
+        Cells = Table
     End Enum
 
     Public Enum EnumBlankType
@@ -140,6 +158,10 @@ Public Module mdlDefine
         Blank
         Slash
         Hyphen
+        ゼロ = Normal
+        空 = Blank
+        横棒 = Slash
+        ならんだ横棒 = Hyphen
     End Enum
 
     Public Enum Enum2RetsuType
@@ -192,6 +214,9 @@ Public Module mdlDefine
         全学期 = 0
         当該学期まで
         学期を１と２３に分ける
+        Gakki1 = 全学期
+        Gakki2 = 当該学期まで
+        Gakki3 = 学期を１と２３に分ける
     End Enum
 
     '用紙の種類
@@ -218,6 +243,21 @@ Public Module mdlDefine
     End Enum
 
 #End Region
+
+    '確定フラグの区分(TsutiSystem.KakuteiFlgの添字)
+    Public Enum EnumKakuteiGrp
+        Basic = 1
+        HyoshiTab
+        GakusyuTab
+        SeikatsuTab
+        SyuryosyoTab
+        JidoKojinTab
+    End Enum
+
+    '更新対象のページ(民情:表紙)
+    Public Enum USERSHURUI1
+        民情 = 1
+    End Enum
 
     Public Const C_児童名 As String = "山田　三郎"
     Public Const C_児童ふりがな As String = "やまだ　さぶろう"
