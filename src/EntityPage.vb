@@ -105,7 +105,7 @@ Public Class EntityPage
         ByVal prmName As String,
         ByVal prmLocation As Point,
         ByVal prmSize As Size,
-        ByVal prmOrderNo As Integer
+        Optional ByVal prmOrderNo As Integer = -1
         ) As Entity
 
         ' When the name already exists, the existing entity is returned unchanged. The given

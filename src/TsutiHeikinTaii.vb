@@ -209,6 +209,41 @@ Public Class TsutiHeikinTaii
         Me.TenkaiHoko = prmDAT.TenkaiHoko
     End Sub
 
+    ''' <summary>
+    ''' 平均体位の表。行は本校・都道府県・全国、列は身長・体重・座高の男女(項目の有無はprmValue)。縦展開は入れ替え
+    ''' </summary>
+    Public Sub SetEntity(ByVal ENT As Entity, ByVal prmValue As TsutiHeikinTaiiValue)
+        Dim strKomoku() As String = {"身長", "体重", "座高"}
+        Dim strUnit() As String = {"㎝", "㎏", "㎝"}
+        Dim lstKomoku As New List(Of Integer)
+        If prmValue.KomokuSinUmu Then lstKomoku.Add(0)
+        If prmValue.KomokuTaiUmu Then lstKomoku.Add(1)
+        If prmValue.KomokuZakUmu Then lstKomoku.Add(2)
+        Dim grd As New TsutiGrid
+        If TitleHyoji Then grd.AddRow(If(TitleSize1 > 0, CInt(TitleSize1), -1), New TsutiGrid.Cell(Title, TitleFontSize, Nothing, ContentAlignment.MiddleLeft, lstKomoku.Count * 2 + 1))
+        If MidashiHyoji Then
+            Dim r1 As List(Of TsutiGrid.Cell) = grd.AddRow(If(TitleSize2 > 0, CInt(TitleSize2), -1), New TsutiGrid.Cell(String.Empty, FontSize))
+            Dim r2 As List(Of TsutiGrid.Cell) = grd.AddRow(If(TitleSize2 > 0, CInt(TitleSize2), -1), New TsutiGrid.Cell(String.Empty, FontSize))
+            For Each k As Integer In lstKomoku
+                r1.Add(New TsutiGrid.Cell(strKomoku(k) & "(" & strUnit(k) & ")", FontSize, Nothing, ContentAlignment.MiddleCenter, 2))
+                r1.Add(Nothing)
+                r2.Add(New TsutiGrid.Cell("男", FontSize))
+                r2.Add(New TsutiGrid.Cell("女", FontSize))
+            Next
+        End If
+        For Each t As Tuple(Of Boolean, String, String) In {Tuple.Create(prmValue.KomokuHonUmu, "本校", "本校"), Tuple.Create(prmValue.KomokuOkiUmu, "都道府県", TDFK), Tuple.Create(prmValue.KomokuZenUmu, "全国", "全国")}
+            If Not t.Item1 Then Continue For
+            Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(-1, New TsutiGrid.Cell(t.Item3, FontSize))
+            For Each k As Integer In lstKomoku
+                For Each strSei As String In {"男", "女"}
+                    r.Add(TsutiGrid.Value(New TsutiValueInfo(0, "小学校児童の平均体位") With {.Field = t.Item2 & "_" & strKomoku(k) & "_" & strSei}, FontSize, ContentAlignment.MiddleRight))
+                Next
+            Next
+        Next
+        grd.ColWidth.Add(If(HonOkiZenSize > 0, CInt(HonOkiZenSize), -1))
+        grd.SetEntity(ENT, TenkaiHoko = EnumTateYoko.Tate)
+    End Sub
+
     ' 集計票XMLデータ書き込み
     Public Sub WriteXML(ByVal XML As TsutiXml, _
                         ByVal prmParent As System.Xml.XmlElement, _

@@ -86,6 +86,38 @@ Public Class TsutiKateiRenraku
     End Sub
 
     '==========================================================================================
+    '       図形設定(見出し、学期ごとの記入欄。点線ありなら記入欄を点線で区切った行にする)
+    '==========================================================================================
+    Public Sub SetEntity(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
+        Dim blnNenkan As Boolean = GakiNenkan = EnumGakiNenkan.年間表示 OrElse (GakiNenkan = EnumGakiNenkan.自動 AndAlso prmReport <> EnumReport.Gakki)
+        Dim intLine As Integer = If(DotLineUmu AndAlso DotLineCnt > 0, DotLineCnt, 1)
+        Dim intLabel As Integer = If(GakkiHyoji, 1, 0)
+        Dim grd As New TsutiGrid
+        If TitleHyoji Then grd.AddRow(CInt(FontSize * 3), New TsutiGrid.Cell(Title, FontSize, Nothing, ContentAlignment.MiddleLeft, 1 + intLabel))
+        If MidashiHyoji Then
+            Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(CInt(DtlMidashiFontSize * 3))
+            If GakkiHyoji Then r.Add(New TsutiGrid.Cell(String.Empty, DtlGakkiFontSize))
+            r.Add(New TsutiGrid.Cell(Midashi, DtlMidashiFontSize))
+        End If
+        Dim lstStart As New List(Of Integer)
+        For Each g As Integer In If(blnNenkan, Enumerable.Range(1, TsutiGrid.GakiCount), {0})
+            lstStart.Add(grd.Count)
+            For l As Integer = 1 To intLine
+                Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(-1)
+                If GakkiHyoji Then r.Add(If(l > 1, Nothing, If(g = 0, TsutiGrid.Value(New TsutiValueInfo(0, "学期"), DtlGakkiFontSize, ContentAlignment.MiddleCenter), New TsutiGrid.Cell(GetGakiMei(g), DtlGakkiFontSize))))
+                r.Add(New TsutiGrid.Cell(String.Empty, FontSize))
+            Next
+        Next
+        If GakkiHyoji Then grd.ColWidth.Add(CInt(ColumnWidth2))
+        grd.SetEntity(ENT, TenkaiHoko = EnumTateYoko.Tate)
+        If TenkaiHoko = EnumTateYoko.Tate Then Exit Sub
+        For Each intRow As Integer In lstStart
+            If GakkiHyoji AndAlso intLine > 1 Then ENT.Cells.Item(intRow, 0).RowSpan = intLine
+            If intLine > 1 Then SetKeisen(ENT, intRow, intLabel, intLine)
+        Next
+    End Sub
+
+    '==========================================================================================
     '       罫線設定
     '==========================================================================================
     Private Sub SetKeisen(prmENT As Entity, intStartRow As Integer, intCol As Integer, Optional intCount As Integer = -1)

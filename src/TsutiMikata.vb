@@ -63,4 +63,16 @@ Public Class TsutiMikata
         Me.KeisenType.WriteXML(XML, objTag, "KeisenType")
 
     End Sub
+    ''' <summary>見出し(有りのとき)と文章の表</summary>
+    Public Sub SetEntity(ByVal ENT As Entity)
+        Dim grd As New TsutiGrid
+        If TitleUmu Then grd.AddRow(If(TitleHeight > 0, TitleHeight, CInt(TitleFontSize * 3)), New TsutiGrid.Cell(Title, TitleFontSize, Nothing, ContentAlignment.MiddleLeft))
+        grd.AddRow(-1, TsutiGrid.Value(New TsutiValueInfo(0, "通知表の見方"), FontSize, ContentAlignment.TopLeft))
+        grd.SetEntity(ENT, False, If(Keisen, KeisenType, New TsutiKeisenType))
+        If String.IsNullOrEmpty(FontName) Then Exit Sub
+        For Each objCell As Entity.CellInfo In ENT.Cells
+            objCell.FontName = FontName
+            objCell.Vertical = (TextHoko = EnumTateYoko.Tate)
+        Next
+    End Sub
 End Class

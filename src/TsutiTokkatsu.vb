@@ -113,6 +113,36 @@ Public Partial Class TsutiTokkatsu
 
     End Sub
 
+    Private Sub 特別活動の記録学期(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
+        SetTokkatsu(ENT, {0})
+    End Sub
+    Private Sub 特別活動の記録年間(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
+        SetTokkatsu(ENT, Enumerable.Range(1, TsutiGrid.GakiCount).ToArray)
+    End Sub
+
+    ''' <summary>活動(明細0～3)ごとの行、学期ごとの評価・内容の列の表(縦展開は入れ替え)</summary>
+    Private Sub SetTokkatsu(ByVal ENT As Entity, ByVal intGaki() As Integer)
+        Dim grd As New TsutiGrid
+        Dim lstDetail As List(Of TsutiTokkatsuDetail) = Detail.Take(4).Where(Function(d) d.Hyoji).ToList
+        Dim intCols As Integer = (If(HyokaHyoji, 1, 0) + If(NaiyoHyoji, 1, 0)) * intGaki.Length
+        If TitleHyoji Then grd.AddRow(CInt(TitleFontSize * 3), New TsutiGrid.Cell(Title, TitleFontSize, Nothing, ContentAlignment.MiddleLeft, intCols + 1))
+        If GakkiHyoji AndAlso intGaki(0) <> 0 AndAlso intCols > 0 Then
+            Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(CInt(DtlGakkiFontSize * 3), New TsutiGrid.Cell(String.Empty, DtlGakkiFontSize))
+            For Each g As Integer In intGaki
+                r.Add(New TsutiGrid.Cell(GetGakiMei(g), DtlGakkiFontSize, Nothing, ContentAlignment.MiddleCenter, intCols \ intGaki.Length))
+                If intCols > intGaki.Length Then r.Add(Nothing)
+            Next
+        End If
+        For Each dtl As TsutiTokkatsuDetail In lstDetail
+            Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(-1, New TsutiGrid.Cell(dtl.Title, dtl.DtlMidashiFontSize))
+            For Each g As Integer In intGaki
+                If HyokaHyoji Then r.Add(TsutiGrid.Value(New TsutiValueInfo(g, "特別活動の記録") With {.Field = dtl.Field & "評価"}, dtl.DtlHyokaFontSize, ContentAlignment.MiddleCenter))
+                If NaiyoHyoji Then r.Add(TsutiGrid.Value(New TsutiValueInfo(g, "特別活動の記録") With {.Field = dtl.Field}, dtl.DtlTextFontSize, NaiyoTextAlign))
+            Next
+        Next
+        grd.SetEntity(ENT, TenkaiHoko = EnumTateYoko.Tate)
+    End Sub
+
     ''' <summary>
     ''' Returns the first entry whose Field matches, so if two entries share a Field the later
     ''' one is never found. Returns Nothing when none match, so callers must check.

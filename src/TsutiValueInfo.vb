@@ -83,7 +83,7 @@ Public Class TsutiValueInfo
     ''' </summary>
     Public Overrides Function ToString() As String
         If SubjectCd > 0 AndAlso L_GAKUSYU_YOSU_SUBJECT IsNot Nothing AndAlso (Name = "学習のようす" OrElse DataId = 34) Then
-            If L_GAKUSYU_YOSU_SUBJECT.FindData(G_Gakunen, 1, SubjectCd) Is Nothing Then Return String.Empty
+            If String.IsNullOrEmpty(L_GAKUSYU_YOSU_SUBJECT.FindData(G_Gakunen, 1, SubjectCd).SubjectNm) Then Return String.Empty
         End If
         Return If(String.IsNullOrEmpty(Field), Name, Name & "_" & Field)
     End Function
