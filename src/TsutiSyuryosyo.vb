@@ -821,6 +821,39 @@ Public Class TsutiSyuryosyo
         End If
     End Sub
     '============================================================
+    '[修了証_身体測定の記録]
+    '============================================================
+    Public Sub 修了証_身体測定の記録(ByVal ENT As Entity, _
+                             ByVal prmReport As mdlDefine.EnumReport, _
+                             ByVal prmInitialize As Boolean)
+        ' Rows are the shown terms and columns the shown items, each cell the term's value.
+        Dim lstKomoku As List(Of TsutiShintaiSokuteiKomoku) = Me.ShintaiSokutei_Detail_Komoku.Where(Function(k) k.Hyoji).ToList
+        Dim intGakki As Integer = If(Me.ShintaiSokutei.GakkiHyoji, 1, 0)
+        Dim grd As New TsutiGrid
+        If String.IsNullOrEmpty(Me.ShintaiSokutei.Title) = False Then grd.AddRow(CInt(Me.ShintaiSokutei.TitleFontSize * 3), _
+            New TsutiGrid.Cell(Me.ShintaiSokutei.Title, Me.ShintaiSokutei.TitleFontSize, Nothing, ContentAlignment.MiddleLeft, lstKomoku.Count + intGakki))
+        If Me.ShintaiSokutei.KomokuHyoji Then
+            Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(-1)
+            If intGakki = 1 Then r.Add(New TsutiGrid.Cell(String.Empty, Me.ShintaiSokutei.FontSize))
+            r.AddRange(lstKomoku.Select(Function(k) New TsutiGrid.Cell(k.Title, Me.ShintaiSokutei.FontSize)))
+        End If
+        For Each g As TsutiShintaiSokuteiGaki In Me.ShintaiSokutei_Detail_Gakki.Where(Function(x) x.Hyoji)
+            Dim r As List(Of TsutiGrid.Cell) = grd.AddRow(-1)
+            If intGakki = 1 Then r.Add(New TsutiGrid.Cell(g.Title, Me.ShintaiSokutei.FontSize))
+            For Each k As TsutiShintaiSokuteiKomoku In lstKomoku
+                r.Add(TsutiGrid.Value(New TsutiValueInfo(g.Gakki, "身体測定の記録") With {.Field = k.Field}, Me.ShintaiSokutei.FontSize, ContentAlignment.MiddleRight))
+            Next
+        Next
+        If intGakki = 1 AndAlso Me.ShintaiSokutei.GakkiSize > 0 Then grd.ColWidth.Add(CInt(Me.ShintaiSokutei.GakkiSize))
+        grd.SetEntity(ENT)
+        ENT.Visible = Me.ShintaiSokuteiUmu
+        ENT.EditForm = "修了証4"
+        ENT.VisibleProperty = "ShintaiSokuteiUmu"
+        If prmInitialize = False Then
+            ENT.RaiseUpdatedEvent()
+        End If
+    End Sub
+    '============================================================
     '[修了証_出欠の記録]
     '============================================================
     Public Sub 修了証_出欠の記録(ByVal ENT As Entity, _
