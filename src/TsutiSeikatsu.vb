@@ -239,7 +239,7 @@ Public Class TsutiSeikatsu
         End With
         SetItem(ENT, DokusyoSatsusuUmu, "生活9", "DokusyoSatsusuUmu")
     End Sub
-    ''' <summary>家庭からの連絡。学期の帳票では最終学期以外の２・３学期に表示しない</summary>
+    ''' <summary>家庭からの連絡。学期ごとの表示(学期の帳票で自動を含む)では最終学期に表示しない</summary>
     Public Sub 生活_家庭からの連絡(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
         KateiRenraku.SetEntity(ENT, prmReport, prmInitialize)
         SetItem(ENT, KateiRenrakuUmu, "生活6", "KateiRenrakuUmu")

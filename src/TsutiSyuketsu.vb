@@ -90,6 +90,7 @@ Public Class TsutiSyuketsu
     ''' 出欠の記録の表。横展開は項目が行・期間(月または学期と合計)が列、縦展開は入れ替え。
     ''' </summary>
     Public Sub SetEntity(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmDetail As List(Of TsutiSyuketsuDetail), ByVal prmInitialize As Boolean)
+        InitializeHani()
         Dim grd As New TsutiGrid
         Dim lstHead As New List(Of TsutiGrid.Cell)
         Dim lstInfo As New List(Of TsutiValueInfo)
