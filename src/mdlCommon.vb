@@ -306,12 +306,14 @@ Public Module mdlCommon
     ''' </summary>
     Public Function CheckString(ByVal frm As Form, ByVal strText As String, ByVal intMaxLength As Integer, ByVal strCaption As String) As Boolean
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
-        For Each c As Char In strText
-            If enc.GetString(enc.GetBytes(c.ToString)) <> c.ToString Then
+        Dim ite As Globalization.TextElementEnumerator = Globalization.StringInfo.GetTextElementEnumerator(strText)
+        While ite.MoveNext
+            Dim c As String = ite.GetTextElement
+            If c.Any(Function(ch) enc.GetString(enc.GetBytes(ch.ToString)) <> ch.ToString) Then
                 ComShare.MS.clsMsg.ShowMessage(frm, ComShare.MS.clsMsg.メッセージID._は使用できません_, c & "の" & strCaption)
                 Return False
             End If
-        Next
+        End While
         If intMaxLength > 0 AndAlso enc.GetByteCount(strText) > intMaxLength Then
             ComShare.MS.clsMsg.ShowMessage(frm, ComShare.MS.clsMsg.メッセージID._は使用できません_, intMaxLength & "バイトを超える" & strCaption)
             Return False
