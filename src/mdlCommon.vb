@@ -18,6 +18,7 @@ Public Module mdlCommon
         For Each nen As Integer In GakunenList(blnAllGakunen, intGakunen)
             For Each pno As Integer In PageList(blnAllPage, intPageNo)
                 For Each rect As TsutiRectangle In G_Rectangle(nen, pno).CONTROL
+                    If String.IsNullOrEmpty(rect.Name) Then Continue For '読込時の詰め物の枠
                     G_Page.Page(nen, rect.OriginalPageNo).MakeupEntities(rect, G_Entities(nen)(pno), blnInitialize)
                 Next
             Next
