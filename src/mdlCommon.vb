@@ -98,8 +98,9 @@ Public Module mdlCommon
     ''' </summary>
     Public Function GetShintaiSokuteiString(ByVal strField As String) As String
         Select Case strField
-            Case "身長", "身長(cm)", "座高", "座高(cm)" : Return "000.0 ㎝"
-            Case "体重", "体重(kg)" : Return "000.0 ㎏"
+            Case "身長", "体重", "座高" : Return "000.0"
+            Case "身長(cm)", "座高(cm)" : Return "000.0 ㎝"
+            Case "体重(kg)" : Return "000.0 ㎏"
             Case Else : Return New String("0"c, 40)
         End Select
     End Function
