@@ -1,5 +1,15 @@
 Partial Public Class F_TsutiSakusei
 
+    ''' <summary>
+    ''' 書式設定を始めるたびに共通変数を新しくし、作業用のテンポラリフォルダを作る
+    ''' </summary>
+    Public Sub New()
+        InitializeGlobals()
+        G_TempDir = IO.Path.Combine(ComShare.GL.Path.P_TemporaryPath, "Tsuti" & Now.ToString("yyyyMMddHHmmssfff"))
+        IO.Directory.CreateDirectory(G_TempDir)
+        InitializeComponent()
+    End Sub
+
     ''' <summary>新規作成か、既存書式の更新か</summary>
     Public Property 書式区分 As EnumSyoshikiKbn
     ''' <summary>開く書式の名前（更新時）</summary>
