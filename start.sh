@@ -7,6 +7,7 @@ dotnet build src/PRJTsutiSakusei.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
 BIN="$PWD/src/bin/Debug/net48"
 export TSUTI_DATA_DIR="${TSUTI_DATA_DIR:-$BIN/Data}"
 bash stubs/db/create.sh "$TSUTI_DATA_DIR"
+bash stubs/printer.sh
 export MONO_IOMAP=all
 if [ -z "$DISPLAY" ]; then
     exec xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/PRJTsutiSakusei.exe" "$@"
