@@ -145,7 +145,7 @@ Public Class F_Insatsu
     End Function
 
     ''' <summary>
-    ''' 児童ごとに、選んだ用紙を１頁ずつ描く。書式の座標（1/96 インチ）を用紙（1/100 インチ）の中央に置く。
+    ''' 児童ごとに、選んだ用紙を１頁ずつ描く。書式の座標は 1/100 インチで、用紙の中央に置く。
     ''' 単位はポイント：Mono の印刷ではほかの単位だと文字の切り抜きがずれて文字が消える
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -155,8 +155,8 @@ Public Class F_Insatsu
         Dim sz As Size = If(G_System.SYSTEM.PaperType = EnumPaperType.A3_1, C_用紙サイズA3, C_用紙サイズA4)
         Dim r As New Rectangle(0, 0, sz.Width * 2, sz.Height * 2)
         e.Graphics.PageUnit = GraphicsUnit.Point
-        e.Graphics.ScaleTransform(72.0F / 96.0F, 72.0F / 96.0F)
-        r.Offset(CInt((e.PageBounds.Width * 0.96 - r.Width) / 2), CInt((e.PageBounds.Height * 0.96 - r.Height) / 2))
+        e.Graphics.ScaleTransform(0.72F, 0.72F)
+        r.Offset((e.PageBounds.Width - r.Width) \ 2, (e.PageBounds.Height - r.Height) \ 2)
         For i As Integer = 1 To lst.Length - 1
             G_Entities(G_Gakunen)(lst(i)).Draw(e.Graphics, r, r.Location, 1)
         Next

@@ -277,11 +277,10 @@ Public Module mdlDefine
     Public Const C_TsutiData As String = "TuchiData.db"
 
     ''' <summary>
-    ''' The layout area of the paper as the reduced preview shows it; item coordinates are twice
-    ''' these, in 1/96 inch.
+    ''' Both sizes are 0 by 0 until assigned.
     ''' </summary>
-    Public C_用紙サイズA4 As Size = New Size(376, 548)
-    Public C_用紙サイズA3 As Size = New Size(788, 548)
+    Public C_用紙サイズA4 As Size
+    Public C_用紙サイズA3 As Size
 
 
     '２行、３行数値
