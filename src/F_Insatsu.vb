@@ -68,6 +68,10 @@ Public Class F_Insatsu
         End Using
     End Sub
 
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
     Private Sub btnExcelPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcelPath.Click
         Using dlg As New SaveFileDialog With {.Filter = "EXCELファイル (*.xls)|*.xls", .FileName = cmbGakunen.Text & cmbGaki.Text & ".xls"}
             If dlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then txtExcelPath.Text = dlg.FileName
@@ -155,6 +159,7 @@ Public Class F_Insatsu
         Dim sz As Size = If(G_System.SYSTEM.PaperType = EnumPaperType.A3_1, C_用紙サイズA3, C_用紙サイズA4)
         Dim r As New Rectangle(0, 0, sz.Width * 2, sz.Height * 2)
         e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ResetTransform()
         e.Graphics.ScaleTransform(0.72F, 0.72F)
         r.Offset((e.PageBounds.Width - r.Width) \ 2, (e.PageBounds.Height - r.Height) \ 2)
         For i As Integer = 1 To lst.Length - 1

@@ -16,6 +16,10 @@ Public Class F_SyoshikiHaifu
         End Using
     End Sub
 
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
     Protected Overrides Function OnOkButton() As Boolean
         If String.IsNullOrEmpty(txtFolder.Text.Trim) Then
             ComShare.MS.clsMsg.ShowMessage(Me, ComShare.MS.clsMsg.メッセージID._が入力されていません_, "出力先フォルダ")
