@@ -65,7 +65,6 @@ Partial Class F_GroupManagement
         Me.txtSyoshiki.Size = New System.Drawing.Size(264, 24)
         Me.txtSyoshiki.TabIndex = 3
         Me.txtSyoshiki.TagSave = True
-        Me.txtSyoshiki.図形プロパティ = ""
         '
         'Label3
         '

@@ -77,7 +77,6 @@ Partial Class F_SyoshikiSave
         Me.txtSyoshiki.Size = New System.Drawing.Size(264, 24)
         Me.txtSyoshiki.TabIndex = 0
         Me.txtSyoshiki.TagSave = True
-        Me.txtSyoshiki.図形プロパティ = ""
         '
         'Label3
         '

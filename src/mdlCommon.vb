@@ -64,10 +64,10 @@ Public Module mdlCommon
                                   ByVal strProperty As String, ByVal objValue As Object, ByVal strEntityName As String, ByVal blnRedraw As Boolean)
         For Each nen As Integer In GakunenList(blnAllGakunen, intGakunen)
             For Each pno As Integer In PageList(blnAllPage, intPageNo)
+                ' A page without the property (or a box tied to no page setting) is left as it is.
                 Try
                     SetProperty(G_Page.Page(nen, pno), strProperty, objValue)
                 Catch ex As Exception
-                    If Not blnAllPage Then Throw
                 End Try
             Next
         Next
