@@ -7,6 +7,8 @@ Partial Public Class F_TsutiSakusei
         InitializeGlobals()
         G_TempDir = IO.Path.Combine(ComShare.GL.Path.P_TemporaryPath, "Tsuti" & Now.ToString("yyyyMMddHHmmssfff"))
         IO.Directory.CreateDirectory(G_TempDir)
+        '表示が終わるまで(OnShown)画面の初期設定で変更イベントを処理しない
+        _LoadFlag = True
         InitializeComponent()
     End Sub
 

@@ -145,9 +145,9 @@ Public Class TsutiHyoshi
         SetInfoRow(ENT, lbl.Title, lbl.TitleFontSize, New TsutiValueInfo(0, strName), lbl.FontSize, lbl.Keisen, lbl.KeisenType, lbl.KintoWarituke, sngWidth, blnUmu, strUmu)
     End Sub
 
-    ''' <summary>学年・組(・出席番号)の表示名</summary>
+    ''' <summary>学年・組(・出席番号)の表示名(GakunenKumiUmuは学年・組の両方、GakunenUmu・KumiUmuはそれぞれ)</summary>
     Private Function GakunenKumiName(ByVal blnBango As Boolean) As String
-        Dim strName As String = If(GakunenUmu AndAlso KumiUmu, "第・学年・組", If(GakunenUmu, "第・学年", If(KumiUmu, "組(組)", String.Empty)))
+        Dim strName As String = If(GakunenKumiUmu OrElse (GakunenUmu AndAlso KumiUmu), "第・学年・組", If(GakunenUmu, "第・学年", If(KumiUmu, "組(組)", String.Empty)))
         If Not blnBango Then Return strName
         Return If(String.IsNullOrEmpty(strName), "番号", If(strName = "組(組)", "組(組)・番号", strName & "・番号"))
     End Function
@@ -184,11 +184,11 @@ Public Class TsutiHyoshi
     End Sub
     Public Sub 表紙_学年組(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
         TsutiGrid.SetLabel(ENT, GakunenKumi.FontSize, String.Empty, New TsutiValueInfo(0, GakunenKumiName(False)), ContentAlignment.MiddleCenter, GakunenKumi.Keisen, GakunenKumi.KeisenType)
-        SetItem(ENT, GakunenKumiUmu AndAlso (GakunenUmu OrElse KumiUmu), "表紙1", "GakunenKumiUmu")
+        SetItem(ENT, GakunenKumiUmu OrElse GakunenUmu OrElse KumiUmu, "表紙1", "GakunenKumiUmu")
     End Sub
     Public Sub 表紙_児童情報_年組(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
         SetInfoRow(ENT, GakunenKumi.Title, GakunenKumi.TitleFontSize, New TsutiValueInfo(0, GakunenKumiName(SyussekiNoUmu)), GakunenKumi.FontSize, _
-                   GakunenKumi.Keisen, GakunenKumi.KeisenType, -1, 0, GakunenKumiUmu, "GakunenKumiUmu")
+                   GakunenKumi.Keisen, GakunenKumi.KeisenType, -1, 0, GakunenKumiUmu OrElse GakunenUmu OrElse KumiUmu, "GakunenKumiUmu")
     End Sub
     Public Sub 表紙_出席番号タイトル(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
         SetTitle(ENT, SyussekiNo, SyussekiNoUmu, "SyussekiNoUmu")
