@@ -3,7 +3,8 @@ Imports PRJ_TsutiSakusei
 ' Issue 5: the start-up loads each grade's and term's default items from the defaults DB (LoadDefault).
 Public Class DataTests
 
-    Private Function Query(ByVal sql As String) As List(Of String)
+    ''' <summary>Runs SQL on the defaults DB; the first column of the rows it returns.</summary>
+    Friend Shared Function Query(ByVal sql As String) As List(Of String)
         Dim rows As New List(Of String)
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ComShare.GL.Path.P_ORIGINALDB)
             cn.Open()
