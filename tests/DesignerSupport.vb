@@ -27,9 +27,16 @@ Public Module DesignerSupport
         Return t.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(obj)
     End Function
 
-    ''' <summary>Answers the next file or folder dialog (Mono shows it as a CommonDialog form) with the path.</summary>
+    ''' <summary>
+    ''' Answers the next file or folder dialog with the path. Mono shows it as a private CommonDialog form,
+    ''' which a step can't name, so a timer of its own waits for it.
+    ''' </summary>
     Public Sub WhenFileDialog(ByVal path As String)
-        WhenShown(Of Form)(Sub(f)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Visible AndAlso x.GetType.Name = "DialogForm")
+                               If f Is Nothing Then Return
+                               t.Dispose()
                                Dim dlg As Object = Field(f, "owner")
                                If TypeOf dlg Is FolderBrowserDialog Then
                                    DirectCast(dlg, FolderBrowserDialog).SelectedPath = path
@@ -38,7 +45,8 @@ Public Module DesignerSupport
                                    DirectCast(Field(dlg, "fileNameComboBox"), ComboBox).Text = path
                                    DirectCast(Field(dlg, "openSaveButton"), Button).PerformClick()
                                End If
-                           End Sub)
+                           End Sub
+        t.Start()
     End Sub
 
 End Module

@@ -5,7 +5,7 @@ Imports PRJ_TsutiSakusei
 Public Class ModelTests
 
     ' The layout read into fresh globals, as the designer reads it.
-    Private Shared Function Load(ByVal file As String) As Boolean
+    Friend Shared Function Load(ByVal file As String) As Boolean
         InitializeGlobals()
         Dim ok As Boolean = TsutiXml.LoadXML(file, G_Page, G_Tsuika, G_Rectangle, G_Yobi, G_System, Nothing, Nothing, -1)
         G_Entities.UpdatePage()
