@@ -35,7 +35,7 @@ Partial Public Class F_HensyuSei1
         Try
             objDB.Connect(GL.Path.P_ORIGINALDB, False)
 
-            If G_Page(cmbSeiNen.SelectedIndex + 1).GAKUSYU.Report = EnumReport.Gakki Then
+            If G_Page(cmbSeiNen.SelectedIndex + 1).SEIKATSU.Report = EnumReport.Gakki Then
                 L_SEIKATSU_YOSU.LoadDefault(objDB, cmbSeiNen.SelectedIndex + 1, cmbSeiGaki.SelectedIndex + 1, "")
 
             Else

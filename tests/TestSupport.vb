@@ -76,7 +76,7 @@ Public Module TestSupport
             Dim st = DirectCast(s, KeyValuePair(Of Type, Action(Of Form)))
             If Not st.Key.IsInstanceOfType(top) Then Return
             _Steps.Dequeue()
-            st.Value.Invoke(top)
+            top.BeginInvoke(st.Value, top)
         End If
     End Sub
 
