@@ -12,7 +12,7 @@ Partial Public Class F_Tsuika2
 	'================================================================================
 	'　各種イベント
 	'================================================================================
-	Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 		' Puts the dialog at the owner's left edge with both bottom edges lined up; for an owner
 		' at Y=100 with height 800 and a dialog 300 high, Y is 600.
@@ -47,7 +47,7 @@ Partial Public Class F_Tsuika2
 	End Sub
 
 	'文字列
-	Private Sub txtText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub txtText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtText.TextChanged
 		' Skips applying while initial values are being set, so loading them does not write back
 		' to the cells.
 		If _InitFlag Then Exit Sub
@@ -56,27 +56,27 @@ Partial Public Class F_Tsuika2
 	End Sub
 
 	'フォント
-	Private Sub txtFontSize_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub txtFontSize_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFontSize.TextChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoFont, e)
 	End Sub
-	Private Sub chkFontBold_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub chkFontBold_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFontBold.CheckedChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoFont, e)
 	End Sub
-	Private Sub chkFontItalic_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub chkFontItalic_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFontItalic.CheckedChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoFont, e)
 	End Sub
-	Private Sub chkFontUnderline_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub chkFontUnderline_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFontUnderline.CheckedChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoFont, e)
 	End Sub
-	Private Sub chkTextHoko_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub chkTextHoko_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkTextHoko.CheckedChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoFont, e)
 	End Sub
-	Private Sub cmbFont_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cmbFont_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFont.SelectedIndexChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoFont, e)
 	End Sub
@@ -86,7 +86,7 @@ Partial Public Class F_Tsuika2
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoAlign, e)
 	End Sub
-	Private Sub cmbVAlign_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cmbVAlign_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVAlign.SelectedIndexChanged
 		If _InitFlag Then Exit Sub
 		btnTekiyo_Click(btnTekiyoAlign, e)
 	End Sub
@@ -96,16 +96,16 @@ Partial Public Class F_Tsuika2
 	''' <summary> 
 	''' 追加するテキスト文字列のチェック
 	''' </summary>
-	Private Sub txtTsuika_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+	Private Sub txtTsuika_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtText.Validating
 		Dim txtTsuika As ComControl.ComEdit = CType(sender, ComControl.ComEdit)
 	End Sub
 
-	Private Sub numTsuika_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+	Private Sub numTsuika_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtFontSize.Validating
 		Dim numTsuika As ComControl.ComNumber = CType(sender, ComControl.ComNumber)
 	End Sub
 
 	'ツリートップのチェック
-	Private Sub trvKomoku_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+	Private Sub trvKomoku_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvKomoku.AfterCheck
 		If _LoadFlag Then
 			Exit Sub
 		End If

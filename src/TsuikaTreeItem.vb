@@ -11,6 +11,22 @@ Public Class TsuikaTreeItem
                                        CType(n.Tag, TsuikaTreeItem).ValueInfo IsNot Nothing AndAlso CType(n.Tag, TsuikaTreeItem).ValueInfo.Name = "予備項目").ToList
     End Function
 
+    ''' <summary>リンク項目の表示名(学期名・教科・観点または評定、予備項目は設定した名称)</summary>
+    Public Overrides Function ToString() As String
+        If ValueInfo Is Nothing Then Return String.Empty
+        Dim v As TsutiValueInfo = ValueInfo
+        Dim strGaki As String = If(v.Gaki > 0, GetGakiMei(v.Gaki) & "・", String.Empty)
+        Select Case v.Name
+            Case "予備項目"
+                Dim strKomoku As String = G_Yobi(G_Gakunen).Gakki(If(v.Gaki > 0, v.Gaki, G_Gaki)).YobiDetail(v.RenNo).Komoku
+                Return strGaki & If(String.IsNullOrEmpty(strKomoku), "予備項目" & StrConv(v.RenNo.ToString, VbStrConv.Wide), strKomoku)
+            Case "学習のようす"
+                Return strGaki & L_GAKUSYU_YOSU_SUBJECT.FindData(G_Gakunen, 1, v.SubjectCd).SubjectNm & "・" & _
+                    If(v.Field = "評定", v.Field, G_GAKUSYU_YOSU.FindData(G_Gakunen, 1, v.SubjectCd, v.KantenCd).KantenNm)
+        End Select
+        Return v.Name
+    End Function
+
     ''' <summary>予備項目がチェックされているか</summary>
     Public Function CheckedYobi() As Boolean
         Return GetYobiNode().Count > 0

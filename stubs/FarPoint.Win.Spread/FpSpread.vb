@@ -10,7 +10,7 @@ Namespace FarPoint.Win.Spread
         Friend ReadOnly TextEditor As New TextBox With {.BorderStyle = Windows.Forms.BorderStyle.None, .Multiline = True, .Visible = False}
         Friend ReadOnly ComboEditor As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Visible = False}
         Private _ed As Cell, _edCtl As Control, _loading As Boolean
-        Private _top, _left As Integer, _zoom As Single = 1
+        Private _top, _left As Integer, _zoom As Single = 1, _downAt As Date
         Private _vPol, _hPol As ScrollBarPolicy, _border As BorderStyle = BorderStyle.FixedSingle
         Private ReadOnly _maps As New Dictionary(Of InputMapMode, InputMap)
 
@@ -45,6 +45,8 @@ Namespace FarPoint.Win.Spread
             AddHandler TextEditor.TextChanged, Sub() If _ed IsNot Nothing AndAlso Not _loading Then RaiseEvent EditChange(Me, EventArgs.Empty)
             AddHandler TextEditor.KeyPress, Sub(o, e) e.Handled = _ed IsNot Nothing AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not _ed.Kind.Accepts(e.KeyChar)
             AddHandler TextEditor.KeyDown, AddressOf KeyDownCmd
+            AddHandler TextEditor.MouseDown, AddressOf EditorMouseDown
+            AddHandler TextEditor.MouseMove, Sub(o, e) If Not TextEditor.ClientRectangle.Contains(e.Location) Then OnMouseMove(New MouseEventArgs(e.Button, 0, e.X + TextEditor.Left, e.Y + TextEditor.Top, 0))
             AddHandler ComboEditor.KeyDown, AddressOf KeyDownCmd
             AddHandler TextEditor.Leave, Sub() EndEdit(True, False)
             AddHandler ComboEditor.Leave, Sub() EndEdit(True, False)
@@ -116,6 +118,11 @@ Namespace FarPoint.Win.Spread
         End Function
         Public Function GetViewportRightColumn(viewport As Integer) As Integer
             Return LastShown(True)
+        End Function
+        ''' <summary>The cell (merged block) at a point of the control; row and column -1 when none.</summary>
+        Public Function GetCellFromPixel(rowViewport As Integer, columnViewport As Integer, x As Integer, y As Integer) As CellRange
+            Dim cl = HitCell(New Point(x, y))
+            Return If(cl Is Nothing, New CellRange(-1, -1, 0, 0), New CellRange(cl.R, cl.C, cl.RowSpan, cl.ColumnSpan))
         End Function
         Public Sub SetViewportTopRow(viewport As Integer, row As Integer)
             ScrollTo(True, row)
@@ -386,7 +393,7 @@ Namespace FarPoint.Win.Spread
                 Return
             End If
             If r0 >= 0 AndAlso c0 >= 0 Then RaiseEvent LeaveCell(Me, New LeaveCellEventArgs(r0, c0))
-            If s.OperationMode <> OperationMode.Normal Then s.Sel = If(s.SelectionUnit = SelectionUnit.Row, New Rectangle(0, r, s.ColumnCount, 1), New Rectangle(c, r, 1, 1))
+            s.Sel = If(s.OperationMode = OperationMode.Normal, Rectangle.Empty, If(s.SelectionUnit = SelectionUnit.Row, New Rectangle(0, r, s.ColumnCount, 1), New Rectangle(c, r, 1, 1)))
             s.SetActiveCell(r, c)
             RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs)
         End Sub
@@ -474,13 +481,37 @@ Namespace FarPoint.Win.Spread
             If EditModePermanent Then BeginEdit()
         End Sub
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _downAt = Date.Now
             Focus()
             MyBase.OnMouseDown(e)
             Dim cl = HitCell(e.Location)
             If cl Is Nothing OrElse e.Button <> MouseButtons.Left Then Return
+            If ModifierKeys = Keys.Shift AndAlso ActiveSheet.OperationMode = OperationMode.Normal Then SelectTo(cl) : Return
             MoveTo(cl.R, cl.C)
             If cl.Kind.Toggles AndAlso Not cl.Locked AndAlso ActiveSheet.OperationMode = OperationMode.Normal Then Toggle(cl)
             If _ed Is cl AndAlso _edCtl Is ComboEditor Then ComboEditor.DroppedDown = True
+        End Sub
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            Dim cl = HitCell(e.Location)
+            If e.Button = MouseButtons.Left AndAlso cl IsNot Nothing AndAlso ActiveSheet.OperationMode = OperationMode.Normal Then SelectTo(cl)
+        End Sub
+        ''' <summary>Selects the block from the active cell to the cell cl (in Normal mode, dragging or Shift+click).</summary>
+        Private Sub SelectTo(cl As Cell)
+            Dim s = ActiveSheet
+            If s.ActiveCell Is Nothing Then Return
+            Dim a = s.Anchor(s.ActiveRowIndex, s.ActiveColumnIndex)
+            Dim rc = Rectangle.FromLTRB(Math.Min(cl.C, a.C), Math.Min(cl.R, a.R), Math.Max(cl.C + cl.ColumnSpan, a.C + a.ColumnSpan), Math.Max(cl.R + cl.RowSpan, a.R + a.RowSpan))
+            If cl Is a Then rc = Rectangle.Empty
+            If rc = s.Sel Then Return
+            s.Sel = rc : s.Touch()
+            RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs)
+        End Sub
+        ''' <summary>A press on the open editor is the grid's own MouseDown, with Clicks 2 soon after another press.</summary>
+        Private Sub EditorMouseDown(o As Object, e As MouseEventArgs)
+            Dim n = If((Date.Now - _downAt).TotalMilliseconds <= SystemInformation.DoubleClickTime, 2, e.Clicks)
+            _downAt = Date.Now
+            MyBase.OnMouseDown(New MouseEventArgs(e.Button, n, e.X + TextEditor.Left, e.Y + TextEditor.Top, e.Delta))
         End Sub
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e) : BeginEdit()

@@ -87,4 +87,12 @@ Namespace FarPoint.Win.Spread.Model
     Public Enum ReferenceStyle : A1 : R1C1 : End Enum
     Public Enum SelectionPolicy : [Single] : End Enum
     Public Enum SelectionUnit : Cell : Row : End Enum
+
+    ''' <summary>A block of cells: first row and column and how many of each.</summary>
+    Public Class CellRange
+        Public ReadOnly Row, Column, RowCount, ColumnCount As Integer
+        Public Sub New(row As Integer, column As Integer, rowCount As Integer, columnCount As Integer)
+            Me.Row = row : Me.Column = column : Me.RowCount = rowCount : Me.ColumnCount = columnCount
+        End Sub
+    End Class
 End Namespace
