@@ -83,11 +83,14 @@ Partial Public Class F_Tsuika2
         btnYobi.Visible = _TreeItem.CheckedYobi()
     End Sub
 
-    ''' <summary>チェックした項目をリンクする項目の一覧(手順③)に載せる(外す)。載せるとき、その項目をリンクしたセルの表示名も直す</summary>
+    ''' <summary>
+    ''' チェックした項目をリンクする項目の一覧(手順③)に載せる(外す)。予備項目は表示にしたものだけ載せる。
+    ''' 載せるとき、その項目をリンクしたセルの表示名も直す
+    ''' </summary>
     Private Sub SetLinkItem(ByVal prmItem As TsuikaTreeItem, ByVal blnChecked As Boolean)
         If prmItem Is Nothing Then Exit Sub
         lstKomoku.Items.Remove(prmItem)
-        If Not blnChecked Then Exit Sub
+        If Not blnChecked OrElse (prmItem.YobiDetail IsNot Nothing AndAlso Not prmItem.YobiDetail.Hyoji) Then Exit Sub
         lstKomoku.Items.Add(prmItem)
         For r As Integer = 0 To sprSettei_Sheet1.RowCount - 1
             For c As Integer = 0 To sprSettei_Sheet1.ColumnCount - 1
@@ -95,6 +98,7 @@ Partial Public Class F_Tsuika2
                 If vi IsNot Nothing AndAlso vi.DataCode = prmItem.ValueInfo.DataCode Then SetSpreadCell(r, c)
             Next
         Next
+        ShowCell()
     End Sub
 
     ''' <summary>表のセル(_Cells)をスプレッドに出す。大きさは保存時の縮尺(図形の半分)</summary>

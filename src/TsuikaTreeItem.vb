@@ -18,13 +18,19 @@ Public Class TsuikaTreeItem
         Dim strGaki As String = If(v.Gaki > 0, GetGakiMei(v.Gaki) & "・", String.Empty)
         Select Case v.Name
             Case "予備項目"
-                Dim strKomoku As String = G_Yobi(G_Gakunen).Gakki(If(v.Gaki > 0, v.Gaki, G_Gaki)).YobiDetail(v.RenNo).Komoku
+                Dim strKomoku As String = YobiDetail().Komoku
                 Return strGaki & If(String.IsNullOrEmpty(strKomoku), "予備項目" & StrConv(v.RenNo.ToString, VbStrConv.Wide), strKomoku)
             Case "学習のようす"
                 Return strGaki & L_GAKUSYU_YOSU_SUBJECT.FindData(G_Gakunen, 1, v.SubjectCd).SubjectNm & "・" & _
                     If(v.Field = "評定", v.Field, G_GAKUSYU_YOSU.FindData(G_Gakunen, 1, v.SubjectCd, v.KantenCd).KantenNm)
         End Select
         Return v.Name
+    End Function
+
+    ''' <summary>予備項目の名称・表示の設定(予備項目でなければNothing)</summary>
+    Public Function YobiDetail() As TsutiYobiDetail
+        If ValueInfo Is Nothing OrElse ValueInfo.Name <> "予備項目" Then Return Nothing
+        Return G_Yobi(G_Gakunen).Gakki(If(ValueInfo.Gaki > 0, ValueInfo.Gaki, G_Gaki)).YobiDetail(ValueInfo.RenNo)
     End Function
 
     ''' <summary>予備項目がチェックされているか</summary>
