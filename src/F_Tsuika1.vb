@@ -66,6 +66,16 @@ Public Class F_Tsuika1
         End Using
     End Sub
 
+    ''' <summary>表示中の学年・ページに追加項目とその図形を作る(追加するごとに少しずらして置く)</summary>
+    Friend Shared Function AddDetail(ByVal prmType As EnumTsuikaType, ByVal prmSize As Size) As TsutiTsuikaDetail
+        Dim objDetail As TsutiTsuikaDetail = G_Tsuika(G_Gakunen).AddNew(prmType)
+        Dim n As Integer = G_Tsuika(G_Gakunen).TsuikaDetail.Count
+        objDetail.SetName(G_PageNo)
+        objDetail.Page = G_PageNo
+        objDetail.ENT = G_Entities(G_Gakunen)(G_PageNo).AddNew(objDetail.Name, New Point(40 * n, 60 + 40 * n), prmSize)
+        Return objDetail
+    End Function
+
     ''' <summary>表は F_Tsuika2 で作る。文字・画像は追加項目に設定して図形を描き直す</summary>
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOK.Click
         If rdbTable.Checked Then
@@ -86,12 +96,7 @@ Public Class F_Tsuika1
             btnFile.Focus()
             Exit Sub
         End If
-        If TsuikaDetail Is Nothing Then
-            TsuikaDetail = G_Tsuika(G_Gakunen).AddNew(If(rdbText.Checked, EnumTsuikaType.Text, EnumTsuikaType.Image))
-            TsuikaDetail.SetName(G_PageNo)
-            TsuikaDetail.Page = G_PageNo
-            TsuikaDetail.ENT = G_Entities(G_Gakunen)(G_PageNo).AddNew(TsuikaDetail.Name, New Point(100, 100), If(rdbText.Checked, New Size(400, 100), New Size(200, 200)))
-        End If
+        If TsuikaDetail Is Nothing Then TsuikaDetail = AddDetail(If(rdbText.Checked, EnumTsuikaType.Text, EnumTsuikaType.Image), If(rdbText.Checked, New Size(400, 100), New Size(200, 200)))
         With TsuikaDetail
             If rdbText.Checked Then
                 .Text = txtText.Text

@@ -478,11 +478,8 @@ Partial Public Class F_Tsuika2
         Dim objCells As Entity.EntityCells = GetCells()
         Dim objDetail As TsutiTsuikaDetail
         If Entity Is Nothing Then
-            objDetail = G_Tsuika(G_Gakunen).AddNew(EnumTsuikaType.Table)
-            objDetail.SetName(G_PageNo)
-            objDetail.Page = G_PageNo
-            Entity = G_Entities(G_Gakunen)(G_PageNo).AddNew(objDetail.Name, New Point(100, 100), Size.Empty)
-            objDetail.ENT = Entity
+            objDetail = F_Tsuika1.AddDetail(EnumTsuikaType.Table, Size.Empty)
+            Entity = objDetail.ENT
         Else
             objDetail = G_Tsuika(G_Gakunen).TsuikaDetail.Find(Entity.Name)
         End If
