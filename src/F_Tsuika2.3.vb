@@ -127,6 +127,7 @@ Partial Public Class F_Tsuika2
                 .Cells(objCell.Row, objCell.Col).RowSpan = objCell.RowSpan
                 .Cells(objCell.Row, objCell.Col).ColumnSpan = objCell.ColSpan
             Next
+            .ClearSelection()
             .SetActiveCell(0, 0)
         End With
         ShowCell()

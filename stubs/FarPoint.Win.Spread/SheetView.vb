@@ -392,6 +392,9 @@ Namespace FarPoint.Win.Spread
         Public Sub AddSelection(row As Integer, column As Integer, rowCount As Integer, columnCount As Integer)
             Sel = New Rectangle(column, row, columnCount, rowCount) : Touch()
         End Sub
+        Public Sub ClearSelection()
+            Sel = Rectangle.Empty : Touch()
+        End Sub
         ''' <summary>The selected block; with none, the active cell; Nothing without an active cell.</summary>
         Public Function GetSelection(index As Integer) As CellRange
             If Not Sel.IsEmpty Then Return New CellRange(Sel.Y, Sel.X, Sel.Height, Sel.Width)
