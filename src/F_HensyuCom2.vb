@@ -143,4 +143,152 @@ Partial Public Class F_HensyuCom2
     Private ReadOnly _ColTitleFontSize As Integer = 3
     Private ReadOnly _ColTextFontSize As Integer = 4
 
+    Public Property ページ番号 As Integer
+    Public Property 学期年間 As EnumReport
+
+    Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Location = New Point(Owner.Location.X, Owner.Location.Y + (Owner.Height - Me.Height))
+        Dim strPage As String = {"", "表紙", "", "生活", "修了証"}(ページ番号)
+        _ORG1 = G_Entities(G_Gakunen).Find(strPage & "_出欠の記録")
+        _ORG2 = G_Entities(G_Gakunen).Find(strPage & "_出欠備考")
+        _出欠の記録 = Syukketsu(G_Page(G_Gakunen, ページ番号))
+        rdbGakiNenkan3.Text &= If(学期年間 = EnumReport.Gakki, "(学期)", "(年間)")
+        SetGakiComboBox(cmbComHanniGakki, False, False)
+        SetGakiComboBox(cmbComHanniBiko1, False, False)
+        SetGakiComboBox(cmbComHanniBiko2, False, False)
+        cmbComHanniGakki.SelectedIndex = G_Gaki - 1
+        SetEntityName(ページ番号, String.Empty)
+        InitializeSet()
+        InitializeSpread(Details(G_Page(G_Gakunen, ページ番号)).Count)
+        SetData(Details(G_Page(G_Gakunen, ページ番号)))
+        pnlPreview.Entity1 = _ORG1
+        pnlPreview.Entity2 = _ORG2
+        _ORG1.RaiseUpdatedEvent()
+        _LoadFlag = False
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click, ComButton2.Click, ComButton3.Click, ComButton6.Click, ComButton8.Click, ComButton10.Click
+        SaveSpreadData()
+        Me.Close()
+    End Sub
+
+    ''' <summary>キャンセル: その枠の設定を開いたときの値に戻す</summary>
+    Private Sub ComButtonCancel_Click(sender As Object, e As EventArgs) Handles ComButton4.Click, ComButton5.Click, ComButton7.Click, ComButton9.Click, ComButton11.Click
+        For Each ctl As Control In CType(sender, Control).Parent.Controls
+            Dim m As Reflection.MethodInfo = ctl.GetType.GetMethod("Reset", Type.EmptyTypes)
+            If m IsNot Nothing Then m.Invoke(ctl, Nothing)
+        Next
+    End Sub
+
+    Private Sub btnDefault_Click(sender As Object, e As EventArgs) Handles btnDefault.Click
+        If ComShare.MS.clsMsg.ShowMessage(Me, CType(166, ComShare.MS.clsMsg.メッセージID)) = DialogResult.No Then Return
+        SetData(Details(G_Base(G_Gakunen, ページ番号)))
+        SaveSpreadData()
+    End Sub
+
+    Private Sub sprSettei_Changed(sender As Object, e As EventArgs) Handles sprSettei.LeaveCell, sprSettei.Validating, sprSettei.CustomCellCheckedChanged, sprSettei.CustomCellSelectedIndexChanged
+        SaveSpreadData()
+    End Sub
+
+    ''' <summary>月別・学期別で、見出しのフォントサイズの名前と範囲の選択肢が変わる</summary>
+    Private Sub rdbComSyukeiType_CheckedChanged(sender As Object, e As EventArgs) Handles rdbComSyukeiType1.CheckedChanged, rdbComSyukeiType2.CheckedChanged
+        lblComGakkiFontSize.Text = If(rdbComSyukeiType2.Checked, "学期", "月")
+        ShowHani()
+    End Sub
+
+    ''' <summary>選んだ学期の集計範囲を表示し、プレビューをその学期で描く(呼び出し元が学期を戻す)</summary>
+    Private Sub cmbComHanniGakki_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbComHanniGakki.SelectedIndexChanged
+        G_Gaki = cmbComHanniGakki.SelectedIndex + 1
+        ShowHani()
+        If Not _LoadFlag Then UpdateEntity(False, G_Gakunen, False, ページ番号, "{P}_出欠の記録,{P}_出欠備考", False)
+    End Sub
+
+    ''' <summary>集計範囲(出欠の記録・備考欄)を出欠の記録のある全ページに設定する</summary>
+    Private Sub cmbComHanni_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbComHanniSyukketsu1.SelectedIndexChanged, cmbComHanniSyukketsu2.SelectedIndexChanged, cmbComHanniBiko1.SelectedIndexChanged, cmbComHanniBiko2.SelectedIndexChanged
+        If _LoadFlag Then Return
+        For Each pno As Integer In {1, 3, 4}
+            Dim h As TsutiSyuketsuHani = Hani(Syukketsu(G_Page(G_Gakunen, pno)))
+            h.HanniSyukketsu1 = cmbComHanniSyukketsu1.SelectedIndex + 1
+            h.HanniSyukketsu2 = cmbComHanniSyukketsu2.SelectedIndex + 1
+            h.HanniBiko1 = cmbComHanniBiko1.SelectedIndex + 1
+            h.HanniBiko2 = cmbComHanniBiko2.SelectedIndex + 1
+        Next
+        UpdateEntity(False, G_Gakunen, True, ページ番号, "{P}_出欠の記録,{P}_出欠備考", True)
+    End Sub
+
+    Private Function Syukketsu(ByVal objPage As Object) As TsutiSyuketsu
+        Return CType(GetProperty(objPage, "Syukketsu"), TsutiSyuketsu)
+    End Function
+
+    Private Function Details(ByVal objPage As Object) As List(Of TsutiSyuketsuDetail)
+        Return CType(GetProperty(objPage, "Syukketsu_Detail"), List(Of TsutiSyuketsuDetail))
+    End Function
+
+    ''' <summary>選択中の学期の集計範囲(月別はHaniTuki、学期別はHaniGaki)</summary>
+    Private Function Hani(ByVal objSyukketsu As TsutiSyuketsu) As TsutiSyuketsuHani
+        objSyukketsu.InitializeHani()
+        Return If(rdbComSyukeiType2.Checked, objSyukketsu.HaniGaki, objSyukketsu.HaniTuki)(cmbComHanniGakki.SelectedIndex)
+    End Function
+
+    Private Sub ShowHani()
+        If _出欠の記録 Is Nothing OrElse cmbComHanniGakki.SelectedIndex < 0 Then Return
+        Dim blnLoad As Boolean = _LoadFlag
+        _LoadFlag = True
+        For Each cmb As ComboBox In {cmbComHanniSyukketsu1, cmbComHanniSyukketsu2}
+            SetGakiComboBox(cmb, False, False)
+            If Not rdbComSyukeiType2.Checked Then
+                cmb.Items.Clear()
+                For i As Integer = 1 To 12
+                    cmb.Items.Add(((i + 2) Mod 12 + 1).ToString & "月")
+                Next
+            End If
+        Next
+        Dim h As TsutiSyuketsuHani = Hani(_出欠の記録)
+        cmbComHanniSyukketsu1.SelectedIndex = h.HanniSyukketsu1 - 1
+        cmbComHanniSyukketsu2.SelectedIndex = h.HanniSyukketsu2 - 1
+        cmbComHanniBiko1.SelectedIndex = h.HanniBiko1 - 1
+        cmbComHanniBiko2.SelectedIndex = h.HanniBiko2 - 1
+        _LoadFlag = blnLoad
+    End Sub
+
+    Private Sub InitializeSpread(ByVal intRows As Integer)
+        Dim aryField As String() = {"授業日数", "出停・忌引", "出席停止", "忌引", "要出席日数", "欠席", "欠席病気", "欠席事故", "出席日数", "遅刻", "早退", "備考"}
+        sprSettei_Sheet1.RowCount = intRows + 1
+        For i As Integer = 1 To intRows
+            sprSettei.CustomCellSetCheck(i, _ColHyoji, CellHorizontalAlignment.Center, CellVerticalAlignment.Center, False, True)
+            sprSettei.CustomCellSetCombo(i, _ColKomoku, CellHorizontalAlignment.Left, CellVerticalAlignment.Center, aryField, aryField, CellType.EditorValue.ItemData, "ＭＳ ゴシック", 10, FontStyle.Regular, ImeMode.Hiragana, False, True)
+            sprSettei.CustomCellSetText(i, _ColTitle, CellHorizontalAlignment.Left, CellVerticalAlignment.Center, FarPoint.Win.TextOrientation.TextHorizontal, False, False, "ＭＳ ゴシック", 10, FontStyle.Regular, ImeMode.Hiragana, False, True, 100)
+            For Each intCol As Integer In {_ColTitleFontSize, _ColTextFontSize}
+                sprSettei.CustomCellSetNumber(i, intCol, CellHorizontalAlignment.Right, CellVerticalAlignment.Center, FarPoint.Win.TextOrientation.TextHorizontal, False, 1, 99, 0, "ＭＳ ゴシック", 10, FontStyle.Regular, ImeMode.Disable, False, True)
+            Next
+            sprSettei_Sheet1.Rows(i).Height = 18
+        Next
+        sprSettei.CustomCellSetLineOnly(0, _ColHyoji, intRows, _ColTextFontSize, Color.Black, 1, True, True, True, True)
+    End Sub
+
+    Private Sub SetData(ByVal lstDetail As List(Of TsutiSyuketsuDetail))
+        For i As Integer = 0 To lstDetail.Count - 1
+            sprSettei_Sheet1.Cells(i + 1, _ColHyoji).Value = lstDetail(i).Hyoji
+            sprSettei_Sheet1.Cells(i + 1, _ColKomoku).Value = lstDetail(i).Field
+            sprSettei_Sheet1.Cells(i + 1, _ColTitle).Value = lstDetail(i).Title
+            sprSettei_Sheet1.Cells(i + 1, _ColTitleFontSize).Value = lstDetail(i).FontSize1
+            sprSettei_Sheet1.Cells(i + 1, _ColTextFontSize).Value = lstDetail(i).FontSize2
+        Next
+    End Sub
+
+    ''' <summary>項目の行を出欠の記録のある全ページに保持してプレビューを更新する</summary>
+    Private Sub SaveSpreadData()
+        For Each pno As Integer In {1, 3, 4}
+            Dim lstDetail As List(Of TsutiSyuketsuDetail) = Details(G_Page(G_Gakunen, pno))
+            For i As Integer = 0 To lstDetail.Count - 1
+                lstDetail(i).Hyoji = CBool(sprSettei_Sheet1.Cells(i + 1, _ColHyoji).Value)
+                lstDetail(i).Field = CStr(sprSettei_Sheet1.Cells(i + 1, _ColKomoku).Value)
+                lstDetail(i).Title = CStr(sprSettei_Sheet1.Cells(i + 1, _ColTitle).Value)
+                lstDetail(i).FontSize1 = CSng(sprSettei_Sheet1.Cells(i + 1, _ColTitleFontSize).Value)
+                lstDetail(i).FontSize2 = CSng(sprSettei_Sheet1.Cells(i + 1, _ColTextFontSize).Value)
+            Next
+        Next
+        UpdateEntity(False, G_Gakunen, True, ページ番号, "{P}_出欠の記録", True)
+    End Sub
+
 End Class

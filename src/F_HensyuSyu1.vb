@@ -14,6 +14,7 @@ Public Class F_HensyuSyu1
             frmTemplate.SyuBunsyo = G_Page(G_Gakunen).SYURYOSYO.SyuBunsyo
             frmTemplate.ShowDialog(Me)
         End Using
+        InitializeSet()
     End Sub
     Private Sub btnClose_Click(sender As System.Object, e As System.EventArgs) Handles btnClose.Click
         Me.Close()
