@@ -211,8 +211,6 @@ Partial Class F_HensyuCom1
         '
         'F_HensyuCom1
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.btnCancel
         Me.ClientSize = New System.Drawing.Size(376, 244)
         Me.ControlBox = False

@@ -66,8 +66,6 @@ Partial Class F_HensyuCom6
         '
         'F_HensyuCom6
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.btnCancel
         Me.ClientSize = New System.Drawing.Size(520, 196)
         Me.ControlBox = False

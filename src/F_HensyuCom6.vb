@@ -5,11 +5,11 @@ Public Class F_HensyuCom6
 
     Public Property SyuBunsyo As TsutiSyuBunsyo
 
-    '文章1, 文章2, 文章3, 文章4 (文章1と文章2の間に学年が入る)
+    '文章1, 文章2, 文章3, 文章4 (文章2の前に学年が入る)
     Private ReadOnly _Template As String()() = {
-        New String() {"第", "学年の課程を修了したことを証する", "", ""},
-        New String() {"本校第", "学年の課程を", "修了したことを証する", ""},
-        New String() {"あなたは本校第", "学年の課程を", "修了したことを", "証します"}}
+        New String() {"右の者は本校において", "学年の課程を修了したことを証する", "", ""},
+        New String() {"右の者は本校において", "学年の全課程を修了したことを証する", "", ""},
+        New String() {"あなたは本校において", "学年の課程を修了しました", "よってここに", "これを証します"}}
 
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         For Each t As String() In _Template

@@ -1,0 +1,130 @@
+Imports PRJ_TsutiSakusei
+
+' Issue 12 (part): the attendance record editor F_HensyuCom2, the style editor F_HensyuCom1 and the
+' certificate text templates F_HensyuCom6, each opened from the designer with a new A4 layout.
+Public Class EditorTests2
+
+    Private Function OpenDesigner() As F_TsutiSakusei
+        NewDataRoot()
+        Dim f As New F_TsutiSakusei With {.書式区分 = EnumSyoshikiKbn.AddNew, .用紙タイプ = EnumPaperType.A4_4, .学期制 = EnumGakisei.Gakki3}
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Com2RowTitleGoesToEveryPageAndThePreview()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        f.chkHyoSyukketsu.Checked = True
+        WhenShown(Of F_HensyuCom2)(Sub(d)
+                                       d.sprSettei_Sheet1.Cells(3, 2).Value = "欠席"
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnHyoHensyu2.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal("欠席", G_Page(G_Gakunen).HYOSHI.Syukketsu_Detail(2).Title)
+        Assert.Equal("欠席", G_Page(G_Gakunen).SYURYOSYO.Syukketsu_Detail(2).Title)
+        Dim ENT As Entity = G_Entities(G_Gakunen).Find("表紙_出欠の記録")
+        Assert.Contains(ENT.Cells.Cast(Of Entity.CellInfo), Function(c) c.Text = "欠席")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Com2RangeOfTheTermSumsTheChosenMonths()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        f.chkHyoSyukketsu.Checked = True
+        WhenShown(Of F_HensyuCom2)(Sub(d)
+                                       d.rdbComSyukeiType1.Checked = True
+                                       d.cmbComHanniGakki.SelectedIndex = 1
+                                       d.cmbComHanniSyukketsu2.SelectedIndex = 11
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnHyoHensyu2.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(12, G_Page(G_Gakunen).SEIKATSU.Syukketsu.HaniTuki(1).HanniSyukketsu2)
+        Assert.Equal(5, G_Page(G_Gakunen).HYOSHI.Syukketsu.HaniTuki(1).HanniSyukketsu1)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Com2DefaultPutsBackTheBaseRows()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        f.chkHyoSyukketsu.Checked = True
+        G_Page(G_Gakunen).HYOSHI.Syukketsu_Detail(0).Hyoji = False
+        WhenShown(Of F_HensyuCom2)(Sub(d) d.BeginInvoke(Sub()
+                                                             d.btnDefault.PerformClick()
+                                                             d.btnClose.PerformClick()
+                                                         End Sub))
+        Answer(DialogResult.Yes)
+        f.btnHyoHensyu2.PerformClick()
+        Assert.True(AllDone)
+        Assert.True(G_Page(G_Gakunen).HYOSHI.Syukketsu_Detail(0).Hyoji)
+        Assert.Equal(G_Base(G_Gakunen).HYOSHI.Syukketsu_Detail(0).Title, G_Page(G_Gakunen).SEIKATSU.Syukketsu_Detail(0).Title)
+        f.Close()
+    End Sub
+
+    ''' <summary>Queues: the cover editor checks 学校名's 罫線 and clicks its style button, then the action on the style editor.</summary>
+    Private Sub OpenGakoStyle(ByVal action As Action(Of F_HensyuCom1))
+        WhenShown(Of F_HensyuHyo1)(Sub(h)
+                                       h.chkHyoGakoKeisen.Checked = True
+                                       h.BeginInvoke(Sub()
+                                                         h.btnHyoGakoStyle.PerformClick()
+                                                         h.btnClose.PerformClick()
+                                                     End Sub)
+                                   End Sub)
+        WhenShown(Of F_HensyuCom1)(action)
+    End Sub
+
+    <Fact>
+    Public Sub Com1BottomLineGoesToThePageAndThePreview()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        OpenGakoStyle(Sub(d)
+                          d.cmbBottom.SelectedIndex = EnumLineWeight.BoldLine
+                          d.btnOK.PerformClick()
+                      End Sub)
+        f.btnHyoHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(EnumLineWeight.BoldLine, G_Page(G_Gakunen).HYOSHI.Gako.KeisenType.Bottom)
+        Dim ENT As Entity = G_Entities(G_Gakunen).Find("表紙_学校名")
+        Assert.True(ENT.Keisen)
+        Assert.Equal(EnumLineWeight.BoldLine, ENT.KeisenType.Bottom)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Com1CancelKeepsTheStyle()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        OpenGakoStyle(Sub(d)
+                          d.cmbBottom.SelectedIndex = EnumLineWeight.BoldLine
+                          d.btnCancel.PerformClick()
+                      End Sub)
+        Dim before As EnumLineWeight = G_Page(G_Gakunen).HYOSHI.Gako.KeisenType.Bottom
+        f.btnHyoHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(before, G_Page(G_Gakunen).HYOSHI.Gako.KeisenType.Bottom)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Com6TemplateSetsTheTextAndThePreview()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        Dim strShown As String = Nothing
+        WhenShown(Of F_HensyuSyu1)(Sub(h) h.BeginInvoke(Sub()
+                                                             h.btnSyuTemplate.PerformClick()
+                                                             strShown = h.txtSyuBunsyo2.Text
+                                                             h.btnClose.PerformClick()
+                                                         End Sub))
+        WhenShown(Of F_HensyuCom6)(Sub(d)
+                                       d.lstTemplate.SelectedIndex = 2
+                                       d.btnOK.PerformClick()
+                                   End Sub)
+        f.tcrShoshiki.SelectedIndex = 3
+        f.btnSyuHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal("学年の課程を修了しました", strShown)
+        Assert.Equal("これを証します", G_Page(G_Gakunen).SYURYOSYO.SyuBunsyo.Bunsyo4)
+        Assert.True(G_Entities(G_Gakunen).Find("修了証_文章4").Visible)
+        f.Close()
+    End Sub
+
+End Class
