@@ -12,11 +12,6 @@ Public Class PrintTests
         Return d
     End Function
 
-    ' Clicks the button after the step returns: a step must not wait in a modal dialog.
-    Private Sub ClickLater(ByVal btn As Button)
-        btn.BeginInvoke(New Action(AddressOf btn.PerformClick))
-    End Sub
-
     ' Queues the output steps: the learning page only and setup in F_Insatsu, then OK; pupils 1 and
     ' 3 of the seeded class; the closing message.
     Private Sub QueueOutput(ByVal setup As Action(Of F_Insatsu))
@@ -25,7 +20,7 @@ Public Class PrintTests
                                     f.chkSeikatsu.Checked = False
                                     f.chkSyuryosyo.Checked = False
                                     setup(f)
-                                    ClickLater(f.btnOK)
+                                    f.btnOK.PerformClick()
                                 End Sub)
         WhenShown(Of F_InsatsuSelectJido)(Sub(s)
                                               s.lstJido.SetSelected(0, True)
@@ -78,16 +73,14 @@ Public Class PrintTests
         Dim stillOpen As Boolean = False
         WhenShown(Of F_Insatsu)(Sub(f)
                                     AddHandler f.PrintDocument1.PrintPage, Sub(s, e) printed += 1
-                                    f.BeginInvoke(New Action(Sub()
-                                                                 f.btnOK.PerformClick()
-                                                                 f.btnClose.PerformClick()
-                                                             End Sub))
+                                    f.btnOK.PerformClick()
+                                    f.btnClose.PerformClick()
                                 End Sub)
-        WhenShown(Of F_InsatsuSelectJido)(Sub(s) s.BeginInvoke(New Action(Sub()
-                                                                               s.btnOK.PerformClick()
-                                                                               stillOpen = s.Visible
-                                                                               s.btnClose.PerformClick()
-                                                                           End Sub)))
+        WhenShown(Of F_InsatsuSelectJido)(Sub(s)
+                                              s.btnOK.PerformClick()
+                                              stillOpen = s.Visible
+                                              s.btnClose.PerformClick()
+                                          End Sub)
         Answer(DialogResult.OK)
         d.btnPrint.PerformClick()
         Assert.True(AllDone)
@@ -116,18 +109,25 @@ Public Class PrintTests
         d.Close()
     End Sub
 
-    ' F_SyoshikiHaifu as the designer's btnSyoshikiHaifu opens it for a saved, finalized layout.
     <Fact>
     Public Sub DistributionWritesTheFilesOfEveryGradeAndTerm()
         Dim d As F_TsutiSakusei = OpenDesigner()
+        d.chkKakutei.Checked = True
+        WhenShown(Of F_SyoshikiSave)(Sub(s)
+                                         s.txtSyoshiki.Text = "配布用"
+                                         s.btnOK.PerformClick()
+                                     End Sub)
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.OK)
+        d.btnSyoshikiSave1.PerformClick()
         Dim strDir As String = IO.Path.Combine(Path.P_TemporaryPath, "配布")
-        Using h As New F_SyoshikiHaifu With {.書式名 = "配布用"}
-            h.Show(d)
-            h.txtFolder.Text = strDir
-            Answer(DialogResult.Yes)
-            Answer(DialogResult.OK)
-            h.btnOK.PerformClick()
-        End Using
+        WhenShown(Of F_SyoshikiHaifu)(Sub(h)
+                                          h.txtFolder.Text = strDir
+                                          h.btnOK.PerformClick()
+                                      End Sub)
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.OK)
+        d.btnSyoshikiHaifu.PerformClick()
         Assert.True(AllDone)
         Dim files = From n In {"１", "２", "３", "４", "５", "６"} From g In {"１学期", "２学期", "３学期"} Select n & "年" & g & ".xls"
         Assert.Equal(files.OrderBy(Function(s) s), IO.Directory.GetFiles(IO.Path.Combine(strDir, "配布用")).Select(AddressOf IO.Path.GetFileName).OrderBy(Function(s) s))
