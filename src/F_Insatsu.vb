@@ -34,7 +34,7 @@ Public Class F_Insatsu
         Next
         cmbGakunen.SelectedIndex = G_Gakunen - 1
         SetGakiComboBox(cmbGaki, False, False)
-        cmbGaki.SelectedIndex = Math.Min(G_Gaki, cmbGaki.Items.Count) - 1
+        cmbGaki.SelectedIndex = G_Gaki - 1
 
         ' A4_3 は学習と生活が１枚の用紙、A3_1 は全ページが１枚の用紙
         Select Case G_System.SYSTEM.PaperType
@@ -121,10 +121,12 @@ Public Class F_Insatsu
             If rdbExcel.Checked Then
                 MakeExcel(Me, txtExcelPath.Text, L_SELECT_JD, lstPage)
             Else
+                ' 用紙は種類か名前で探す（CUPS の用紙は種類が Custom）
                 With PrintDocument1.DefaultPageSettings
                     .Landscape = (G_System.SYSTEM.PaperType = EnumPaperType.A3_1)
+                    Dim kind As PaperKind = If(.Landscape, PaperKind.A3, PaperKind.A4)
                     For Each ps As PaperSize In PrintDocument1.PrinterSettings.PaperSizes
-                        If ps.Kind = If(.Landscape, PaperKind.A3, PaperKind.A4) Then .PaperSize = ps
+                        If ps.Kind = kind OrElse ps.PaperName = kind.ToString Then .PaperSize = ps
                     Next
                 End With
                 _PrintPage = lstPage
@@ -149,7 +151,7 @@ Public Class F_Insatsu
     End Function
 
     ''' <summary>
-    ''' 児童ごとに、選んだ用紙を１頁ずつ描く。書式の座標は 1/100 インチで、用紙の中央に置く。
+    ''' 児童ごとに、選んだ用紙を１頁ずつ描く。書式は用紙の大きさで、座標は 1/100 インチ。
     ''' 単位はポイント：Mono の印刷ではほかの単位だと文字の切り抜きがずれて文字が消える
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -161,9 +163,8 @@ Public Class F_Insatsu
         e.Graphics.PageUnit = GraphicsUnit.Point
         e.Graphics.ResetTransform()
         e.Graphics.ScaleTransform(0.72F, 0.72F)
-        r.Offset((e.PageBounds.Width - r.Width) \ 2, (e.PageBounds.Height - r.Height) \ 2)
         For i As Integer = 1 To lst.Length - 1
-            G_Entities(G_Gakunen)(lst(i)).Draw(e.Graphics, r, r.Location, 1)
+            G_Entities(G_Gakunen)(lst(i)).Draw(e.Graphics, r, Point.Empty, 1)
         Next
 
         _PrintNo += 1
