@@ -32,9 +32,9 @@ Public Module mdlStartup
     ''' 書式設定の共通変数を新しく作り、項目一覧を既定値DBから読み込む
     ''' </summary>
     Public Sub InitializeGlobals()
-        '用紙のプレビューの大きさ(縮小表示、図形の座標はこの2倍)
-        C_用紙サイズA4 = New Size(412, 584)
-        C_用紙サイズA3 = New Size(824, 584)
+        '用紙のプレビューの大きさ(縮小表示で余白の内側。図形の座標はこの2倍)
+        C_用紙サイズA4 = New Size(376, 548)
+        C_用紙サイズA3 = New Size(788, 548)
         G_Manager = New TsutiValueManager
         G_System = New TsutiSystemMain
         G_Page = New TsutiPages
