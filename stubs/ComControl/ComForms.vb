@@ -2,7 +2,20 @@
 ' ComHimaSubPanel, ComHimaPicture), built on the WinForms Form, Panel and PictureBox.
 Namespace ComControl
 
-    Public Class ComForm : Inherits Form : End Class
+    Public Class ComForm : Inherits Form
+        ''' <summary>Keeps the client size when the caption is set, as the designers expect (Mono keeps the outer size, and a
+        ''' caption set after ControlBox = False adds a title bar that would take its height from the client area).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                Dim sz As Size = ClientSize
+                MyBase.Text = value
+                ClientSize = sz
+            End Set
+        End Property
+    End Class
 
     ''' <summary>Main frame: pnlTop, pnlRight, pnlBottom and pnlFill docked, with class and term combos on top.</summary>
     Public Class ComForm1
