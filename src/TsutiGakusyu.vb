@@ -193,7 +193,7 @@ Public Class TsutiGakusyu
     End Sub
     Public Sub 学習_学習のようす評定(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
         SetGakusyuYosu(ENT, prmReport, False, False, True)
-        SetItem(ENT, GakusyuHensyuUmu AndAlso GakusyuHyoteiUmu, "学習2", "GakusyuHyoteiUmu")
+        SetItem(ENT, GakusyuHensyuUmu AndAlso GakusyuHyoteiUmu, "学習4", "GakusyuHyoteiUmu")
     End Sub
     Public Sub 学習_学習のようす所見評価タイトル(ByVal ENT As Entity, ByVal prmReport As EnumReport, ByVal prmInitialize As Boolean)
         Dim hdr As TsutiTokuGakuHeaderKihon = TokuGakuYosu.HeaderKihon
