@@ -332,6 +332,7 @@ Partial Class F_HensyuGak3
         Me.pnlPreview.BackgroundPanel = Me.pnlBackGround
         Me.pnlPreview.Location = New System.Drawing.Point(10, 10)
         Me.pnlPreview.Name = "pnlPreview"
+        Me.pnlPreview.Rate = 2
         Me.pnlPreview.Size = New System.Drawing.Size(448, 120)
         '
         'btnClose

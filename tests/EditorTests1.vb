@@ -1,0 +1,124 @@
+Imports PRJ_TsutiSakusei
+
+' Job 8: the section editors of the learning page (評価 in symbols or words, 評定) and of the
+' certificate (average physique), each opened by its edit button in the designer.
+Public Class EditorTests1
+
+    Private Function OpenDesigner(ByVal intTab As Integer) As F_TsutiSakusei
+        ClearSteps()
+        NewDataRoot()
+        Dim f As New F_TsutiSakusei With {.用紙タイプ = EnumPaperType.A4_4, .学期制 = EnumGakisei.Gakki3, .書式区分 = EnumSyoshikiKbn.AddNew}
+        f.Show()
+        Application.DoEvents()
+        f.tcrShoshiki.SelectedIndex = intTab - 1
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Moves down the designer's grade list with the arrow key (grades 1 and 2 have no 評定).</summary>
+    Private Sub SelectGrade(ByVal f As F_TsutiSakusei, ByVal intNen As Integer)
+        Dim m As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        While G_Gakunen < intNen
+            m.Invoke(f.sprKakutei, {New KeyEventArgs(Keys.Down)})
+        End While
+    End Sub
+
+    ''' <summary>The text the preview shows in the first cell of the entity whose value field is strField.</summary>
+    Private Function Shown(ByVal strEntity As String, ByVal strField As String) As String
+        Dim ENT As Entity = G_Entities(G_Gakunen).Find(strEntity)
+        Dim cell As Entity.CellInfo = ENT.Cells.First(Function(x) x.ValueInfo IsNot Nothing AndAlso x.ValueInfo.Field = strField)
+        Return G_Manager.Conversion(cell.Text, G_Gakunen, cell.ValueInfo, cell)
+    End Function
+
+    Private Function Texts(ByVal strEntity As String) As List(Of String)
+        Return G_Entities(G_Gakunen).Find(strEntity).Cells.Select(Function(x) x.Text).ToList
+    End Function
+
+    <Fact>
+    Public Sub Gak3SymbolShowsInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(2)
+        f.rdbGakGakusyuHyoka1.Checked = True
+        WhenShown(Of F_HensyuGak3)(Sub(d)
+                                      d.txtGakKigo5.Text = "★"
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnGakHensyu2.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal("★", G_Page(G_Gakunen).GAKUSYU.GakusyuYosu.DetailGakki(G_Gaki).HyokaKigo(5))
+        Assert.Equal("★", Shown("学習_学習のようす", "評価"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Gak3EditsTheChosenTermAndTheDesignerKeepsItsTerm()
+        Dim f As F_TsutiSakusei = OpenDesigner(2)
+        f.rdbGakGakusyuHyoka1.Checked = True
+        Dim strKigo1 As String = G_Page(G_Gakunen).GAKUSYU.GakusyuYosu.DetailGakki(1).HyokaKigo(5)
+        Dim intGaki As Integer
+        WhenShown(Of F_HensyuGak3)(Sub(d)
+                                      d.cmbGakGakki.SelectedIndex = 1
+                                      intGaki = G_Gaki
+                                      d.txtGakKigo5.Text = "★"
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnGakHensyu2.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(2, intGaki)
+        Assert.Equal(1, G_Gaki)
+        Assert.Equal("★", G_Page(G_Gakunen).GAKUSYU.GakusyuYosu.DetailGakki(2).HyokaKigo(5))
+        Assert.Equal(strKigo1, G_Page(G_Gakunen).GAKUSYU.GakusyuYosu.DetailGakki(1).HyokaKigo(5))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Gak4ColumnWordShowsInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(2)
+        f.rdbGakGakusyuHyoka3.Checked = True
+        WhenShown(Of F_HensyuGak4)(Sub(d)
+                                      d.cmbGakRetsuSu.SelectedIndex = 2
+                                      d.txtGakText2.Text = "もう少し"
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnGakHensyu2.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(4, G_Page(G_Gakunen).GAKUSYU.GakusyuRetsuSu(G_Gaki))
+        Assert.Contains("もう少し", Texts("学習_学習のようす"))
+        Assert.Contains("４列", f.rdbGakGakusyuHyoka3.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Gak5GradeTextShowsInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(2)
+        SelectGrade(f, 3)
+        f.chkGakGakusyuHyotei.Checked = True
+        WhenShown(Of F_HensyuGak5)(Sub(d)
+                                      d.rdbGakHyoteiDankai3.Checked = True
+                                      d.txtGakHyoteiKigo3.Text = "Ａ"
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnGakHensyu4.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(3, G_Page(G_Gakunen).GAKUSYU.GakusyuYosu.HeaderKihon.HyoteiDankai)
+        Assert.Equal("Ａ", Shown("学習_学習のようす", "評定"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Syu2ItemShowsInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(4)
+        f.chkSyuHeikinTaii.Checked = True
+        Dim blnZak As Boolean = G_Page(G_Gakunen).SYURYOSYO.HeikinTaiiValue.KomokuZakUmu
+        Dim intCols As Integer = G_Entities(G_Gakunen).Find("修了証_小学校児童の平均体位").Cells.Cols
+        WhenShown(Of F_HensyuSyu2)(Sub(d)
+                                      d.chkSyuZak.Checked = Not d.chkSyuZak.Checked
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnSyuHensyu3.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(Not blnZak, G_Page(G_Gakunen).SYURYOSYO.HeikinTaiiValue.KomokuZakUmu)
+        Assert.Equal(intCols + If(blnZak, -2, 2), G_Entities(G_Gakunen).Find("修了証_小学校児童の平均体位").Cells.Cols)
+        f.Close()
+    End Sub
+
+End Class
