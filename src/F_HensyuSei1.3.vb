@@ -65,7 +65,7 @@ Partial Public Class F_HensyuSei1
         Dim WID As String
         Dim wrow As Integer
 
-        If G_Page(cmbSeiNen.SelectedIndex + 1).GAKUSYU.Report = EnumReport.Gakki Then
+        If G_Page(cmbSeiNen.SelectedIndex + 1).SEIKATSU.Report = EnumReport.Gakki Then
             WID = cmbSeiNen.Text & "/" & cmbSeiGaki.Text
         Else
             WID = cmbSeiNen.Text

@@ -160,6 +160,9 @@ Public Class TsutiTsuikaDetail
 
     ''' <summary>３学期のリンクを外す(２学期制にしたとき)</summary>
     Public Sub RemoveGaki3LinkItem()
+        For Each cel As TsutiTableCell In Cells ' 読み込んだだけの表(図形はまだ無い)
+            If cel.LinkFlg AndAlso TsuikaDataInfo.FindLink(Nen, cel.Field)?.Gaki = 3 Then cel.LinkFlg = False
+        Next
         If ENT Is Nothing Then Exit Sub
         For Each objCell As Entity.CellInfo In ENT.Cells
             If objCell.ValueInfo IsNot Nothing AndAlso objCell.ValueInfo.Gaki = 3 Then objCell.ValueInfo = Nothing

@@ -36,6 +36,7 @@ Public Module mdlCommon
                 Dim names() As String = If(blnAll, Nothing, strEntityName.Replace("{P}", C_PageMei(pno)).Split(","c))
                 Dim lst As New List(Of Entity)
                 For Each EPG As EntityPage In G_Entities(nen)
+                    If EPG.Buffer Is Nothing Then Continue For ' no layout open yet (the wizard's dialogs)
                     For Each ENT As Entity In EPG.Buffer
                         If ENT.EntityPage Is EPG AndAlso ENT.BasicEntity AndAlso ENT.OriginalPage = pno AndAlso
                            (blnAll OrElse Array.IndexOf(names, ENT.Name) >= 0) Then lst.Add(ENT)
