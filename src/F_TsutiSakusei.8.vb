@@ -14,8 +14,15 @@ Partial Public Class F_TsutiSakusei
 
     ''' <summary>新規作成か、既存書式の更新か</summary>
     Public Property 書式区分 As EnumSyoshikiKbn
-    ''' <summary>開く書式の名前（更新時）</summary>
-    Public Property 書式名 As String = String.Empty
+    ''' <summary>開く書式の名前（更新時）。画面の書式名欄が持ち、保存すると新しい名前になる</summary>
+    Public Property 書式名 As String
+        Get
+            Return lblSyoshiki.Text
+        End Get
+        Set(value As String)
+            lblSyoshiki.Text = value
+        End Set
+    End Property
     ''' <summary>新規作成時の用紙</summary>
     Public Property 用紙タイプ As EnumPaperType
     ''' <summary>適用する学期制。-1 は変更なし</summary>

@@ -239,6 +239,7 @@ Partial Public Class F_TsutiSakusei
 
 		G_Entities.UpdatePage()
 
+		Me.cmbFont.SetComboBox()
 		Me.cmbFont.Text = G_System.SYSTEM.FontName
 
 		Me.chkKakutei.Checked = G_System.SYSTEM.KakuteiFlg(EnumKakuteiGrp.Basic)

@@ -12,7 +12,7 @@ Partial Public Class TsutiPreviewPanel
 
         If e.Button <> MouseButtons.Left Then
             Dim pos As Entity.MousePosition.マウス位置 = Entity.MousePosition.マウス位置.外側
-            If _SelectedList IsNot Nothing AndAlso _SelectedList.HitTest(p) Then pos = _SelectedList(0).Entity.GetMousePosition(p).Position
+            If _SelectedList IsNot Nothing AndAlso _SelectedList.HitTest(p) Then pos = _SelectedList.GetMousePosition(p).Position
             Select Case pos
                 Case Entity.MousePosition.マウス位置.上辺, Entity.MousePosition.マウス位置.下辺, Entity.MousePosition.マウス位置.セル上辺, Entity.MousePosition.マウス位置.セル下辺
                     Cursor = Cursors.SizeNS
