@@ -49,7 +49,6 @@ Partial Public Class F_TsutiSakusei
 
 			Me.btnBack.Text = "書式選択" & vbCrLf & "画面に戻る"
 			Me.btnSyoshikiSave1.Text = "別名保存"
-			Me.lblSyoshiki.Text = Me.書式名
 
 			If G_System.SYSTEM.KakuteiFlg(EnumKakuteiGrp.Basic) Then
 				Me._確定保存 = True
