@@ -8,6 +8,8 @@ BIN="$PWD/src/bin/Debug/net48"
 export TSUTI_DATA_DIR="${TSUTI_DATA_DIR:-$BIN/Data}"
 bash stubs/db/create.sh "$TSUTI_DATA_DIR"
 bash stubs/printer.sh
+# Mono's file dialogs start in the desktop folder and stop with a message when it is missing.
+mkdir -p "$HOME/Desktop"
 export MONO_IOMAP=all
 if [ -z "$DISPLAY" ]; then
     exec xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/PRJTsutiSakusei.exe" "$@"

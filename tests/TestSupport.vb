@@ -10,6 +10,8 @@ Public Module TestSupport
         RunSql(ComShare.GL.Path.P_DBPass, "school.sql")
         RunSql(ComShare.GL.Path.P_ORIGINALDB, "default.sql")
         PRJ_TsutiSakusei.PrepareDataFolder()
+        ' Mono's file dialogs fall back to the desktop folder and stop with a message when it is missing.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         PRJ_TsutiSakusei.InitializeGlobals()
         Return root
     End Function
