@@ -570,11 +570,6 @@ Public Class TsutiPages
     ''' Numbers 1 to 4 map to the four sheets, and any other value returns Nothing. The result is
     ''' Object, so callers bind to its members late.
     ''' </summary>
-    Default Public Overloads ReadOnly Property Item(ByVal intNen As Integer, ByVal intPage As Integer) As Object
-        Get
-            Return Page(intNen, intPage)
-        End Get
-    End Property
     Public ReadOnly Property Page(ByVal intNen As Integer, ByVal intPage As Integer) As Object
         Get
             Dim TP As Object = Nothing
@@ -589,6 +584,11 @@ Public Class TsutiPages
                     TP = Me(intNen).SYURYOSYO
             End Select
             Return TP
+        End Get
+    End Property
+    Default Public Overloads ReadOnly Property Item(ByVal intNen As Integer, ByVal intPage As Integer) As Object
+        Get
+            Return Page(intNen, intPage)
         End Get
     End Property
 
