@@ -10,7 +10,7 @@ bash stubs/db/create.sh "$TSUTI_DATA_DIR"
 bash stubs/printer.sh
 # Mono's file dialogs start in the desktop folder and stop with a message when it is missing.
 mkdir -p "$HOME/Desktop"
-export MONO_IOMAP=all
+export FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
 if [ -z "$DISPLAY" ]; then
     exec xvfb-run -a -s "-screen 0 1600x1000x24" mono "$BIN/PRJTsutiSakusei.exe" "$@"
 fi

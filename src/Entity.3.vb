@@ -280,7 +280,7 @@ Partial Public Class Entity
             Try
                 ' Only the file name of the link is used, and the photo is always read from the
                 ' Seito folder under the image path.
-                bmp = New Bitmap(Path.Combine(ComShare.GL.Path.P_ImagePass, "Seito\" & Path.GetFileName(strFile)))
+                bmp = New Bitmap(Path.Combine(ComShare.GL.Path.P_ImagePass, "Seito", Path.GetFileName(strFile)))
                 rectImage = GetImageRect(bmp)
                 g.InterpolationMode = InterpolationMode.HighQualityBicubic
                 g.DrawImage(bmp, rectImage.Left + Location.X + prmOffset.X, rectImage.Top + Location.Y + prmOffset.Y, rectImage.Width, rectImage.Height)

@@ -495,7 +495,7 @@ Partial Public Class Entity
                 Try
                     ' Only the file name of the returned path is kept. The photo is always read
                     ' from the Seito folder under P_ImagePass.
-                    strPassFile = IO.Path.Combine(ComShare.GL.Path.P_ImagePass, ("Seito\" & System.IO.Path.GetFileName(strPassFile)))
+                    strPassFile = IO.Path.Combine(ComShare.GL.Path.P_ImagePass, "Seito", System.IO.Path.GetFileName(strPassFile))
                     Using imgBMP = New Bitmap(strPassFile)
                         Dim prmImgRect As Rectangle
                         prmImgRect = GetImageRect(imgBMP)

@@ -10,7 +10,7 @@ Public Class F_WizardBackImage
 
         ' Built from the configured backup root, so the shown path follows P_BackupPass rather
         ' than a fixed install folder.
-        Dim TsutiBackupPass As String = ComShare.GL.Path.P_BackupPass & "\" & "通知表書式バックアップ"
+        Dim TsutiBackupPass As String = IO.Path.Combine(ComShare.GL.Path.P_BackupPass, "通知表書式バックアップ")
 
         ' Replaces the designer text, whose path is hard-coded; keep the rest of the wording in
         ' step with it.

@@ -41,7 +41,7 @@ Public Class TsutiImage
         If prmDAT.Setting1 <> 2 Then
             If prmDAT.Setting1 = 0 Then
                 If Not String.IsNullOrEmpty(prmDAT.Image1FileName) Then
-                    Me.AddImage1File = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako\" & System.IO.Path.GetFileName(prmDAT.Image1FileName))
+                    Me.AddImage1File = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako", System.IO.Path.GetFileName(prmDAT.Image1FileName))
                     Me.Setting1 = 1
                 Else
                     Me.Setting1 = 0
@@ -58,7 +58,7 @@ Public Class TsutiImage
         If prmDAT.Setting2 <> 2 Then
             If prmDAT.Setting2 = 0 Then
                 If Not String.IsNullOrEmpty(prmDAT.Image2FileName) Then
-                    Me.AddImage2File = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako\" & System.IO.Path.GetFileName(prmDAT.Image2FileName))
+                    Me.AddImage2File = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako", System.IO.Path.GetFileName(prmDAT.Image2FileName))
                     Me.Setting2 = 1
                 Else
                     Me.Setting2 = 0

@@ -100,7 +100,7 @@ Public MustInherit Class TsutiPageBase
         If intSetting = 1 Then
             ENT.ImageFile = strAddFile
         ElseIf intSetting <> 2 AndAlso Not String.IsNullOrEmpty(strFileName) Then
-            ENT.ImageFile = IO.Path.Combine(ComShare.GL.Path.P_ImagePass, "gako\" & IO.Path.GetFileName(strFileName))
+            ENT.ImageFile = IO.Path.Combine(ComShare.GL.Path.P_ImagePass, "gako", IO.Path.GetFileName(strFileName))
         Else
             ENT.ImageFile = String.Empty
         End If

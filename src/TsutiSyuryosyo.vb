@@ -442,7 +442,7 @@ Public Class TsutiSyuryosyo
             ' Only the file name of the stored path is kept. The image is always looked for in the
             ' gako folder under the image path, e.g. a stored D:\pics\frame.png is read as <image
             ' path>\gako\frame.png.
-            ENT.ImageFile = Path.Combine(ComShare.GL.Path.P_ImagePass, "gako\" + Path.GetFileName(Me.SyuBunsyo.WakuImageFileName))
+            ENT.ImageFile = Path.Combine(ComShare.GL.Path.P_ImagePass, "gako", Path.GetFileName(Me.SyuBunsyo.WakuImageFileName))
         Else
             ' With no frame file the image is cleared. In that case WakuUmu selects the line frame
             ' instead.

@@ -109,7 +109,7 @@ Public Class TsutiTsuika
                         ' When the source has Setting 0, its file is looked up under the gako
                         ' folder of the image path. The copy then points at that full path with
                         ' Setting 1.
-                        .AddFileName = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako\" + prmDetail.FileName)
+                        .AddFileName = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako", prmDetail.FileName)
                         .Setting = 1
 
                     Else

@@ -35,7 +35,7 @@ Public Class TsutiAyumi
                 If Not String.IsNullOrEmpty(prmDAT.ImageFileName) Then
                     ' Only the file name is kept. For example, "C:\x\a.png" becomes
                     ' P_ImagePass\gako\a.png.
-                    AddImageFile = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako\" + System.IO.Path.GetFileName(prmDAT.ImageFileName))
+                    AddImageFile = System.IO.Path.Combine(GL.Path.P_ImagePass, "gako", System.IO.Path.GetFileName(prmDAT.ImageFileName))
                     Setting = 1
                 Else
                     Setting = 0

@@ -54,19 +54,22 @@ Public Module mdlStartup
         L_TOKUGAKU_YOSU = New LIST_TC_TOKUGAKU_YOSU_SAVE
         L_TOKUGAKU_YOSU_SUBJECT = New LIST_TC_TOKUGAKU_YOSU_SUBJECT_SAVE
         L_SEIKATSU_YOSU = New LIST_TC_SEIKATSU_YOSU_SAVE
-        Dim cDB As New clsDB
-        cDB.Connect(ComShare.GL.Path.P_ORIGINALDB, False)
-        Try
-            For intNen As Integer = 1 To 6
-                G_GAKUSYU_YOSU.LoadDefault(cDB, intNen, -1)
-                L_GAKUSYU_YOSU_SUBJECT.LoadDefault(cDB, intNen, -1)
-                L_TOKUGAKU_YOSU.LoadDefault(cDB, intNen, -1)
-                L_TOKUGAKU_YOSU_SUBJECT.LoadDefault(cDB, intNen, -1)
-                L_SEIKATSU_YOSU.LoadDefault(cDB, intNen, -1)
-            Next
-        Finally
-            cDB.DisConnect(False)
-        End Try
+        '既定値DBが無いときは読まない(データフォルダとDBの確認はF_WizardStep1が行う)
+        If IO.File.Exists(ComShare.GL.Path.P_ORIGINALDB) Then
+            Dim cDB As New clsDB
+            cDB.Connect(ComShare.GL.Path.P_ORIGINALDB, False)
+            Try
+                For intNen As Integer = 1 To 6
+                    G_GAKUSYU_YOSU.LoadDefault(cDB, intNen, -1)
+                    L_GAKUSYU_YOSU_SUBJECT.LoadDefault(cDB, intNen, -1)
+                    L_TOKUGAKU_YOSU.LoadDefault(cDB, intNen, -1)
+                    L_TOKUGAKU_YOSU_SUBJECT.LoadDefault(cDB, intNen, -1)
+                    L_SEIKATSU_YOSU.LoadDefault(cDB, intNen, -1)
+                Next
+            Finally
+                cDB.DisConnect(False)
+            End Try
+        End If
 
         G_LinkItemGak = New TsuikaDataNen
         G_LinkItemGak.InitializeSet(True)

@@ -3,7 +3,10 @@ Imports PRJ_TsutiSakusei
 ' Job 1: the wizard's first step and its start checks (data folder, DB file, DB version).
 Public Class StartTests
 
+    ' Starts as the program does: its start-up, then the main form.
     Private Function ShowStep1() As F_WizardStep1
+        PrepareDataFolder()
+        InitializeGlobals()
         Dim f As New F_WizardStep1
         f.Show()
         Application.DoEvents()

@@ -227,7 +227,7 @@ Public Class WizardTests
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w.lnkBackImage, {New LinkLabelLinkClickedEventArgs(w.lnkBackImage.Links(0))})
         Assert.True(AllDone)
         Assert.Contains(clsGlobal.G_Nendo & " ", text)
-        Assert.Contains("『" & Path.P_BackupPass & "\通知表書式バックアップ』", text)
+        Assert.Contains("『" & IO.Path.Combine(Path.P_BackupPass, "通知表書式バックアップ") & "』", text)
         Assert.True(w.Visible)
         w.Close()
     End Sub

@@ -6,7 +6,7 @@ dotnet build tests/Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
 NUGET=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 RUNNER="$NUGET/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 OUT=$(mktemp)
-MONO_IOMAP=all timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$RUNNER" tests/bin/Debug/net48/PRJTsutiSakusei.Tests.dll -parallel none -noshadow 2>&1 | tee "$OUT"
+FONTCONFIG_FILE="$PWD/stubs/fonts.conf" timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$RUNNER" tests/bin/Debug/net48/PRJTsutiSakusei.Tests.dll -parallel none -noshadow 2>&1 | tee "$OUT"
 LINE=$(grep -E "Total: [0-9]+" "$OUT" | tail -1)
 TOTAL=$(echo "$LINE" | sed -E 's/.*Total: ([0-9]+).*/\1/')
 ERRS=$(echo "$LINE" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
