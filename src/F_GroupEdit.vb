@@ -1,8 +1,3 @@
-Imports ComShare
-Imports ComShare.MS
-Imports System.IO
-Imports System.Xml
-
 ''' <summary>
 ''' Creates a group (新規作成) or changes its members: the group file holds SYSTEM/IsGroup = 1 and
 ''' the member names tab-separated in Children; each member holds the group's name in GroupName.

@@ -167,17 +167,9 @@ Partial Public Class F_HensyuCom2
         _LoadFlag = False
     End Sub
 
-    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click, ComButton2.Click, ComButton3.Click, ComButton6.Click, ComButton8.Click, ComButton10.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         SaveSpreadData()
         Me.Close()
-    End Sub
-
-    ''' <summary>キャンセル: その枠の設定を開いたときの値に戻す</summary>
-    Private Sub ComButtonCancel_Click(sender As Object, e As EventArgs) Handles ComButton4.Click, ComButton5.Click, ComButton7.Click, ComButton9.Click, ComButton11.Click
-        For Each ctl As Control In CType(sender, Control).Parent.Controls
-            Dim m As Reflection.MethodInfo = ctl.GetType.GetMethod("Reset", Type.EmptyTypes)
-            If m IsNot Nothing Then m.Invoke(ctl, Nothing)
-        Next
     End Sub
 
     Private Sub btnDefault_Click(sender As Object, e As EventArgs) Handles btnDefault.Click

@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports ComClass
-
 ''' <summary>
 ''' 通知表の印刷：学年・学期・用紙と児童を選び、児童ごとの通知表を学校DBの値で印刷するか、EXCELに出力する
 ''' </summary>

@@ -1,7 +1,3 @@
-Option Explicit On
-
-Imports ComShare
-
 ''' <summary>
 ''' 項目の追加(文字・画像・表)と、追加した文字・画像の編集。表は F_Tsuika2 で作る。
 ''' TsuikaDetailがNothingなら表示中の学年・ページに新しく追加し、OKで追加した項目を返す。

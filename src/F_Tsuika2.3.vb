@@ -1,8 +1,3 @@
-Option Explicit On
-
-Imports ComShare
-Imports FarPoint.Win.Spread
-
 ''' <summary>
 ''' 追加の表の編集：表の作成、セルの文字・フォント・文字位置・罫線・結合、行列の挿入・削除・大きさ、リンク項目。
 ''' スプレッドの各セルのTagにセルの設定(Entity.CellInfo)を持ち、罫線はセルタイプ(TsuikaTextCell)に持つ。

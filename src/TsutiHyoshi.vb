@@ -1,5 +1,3 @@
-Imports System.Xml
-
 ''' <summary>
 ''' 表紙の設定。図形名(表紙_…)と同じ名前のメソッドがその図形を設定する。
 ''' </summary>

@@ -1,5 +1,3 @@
-Imports System.Xml
-
 ''' <summary>
 ''' 追加項目(文章・画像・線・表・図形)の1件。位置は保存時の縮尺(図形の半分)。
 ''' 表はRow・Column・Cellsに行高・列幅・セルを持ち、セルのリンク(Field)はTsuikaDataInfoのコードで引く。

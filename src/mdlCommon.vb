@@ -1,6 +1,3 @@
-Option Strict Off
-Option Explicit On
-
 ''' <summary>
 ''' 共通処理（図形の作成・更新、書式ファイル、学期、画像）
 ''' </summary>
@@ -65,10 +62,10 @@ Public Module mdlCommon
                                   ByVal strProperty As String, ByVal objValue As Object, ByVal strEntityName As String, ByVal blnRedraw As Boolean)
         For Each nen As Integer In GakunenList(blnAllGakunen, intGakunen)
             For Each pno As Integer In PageList(blnAllPage, intPageNo)
-                ' A page without the property (or a box tied to no page setting) is left as it is.
+                ' A page without the property is left as it is.
                 Try
                     SetProperty(G_Page.Page(nen, pno), strProperty, objValue)
-                Catch ex As Exception
+                Catch ex As MissingMemberException
                 End Try
             Next
         Next

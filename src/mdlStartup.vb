@@ -1,7 +1,3 @@
-Imports ComShare.GL
-Imports ComLib.DB
-Imports ComTeacher
-
 ''' <summary>
 ''' 起動時の準備：データフォルダと、書式設定で使う共通変数を作る
 ''' </summary>

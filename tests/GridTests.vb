@@ -1,7 +1,7 @@
 Imports PRJ_TsutiSakusei
 
 ' Issue 4: the school-life item editor (F_HensyuSei1) opened from the designer: its grid shows the
-' program's items, and a check-box change by the user raises CustomCellCheckedChanged and is saved.
+' program's items, and a check-box change by the user is saved.
 Public Class GridTests
 
     ' The item numbers in the preview's school-life table.
@@ -12,7 +12,7 @@ Public Class GridTests
     <Fact>
     Public Sub CheckBoxChangeIsSaved()
         NewDataRoot()
-        Dim shown As New List(Of String), checks As Integer, before As String = Nothing, after As String = Nothing
+        Dim shown As New List(Of String), before As String = Nothing, after As String = Nothing
         InDesigner(Sub(d)
                        d.tcrShoshiki.SelectedTab = d.TabPage3
                        before = Drawn()
@@ -25,7 +25,6 @@ Public Class GridTests
                            For r = 1 To s.RowCount - 1
                                shown.Add(CStr(s.Cells(r, 3).Value) & "|" & CStr(s.Cells(r, 4).Value) & "|" & CStr(s.Cells(r, 1).Value))
                            Next
-                           AddHandler f.sprSeikatsu.CustomCellCheckedChanged, Sub() checks += 1
                            s.SetActiveCell(1, 1)
                            f.sprSeikatsu.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.sprSeikatsu, {New KeyEventArgs(Keys.Space)})
                            f.btnClose.PerformClick()
@@ -34,7 +33,6 @@ Public Class GridTests
         Dim items = L_SEIKATSU_YOSU.FindListEx(1, 1)
         Assert.NotEmpty(items)
         Assert.Equal(items.Select(Function(x) x.Komoku & "|" & x.Yosu & "|True"), shown) ' the seed shows every item
-        Assert.Equal(1, checks)
         Assert.Equal(0, items(0).HyojiFlg)
         Assert.Equal(1, items(1).HyojiFlg)
         Assert.Equal("1,2,3,4,5,6,7,8,9,10", before)

@@ -13,29 +13,22 @@ Public Class ModelTests
         Return ok
     End Function
 
-    ' The chain the designer runs when it saves.
-    Private Shared Function Write(ByVal file As String) As String
-        Dim xml As New TsutiXml()
-        G_System.WriteXML(xml)
-        G_Page.WriteXML(xml, True)
-        G_Tsuika.WriteXML(xml, True)
-        G_Yobi.WriteXML(xml)
-        G_Entities.WriteXML(xml)
-        xml.SaveXML(file)
-        Return IO.File.ReadAllText(file)
+    ' The layout saved as the designer saves it, and the saved file's text.
+    Private Shared Function Write(ByVal strName As String) As String
+        SaveSyoshiki(strName, True)
+        Return IO.File.ReadAllText(TsutiXml.GetXmlFileName(False, strName))
     End Function
 
     <Fact>
     Public Sub BaseLayoutRoundTrips()
         NewDataRoot()
-        Dim file1 As String = IO.Path.Combine(ComShare.GL.Path.P_TemporaryPath, "1.xml"), file2 As String = IO.Path.Combine(ComShare.GL.Path.P_TemporaryPath, "2.xml")
         Assert.True(Load(TsutiXml.GetXmlFileName(True, String.Empty)))
         MakeupEntities(True, -1, True, -1, True)
         Dim rect As TsutiRectangle = G_Rectangle(1, 1).CONTROL.First(Function(r) r.Name = "表紙_通知表名_内容")
-        Dim first As String = Write(file1)
-        Assert.True(Load(file1))
+        Dim first As String = Write("書式")
+        Assert.True(Load(TsutiXml.GetXmlFileName(False, "書式")))
         MakeupEntities(True, -1, True, -1, True)
-        Assert.Equal(first, Write(file2))
+        Assert.Equal(first, Write("書式"))
         Assert.Equal("あゆみ", G_Page(1).HYOSHI.Ayumi.Text)
         Assert.Equal(40.0F, G_Page(1).HYOSHI.Ayumi.FontSize)
         Assert.Equal("ＭＳ 明朝", G_System.SYSTEM.FontName)

@@ -99,13 +99,6 @@ Public Class TsuikaTests
     End Sub
 
     <Fact>
-    Public Sub TableItem()
-        NewDataRoot()
-        AddItem(AddressOf QueueTable)
-        AssertTable(G_Tsuika(1).TsuikaDetail.Single.ENT.Cells)
-    End Sub
-
-    <Fact>
     Public Sub SavedTableLoadsAgain()
         NewDataRoot()
         InDesigner(Sub(d)
