@@ -48,6 +48,7 @@ Public Module mdlStartup
         G_Entities = New EntityList
         G_Kinsoku = New TsutiKinsoku
         G_HeikinTaii = New TsutiHeikinTaiiNen
+        G_HeikinTaii.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "平均体位.csv"))
 
         G_GAKUSYU_YOSU = New LIST_TC_GAKUSYU_YOSU_SAVE
         L_GAKUSYU_YOSU_SUBJECT = New LIST_TC_GAKUSYU_YOSU_SUBJECT_SAVE

@@ -112,12 +112,19 @@ Public Class EditorTests1
         Dim intCols As Integer = G_Entities(G_Gakunen).Find("修了証_小学校児童の平均体位").Cells.Cols
         WhenShown(Of F_HensyuSyu2)(Sub(d)
                                       d.chkSyuZak.Checked = Not d.chkSyuZak.Checked
+                                      d.chkSyuOki.Checked = True
+                                      d.txtSyuTDFK.Text = "沖縄県"
+                                      d.ValidateChildren()
                                       d.btnClose.PerformClick()
                                   End Sub)
         f.btnSyuHensyu3.PerformClick()
         Assert.True(AllDone)
         Assert.Equal(Not blnZak, G_Page(G_Gakunen).SYURYOSYO.HeikinTaiiValue.KomokuZakUmu)
         Assert.Equal(intCols + If(blnZak, -2, 2), G_Entities(G_Gakunen).Find("修了証_小学校児童の平均体位").Cells.Cols)
+        ' 入力した都道府県と全国の行に、平均体位のデータの数値が出る
+        Assert.Contains("沖縄県", Texts("修了証_小学校児童の平均体位"))
+        Assert.NotEqual(String.Empty, Shown("修了証_小学校児童の平均体位", "都道府県_身長_男").Trim())
+        Assert.NotEqual(String.Empty, Shown("修了証_小学校児童の平均体位", "全国_体重_女").Trim())
         f.Close()
     End Sub
 
