@@ -192,7 +192,7 @@ Partial Public Class Entity
                 If (prmBasicEntity) AndAlso (prmFont.GdiVerticalFont = False) AndAlso (fm.Alignment = StringAlignment.Far) Then
                     fm.FormatFlags = StringFormatFlags.MeasureTrailingSpaces
                 End If
-                g.DrawString(prmText, prmFont, Brushes.Black, prmRect, fm)
+                DrawTategaki(g, prmText, prmFont, Brushes.Black, prmRect, fm)
             End If
         End If
 
@@ -382,7 +382,7 @@ Partial Public Class Entity
             '垂直
 
             If prmText.Length = 1 Then
-                g.DrawString(prmText, prmFont, Brushes.Black, prmRect, fm)
+                DrawTategaki(g, prmText, prmFont, Brushes.Black, prmRect, fm)
                 Exit Sub
             End If
 
@@ -440,7 +440,7 @@ Partial Public Class Entity
 
                     If prmVKintoWarituke = -1 Then
                         Dim rct As New Rectangle(x, prmRect.Top, hMarginStr, prmRect.Height)
-                        g.DrawString(strLine, prmFont, Brushes.Black, rct, fm)
+                        DrawTategaki(g, strLine, prmFont, Brushes.Black, rct, fm)
                     Else
                         Dim al As New List(Of RectangleF)
                         For i1 As Integer = 0 To strLine.Length - 1
@@ -472,7 +472,7 @@ Partial Public Class Entity
                             strVertical.Alignment = StringAlignment.Center
                             strVertical.FormatFlags = StringFormatFlags.DirectionVertical Or StringFormatFlags.DirectionRightToLeft
                             Dim rect As New Rectangle(x, intDrawY, szf1.Width, szf1.Height)
-                            g.DrawString(strLine.Substring(j1, 1), prmFont, Brushes.Black, rect, strVertical)
+                            DrawTategaki(g, strLine.Substring(j1, 1), prmFont, Brushes.Black, rect, strVertical)
                             intBaseY += (intBonus + al(j1).Height)
                             If intBonusReminder > 0 Then
                                 intBaseY += 1
@@ -492,6 +492,53 @@ Partial Public Class Entity
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' 縦書きの文字列描画。DirectionVertical のない書式は DrawString のまま描く。
+    ''' Columns run right to left inside prmRect, characters top to bottom, each advancing by its
+    ''' measured width; full-width characters stand upright and half-width ones are turned 90
+    ''' degrees, as DirectionVertical draws them on Windows. Alignment places the text along the
+    ''' column, LineAlignment the columns across the box (Near is the right edge). Without NoWrap
+    ''' a full column wraps to the next one on the left. Nothing is drawn outside prmRect.
+    ''' </summary>
+    Public Shared Sub DrawTategaki(g As Graphics, prmText As String, prmFont As Font, prmBrush As Brush, prmRect As RectangleF, fm As StringFormat)
+        If (fm.FormatFlags And StringFormatFlags.DirectionVertical) = 0 Then
+            g.DrawString(prmText, prmFont, prmBrush, prmRect, fm)
+            Exit Sub
+        End If
+        Dim lst As New List(Of String) From {String.Empty}
+        For Each c As Char In prmText.Replace(ControlChars.Cr, String.Empty)
+            If c = vbLf Then
+                lst.Add(String.Empty)
+            ElseIf lst.Last <> String.Empty AndAlso (fm.FormatFlags And StringFormatFlags.NoWrap) = 0 AndAlso g.MeasureString(lst.Last & c, prmFont).Width > prmRect.Height Then
+                lst.Add(c)
+            Else
+                lst(lst.Count - 1) &= c
+            End If
+        Next
+        Dim sngW As Single = prmFont.GetHeight(g)
+        Dim x As Single = prmRect.Right - sngW - (prmRect.Width - lst.Count * sngW) * fm.LineAlignment / 2
+        Dim st As Drawing2D.GraphicsState = g.Save()
+        g.SetClip(prmRect, Drawing2D.CombineMode.Intersect)
+        For Each strLine As String In lst
+            Dim y As Single = prmRect.Top + (prmRect.Height - g.MeasureString(strLine, prmFont).Width) * fm.Alignment / 2
+            For Each c As Char In strLine
+                Dim sz As SizeF = g.MeasureString(c, prmFont)
+                If sz.Width < sngW * 0.75F Then
+                    Dim stChar As Drawing2D.GraphicsState = g.Save()
+                    g.TranslateTransform(x + (sngW + sz.Height) / 2, y)
+                    g.RotateTransform(90)
+                    g.DrawString(c, prmFont, prmBrush, 0, 0)
+                    g.Restore(stChar)
+                Else
+                    g.DrawString(c, prmFont, prmBrush, x + (sngW - sz.Width) / 2, y)
+                End If
+                y += sz.Width
+            Next
+            x -= sngW
+        Next
+        g.Restore(st)
     End Sub
 
     ''' <summary>

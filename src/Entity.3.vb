@@ -66,7 +66,7 @@ Partial Public Class Entity
         Using bmp As New Bitmap(prmRect.Width, prmRect.Height)
             Using gr As Graphics = Graphics.FromImage(bmp)
                 gr.FillRectangle(Brushes.White, New Rectangle(0, 0, prmRect.Width, prmRect.Height))
-                gr.DrawString(prmText, prmFont, Brushes.Black, New Rectangle(0, 0, prmRect.Width, prmRect.Height), fm)
+                DrawTategaki(gr, prmText, prmFont, Brushes.Black, New Rectangle(0, 0, prmRect.Width, prmRect.Height), fm)
             End Using
 
             For y As Integer = 0 To prmRect.Height - (intMaxY - intMinY)

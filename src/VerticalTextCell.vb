@@ -59,7 +59,7 @@ Public Class VerticalTextCell
             ' Entity.DrawKintoWarituke lays it out.
             If VKintoWarituke = -1 AndAlso HKintoWarituke = -1 Then
                 g.ScaleTransform(zoomFactor, zoomFactor)
-                g.DrawString(value.ToString(), appearance.Font, brsFore, rectZoom, sfFormat)
+                Entity.DrawTategaki(g, value.ToString(), appearance.Font, brsFore, rectZoom, sfFormat)
                 g.ResetTransform()
             Else
                 g.ScaleTransform(zoomFactor, zoomFactor)

@@ -75,6 +75,7 @@ Public Class TsuikaTests
         Dim d = AddItem(Sub() WhenShown(Of F_Tsuika1)(Sub(f)
                                                           f.txtText.Text = "家庭から"
                                                           f.chkKeisen.Checked = True
+                                                          f.chkTextHoko.Checked = True
                                                           f.cmbHAlign.SelectedIndex = 1
                                                           f.btnOK.PerformClick()
                                                       End Sub))
@@ -83,6 +84,15 @@ Public Class TsuikaTests
         Assert.Equal("家庭から", d.ENT.Text)
         Assert.Equal(ContentAlignment.TopCenter, d.ENT.Alignment)
         Assert.True(d.ENT.Keisen)
+        ' 縦書き: drawn as the preview draws it, the text lies inside the item's frame and nothing outside it.
+        Dim r As Rectangle = d.ENT.GetRectangle(Point.Empty, 1)
+        Using b As New Bitmap(r.Right + r.Width, r.Bottom + r.Height), g As Graphics = Graphics.FromImage(b)
+            g.Clear(Color.White)
+            d.ENT.Draw(g, Point.Empty, 1)
+            Dim ink = From x In Enumerable.Range(0, b.Width) From y In Enumerable.Range(0, b.Height) Where b.GetPixel(x, y).R < 128 Select New Point(x, y)
+            Assert.Empty(ink.Where(Function(p) Not r.Contains(p)))
+            Assert.Contains(ink, Function(p) Rectangle.Inflate(r, -2, -2).Contains(p))
+        End Using
     End Sub
 
     <Fact>
