@@ -43,7 +43,7 @@ Public Class TsutiGrid
     Public Sub SetEntity(ByVal ENT As Entity, Optional ByVal blnTranspose As Boolean = False, Optional ByVal objKeisenType As TsutiKeisenType = Nothing)
         Dim intCols As Integer = 0
         For Each r As List(Of Cell) In _Rows
-            intCols = Math.Max(intCols, r.Count)
+            intCols = Math.Max(intCols, r.Count - 1 + If(r.LastOrDefault()?.Span, 1))
         Next
         While ColWidth.Count < intCols
             ColWidth.Add(-1)
