@@ -1,7 +1,7 @@
 Imports PRJ_TsutiSakusei
 
 ' Job 8: the section editors of the learning page (評価 in symbols or words, 評定) and of the
-' certificate (average physique), each opened by its edit button in the designer.
+' certificate (average physique, body measurements), each opened by its edit button in the designer.
 Public Class EditorTests1
 
     Private Function OpenDesigner(ByVal intTab As Integer) As F_TsutiSakusei
@@ -118,6 +118,35 @@ Public Class EditorTests1
         Assert.True(AllDone)
         Assert.Equal(Not blnZak, G_Page(G_Gakunen).SYURYOSYO.HeikinTaiiValue.KomokuZakUmu)
         Assert.Equal(intCols + If(blnZak, -2, 2), G_Entities(G_Gakunen).Find("修了証_小学校児童の平均体位").Cells.Cols)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Syu4ItemAndTermTitlesShowInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(4)
+        f.chkSyuShintaiSokutei.Checked = True
+        WhenShown(Of F_HensyuSyu4)(Sub(d)
+                                      d.txtSyuTitle.Focus()
+                                      d.txtSyuTitle.Text = "身体測定"
+                                      For r As Integer = 1 To 2
+                                          d.sprSettei_Sheet1.Cells(r, 0).Value = True
+                                          d.sprSettei_Sheet1.Cells(r, 1).Value = {"", "身長", "体重"}(r)
+                                          d.sprSettei_Sheet1.Cells(r, 2).Value = {"", "しんちょう", "たいじゅう"}(r)
+                                      Next
+                                      d.chkSyuHyoji1.Checked = True
+                                      d.txtSyuTitle1.Focus()
+                                      d.txtSyuTitle1.Text = "１回"
+                                      d.btnClose.Focus()
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnSyuHensyu4.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal({"身体測定", "しんちょう", "たいじゅう", "１回"}, Texts("修了証_身体測定の記録").Where(Function(t) t <> ""))
+        ' A layout saved with the item titles hidden and no term row shown: the title alone.
+        G_Page(G_Gakunen).SYURYOSYO.ShintaiSokutei.KomokuHyoji = False
+        G_Page(G_Gakunen).SYURYOSYO.ShintaiSokuteiGaki0.Hyoji = False
+        UpdateEntity(False, G_Gakunen, False, 4, "修了証_身体測定の記録", True)
+        Assert.Equal({"身体測定"}, Texts("修了証_身体測定の記録").Where(Function(t) t <> ""))
         f.Close()
     End Sub
 
