@@ -1,7 +1,8 @@
 Imports PRJ_TsutiSakusei
 
-' Job 8: the section editors of the learning page (評価 in symbols or words, 評定) and of the
-' certificate (average physique, body measurements), each opened by its edit button in the designer.
+' Job 8: the section editors of the learning page (評価 in symbols or words, 評定), of the
+' certificate (average physique, body measurements) and of the school-life reading count, each
+' opened by its edit button in the designer.
 Public Class EditorTests1
 
     Private Function OpenDesigner(ByVal intTab As Integer) As F_TsutiSakusei
@@ -147,6 +148,22 @@ Public Class EditorTests1
         G_Page(G_Gakunen).SYURYOSYO.ShintaiSokuteiGaki0.Hyoji = False
         UpdateEntity(False, G_Gakunen, False, 4, "修了証_身体測定の記録", True)
         Assert.Equal({"身体測定"}, Texts("修了証_身体測定の記録").Where(Function(t) t <> ""))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Sei6TitleShowsInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(3)
+        f.chkSeiDokusyoSatsusu.Checked = True
+        WhenShown(Of F_HensyuSei6)(Sub(d)
+                                      d.txtSeiTitle.Focus()
+                                      d.txtSeiTitle.Text = "読んだ本"
+                                      d.btnClose.Focus()
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnSeiHensyu9.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal("読んだ本", Texts("生活_読書冊数")(0))
         f.Close()
     End Sub
 
