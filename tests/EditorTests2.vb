@@ -1,7 +1,8 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 12 (part): the attendance record editor F_HensyuCom2, the style editor F_HensyuCom1 and the
-' certificate text templates F_HensyuCom6, each opened from the designer with a new A4 layout.
+' Issue 12 (part): the attendance record editor F_HensyuCom2, the style editor F_HensyuCom1, the
+' certificate text templates F_HensyuCom6 and the home-contact editor F_HensyuCom5, each opened
+' from the designer with a new A4 layout.
 Public Class EditorTests2
 
     Private Function OpenDesigner() As F_TsutiSakusei
@@ -124,6 +125,23 @@ Public Class EditorTests2
         Assert.Equal("学年の課程を修了しました", strShown)
         Assert.Equal("これを証します", G_Page(G_Gakunen).SYURYOSYO.SyuBunsyo.Bunsyo4)
         Assert.True(G_Entities(G_Gakunen).Find("修了証_文章4").Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Com5TitleShowsOnTheCertificate()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        f.tcrShoshiki.SelectedIndex = 3
+        f.chkSyuKateiRenraku.Checked = True
+        WhenShown(Of F_HensyuCom5)(Sub(d)
+                                       d.txtComTitle.Focus()
+                                       d.txtComTitle.Text = "おうちから"
+                                       d.btnClose.Focus()
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnSyuHensyu6.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal("おうちから", G_Entities(G_Gakunen).Find("修了証_家庭からの連絡").Cells.First.Text)
         f.Close()
     End Sub
 
