@@ -1,7 +1,8 @@
 Imports PRJ_TsutiSakusei
 
-' Job 8: the section editors of the learning page (評価 in symbols or words, 評定) and of the
-' certificate (average physique), each opened by its edit button in the designer.
+' Job 8: the section editors of the learning page (評価 in symbols or words, 評定), of the
+' certificate (average physique, body measurements) and of the school-life reading count, each
+' opened by its edit button in the designer.
 Public Class EditorTests1
 
     Private Function OpenDesigner(ByVal intTab As Integer) As F_TsutiSakusei
@@ -125,6 +126,51 @@ Public Class EditorTests1
         Assert.Contains("沖縄県", Texts("修了証_小学校児童の平均体位"))
         Assert.NotEqual(String.Empty, Shown("修了証_小学校児童の平均体位", "都道府県_身長_男").Trim())
         Assert.NotEqual(String.Empty, Shown("修了証_小学校児童の平均体位", "全国_体重_女").Trim())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Syu4ItemAndTermTitlesShowInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(4)
+        f.chkSyuShintaiSokutei.Checked = True
+        WhenShown(Of F_HensyuSyu4)(Sub(d)
+                                      d.txtSyuTitle.Focus()
+                                      d.txtSyuTitle.Text = "身体測定"
+                                      For r As Integer = 1 To 2
+                                          d.sprSettei_Sheet1.Cells(r, 0).Value = True
+                                          d.sprSettei_Sheet1.Cells(r, 1).Value = {"", "身長", "体重"}(r)
+                                          d.sprSettei_Sheet1.Cells(r, 2).Value = {"", "しんちょう", "たいじゅう"}(r)
+                                      Next
+                                      d.chkSyuHyoji1.Checked = True
+                                      d.txtSyuTitle1.Focus()
+                                      d.txtSyuTitle1.Text = "１回"
+                                      d.btnClose.Focus()
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnSyuHensyu4.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal({"身体測定", "しんちょう", "たいじゅう", "１回"}, Texts("修了証_身体測定の記録").Where(Function(t) t <> ""))
+        ' A layout saved with the item titles hidden and no term row shown: the title alone.
+        G_Page(G_Gakunen).SYURYOSYO.ShintaiSokutei.KomokuHyoji = False
+        G_Page(G_Gakunen).SYURYOSYO.ShintaiSokuteiGaki0.Hyoji = False
+        UpdateEntity(False, G_Gakunen, False, 4, "修了証_身体測定の記録", True)
+        Assert.Equal({"身体測定"}, Texts("修了証_身体測定の記録").Where(Function(t) t <> ""))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Sei6TitleShowsInPreview()
+        Dim f As F_TsutiSakusei = OpenDesigner(3)
+        f.chkSeiDokusyoSatsusu.Checked = True
+        WhenShown(Of F_HensyuSei6)(Sub(d)
+                                      d.txtSeiTitle.Focus()
+                                      d.txtSeiTitle.Text = "読んだ本"
+                                      d.btnClose.Focus()
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnSeiHensyu9.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal("読んだ本", Texts("生活_読書冊数")(0))
         f.Close()
     End Sub
 
