@@ -15,6 +15,13 @@ Namespace ComControl
                 ClientSize = sz
             End Set
         End Property
+
+        ''' <summary>Mono docks an up-down box's text box across the whole box, under its spin buttons, which then
+        ''' hide a right-aligned number; brought to the front, the text box docks beside them as on Windows.</summary>
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If TypeOf e.Control Is UpDownBase Then e.Control.Controls.OfType(Of TextBox)().First().BringToFront()
+        End Sub
     End Class
 
     ''' <summary>Main frame: pnlTop, pnlRight, pnlBottom and pnlFill docked, with class and term combos on top.</summary>
