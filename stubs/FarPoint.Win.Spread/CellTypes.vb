@@ -45,6 +45,8 @@ Namespace FarPoint.Win.Spread.CellType
                 sf.Alignment = Align(ap.HorizontalAlignment)
                 sf.LineAlignment = If(ap.VerticalAlignment = CellVerticalAlignment.Center, StringAlignment.Center, If(ap.VerticalAlignment = CellVerticalAlignment.Bottom, StringAlignment.Far, StringAlignment.Near))
                 If Not wrap Then sf.FormatFlags = StringFormatFlags.NoWrap
+                ' Mono's DrawString sets right-aligned text flush with the box, where the cell's border covers its last glyph.
+                If sf.Alignment = StringAlignment.Far Then r.Width -= 2
                 g.DrawString(s, f, b, r, sf)
             End Using
         End Sub
