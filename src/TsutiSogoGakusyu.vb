@@ -42,9 +42,9 @@ Public Class TsutiSogoGakusyu
         End Get
     End Property
 
-    ''' <summary>欄名(Field)の一致する欄。無ければNothing</summary>
+    ''' <summary>欄名(Fieldが空ならTitle。セルのFieldと同じ)の一致する欄。無ければNothing</summary>
     Public Function FindDetai(ByVal strField As String) As TsutiSogoGakusyuDetail
-        Return Detail.Find(Function(d) d.Field = strField)
+        Return Detail.Find(Function(d) If(String.IsNullOrEmpty(d.Field), d.Title, d.Field) = strField)
     End Function
 
     ''' <summary>欄の見出しの末尾の改行を取る</summary>

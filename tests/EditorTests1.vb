@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Job 8: the section editors of the learning page (評価 in symbols or words, 評定) and of the
+' Job 8: the section editors of the learning page (評価 in symbols or words, 評定, 外国語活動) and of the
 ' certificate (average physique), each opened by its edit button in the designer.
 Public Class EditorTests1
 
@@ -101,6 +101,23 @@ Public Class EditorTests1
         Assert.True(AllDone)
         Assert.Equal(3, G_Page(G_Gakunen).GAKUSYU.GakusyuYosu.HeaderKihon.HyoteiDankai)
         Assert.Equal("Ａ", Shown("学習_学習のようす", "評定"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Sei3ForeignLanguageSampleOnTheLearningPageHasItsLength()
+        Dim f As F_TsutiSakusei = OpenDesigner(2)
+        f.rdbGakGakusyuSyokenEng.Checked = True
+        WhenShown(Of F_HensyuSei3)(Sub(d)
+                                      d.rdbSeiKantenType1.Checked = True
+                                      d.chkSeiHyojiUmu1.Checked = True
+                                      d.txtSeiMojiSu1.Value = "20"
+                                      GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.txtSeiMojiSu1, {New ComponentModel.CancelEventArgs})
+                                      d.btnClose.PerformClick()
+                                  End Sub)
+        f.btnGakHensyu5.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(20, Shown("学習_学習所見", "知識・技能").Length)
         f.Close()
     End Sub
 
