@@ -41,6 +41,7 @@ Public Class ItemListTests
                                   End Sub, Function(d) d.btnGakHensyu1, Function(f) f.btnDefault, Function(f) f.btnClose)
         Assert.Equal(DataTests.Query("SELECT Komoku FROM TC_GAKUSYU_YOSU_SAVE WHERE Nen=1 AND Gaki=2 ORDER BY KyokaSort, KantenSort"), Learning(1, 2))
         Assert.Equal("二年の項目", Learning(2, 1).First)
+        Assert.Equal(G_GAKUSYU_YOSU.FindListEx(1, 1)(0).FontSize, G_Page(1).GAKUSYU.GakusyuYosu.DetailKihon.KomokuFontSize)
         Assert.Equal("１年の項目を初期化します。よろしいですか？", Messages(0))
     End Sub
 

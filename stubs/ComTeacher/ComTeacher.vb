@@ -111,10 +111,11 @@ Namespace ComTeacher
             Next
         End Sub
 
+        ' Sorts the items of a grade and term and puts them first, so after LoadDefault LIST(0) is a loaded item.
         Public Sub Sort(nen As Integer, gaki As Integer)
             Dim rows = FindListEx(nen, gaki)
             LIST.RemoveAll(AddressOf rows.Contains)
-            LIST.AddRange(rows.OrderBy(Function(x) x.Gaki).ThenBy(Function(x) x.SortKey()))
+            LIST.InsertRange(0, rows.OrderBy(Function(x) x.Gaki).ThenBy(Function(x) x.SortKey()))
         End Sub
 
         ' Gives the items of a subject the subject's place in the list.
