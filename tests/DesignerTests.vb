@@ -153,6 +153,10 @@ Public Class DesignerTests
         d.txtHyoGako.Text = "青空小学校"
         Raise(d.txtHyoGako, "OnValidating", New ComponentModel.CancelEventArgs)
         Assert.Equal("青空小学校", G_Page(1).HYOSHI.Gako.Text)
+        d.TsutiCheckBox2.Checked = True
+        Dim kana = G_Entities(1).Find("表紙_児童ふりがな")
+        Assert.True(kana.Visible)
+        Assert.True(kana.Location.Y + kana.Size.Height <= G_Entities(1).Find("表紙_児童名").Location.Y) ' above the name, not on it
         d.Close()
     End Sub
 
