@@ -34,6 +34,7 @@ Partial Public Class TsutiPreviewPanel
             _SelectWinFlag = True
             _SelectWinRect = Rectangle.FromLTRB(Math.Min(_Down.X, p.X), Math.Min(_Down.Y, p.Y), Math.Max(_Down.X, p.X), Math.Max(_Down.Y, p.Y))
         Else
+            If Not _SelectedList.Dragging Then _SelectedList.ForEach(Sub(si) si.UpdateEntityLocation())
             _SelectedList.Drag(p)
         End If
         CreateDisplayImage()

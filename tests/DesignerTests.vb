@@ -96,6 +96,10 @@ Public Class DesignerTests
         Raise(d.lblDummy, "OnKeyDown", New KeyEventArgs(Keys.Down))
         Raise(d.lblDummy, "OnKeyDown", New KeyEventArgs(Keys.Left))
         Assert.Equal(was + New Size(-8, 8), e.Location)
+        Mouse(d, "OnMouseDown", Center(e))
+        Mouse(d, "OnMouseMove", Center(e) + New Size(40, 0))
+        Mouse(d, "OnMouseUp", Center(e) + New Size(40, 0))
+        Assert.Equal(was + New Size(32, 8), e.Location)
         d.Close()
     End Sub
 
