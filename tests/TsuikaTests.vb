@@ -29,12 +29,16 @@ Public Class TsuikaTests
         Return d
     End Function
 
+    ' The own menu of the grid's cell editor (F_Tsuika2).
+    Private _EditorMenu As Menu
+
     ' F_Tsuika2: a 2×3 table, 氏名 in (0,0), (0,1)-(0,2) merged with a bold outline, 児童名 linked into (1,0) by
     ' double-click, then a row added under row 0.
     Private Sub EditTable(ByVal f As F_Tsuika2)
         f.cmbWakuTate.SelectedIndex = 1
         f.cmbWakuYoko.SelectedIndex = 2
         f.btnMake.PerformClick()
+        _EditorMenu = f.sprSettei.Controls.OfType(Of TextBox).Single.ContextMenu
         Dim s = f.sprSettei_Sheet1
         f.txtText.Text = "氏名"
         s.AddSelection(0, 1, 1, 2)
@@ -103,6 +107,8 @@ Public Class TsuikaTests
         NewDataRoot()
         AddItem(AddressOf QueueTable)
         AssertTable(G_Tsuika(1).TsuikaDetail.Single.ENT.Cells)
+        Assert.NotNull(_EditorMenu) ' the cell editor leaves the right click to the grid's 行/列 menu
+        Assert.Empty(_EditorMenu.MenuItems)
     End Sub
 
     <Fact>

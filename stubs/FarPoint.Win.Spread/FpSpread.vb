@@ -7,7 +7,8 @@ Namespace FarPoint.Win.Spread
         Inherits Control
         Implements ComponentModel.ISupportInitialize
 
-        Friend ReadOnly TextEditor As New TextBox With {.BorderStyle = Windows.Forms.BorderStyle.None, .Multiline = True, .Visible = False}
+        ''' <summary>The cell editor. An empty menu stands in for Mono's text menu: a right click on the editor is the grid's MouseDown, and the grid's menu shows.</summary>
+        Friend ReadOnly TextEditor As New TextBox With {.BorderStyle = Windows.Forms.BorderStyle.None, .Multiline = True, .Visible = False, .ContextMenu = New ContextMenu}
         Friend ReadOnly ComboEditor As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Visible = False}
         Private _ed As Cell, _edCtl As Control, _loading As Boolean
         Private _top, _left As Integer, _zoom As Single = 1, _downAt As Date
