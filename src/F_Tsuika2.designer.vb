@@ -1040,6 +1040,7 @@ Partial Class F_Tsuika2
         'mnuKeisen
         '
         Me.mnuKeisen.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuKeisen.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuKeisen.Image = CType(resources.GetObject("mnuKeisen.Image"), System.Drawing.Image)
         Me.mnuKeisen.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuKeisen.Name = "mnuKeisen"
@@ -1054,6 +1055,7 @@ Partial Class F_Tsuika2
         'mnuText
         '
         Me.mnuText.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuText.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuText.Image = CType(resources.GetObject("mnuText.Image"), System.Drawing.Image)
         Me.mnuText.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuText.Name = "mnuText"
@@ -1068,6 +1070,7 @@ Partial Class F_Tsuika2
         'mnuCellKetsu
         '
         Me.mnuCellKetsu.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuCellKetsu.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuCellKetsu.Image = CType(resources.GetObject("mnuCellKetsu.Image"), System.Drawing.Image)
         Me.mnuCellKetsu.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuCellKetsu.Name = "mnuCellKetsu"
@@ -1082,6 +1085,7 @@ Partial Class F_Tsuika2
         'mnuCellKai
         '
         Me.mnuCellKai.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuCellKai.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuCellKai.Image = CType(resources.GetObject("mnuCellKai.Image"), System.Drawing.Image)
         Me.mnuCellKai.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuCellKai.Name = "mnuCellKai"
@@ -1096,6 +1100,7 @@ Partial Class F_Tsuika2
         'mnuMojiIchi
         '
         Me.mnuMojiIchi.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuMojiIchi.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuMojiIchi.Image = CType(resources.GetObject("mnuMojiIchi.Image"), System.Drawing.Image)
         Me.mnuMojiIchi.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuMojiIchi.Name = "mnuMojiIchi"
@@ -1111,6 +1116,7 @@ Partial Class F_Tsuika2
         '
         Me.mnuFontHenko.BackColor = System.Drawing.Color.White
         Me.mnuFontHenko.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuFontHenko.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuFontHenko.Image = CType(resources.GetObject("mnuFontHenko.Image"), System.Drawing.Image)
         Me.mnuFontHenko.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuFontHenko.Name = "mnuFontHenko"
@@ -1126,6 +1132,7 @@ Partial Class F_Tsuika2
         '
         Me.mnuReset.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.mnuReset.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuReset.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuReset.Image = CType(resources.GetObject("mnuReset.Image"), System.Drawing.Image)
         Me.mnuReset.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuReset.Name = "mnuReset"
@@ -1142,6 +1149,7 @@ Partial Class F_Tsuika2
         '
         Me.mnuHelpHyoji.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.mnuHelpHyoji.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.mnuHelpHyoji.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.mnuHelpHyoji.Image = CType(resources.GetObject("mnuHelpHyoji.Image"), System.Drawing.Image)
         Me.mnuHelpHyoji.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.mnuHelpHyoji.Name = "mnuHelpHyoji"

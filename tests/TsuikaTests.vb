@@ -29,9 +29,14 @@ Public Class TsuikaTests
         Return d
     End Function
 
+    Private _Misplaced As String()
+
     ' F_Tsuika2: a 2×3 table, 氏名 in (0,0), (0,1)-(0,2) merged with a bold outline, 児童名 linked into (1,0) by
     ' double-click, then a row added under row 0.
     Private Sub EditTable(ByVal f As F_Tsuika2)
+        ' The toolbar buttons that the toolbar does not find under the mouse where it draws them (フォント drawn over 罫線).
+        _Misplaced = (From b In f.ToolStrip1.Items.OfType(Of ToolStripButton)() Where b.Available AndAlso
+                      f.ToolStrip1.GetItemAt(b.Bounds.X + b.Width \ 2, b.Bounds.Y + b.Height \ 2) IsNot b Select b.Text).ToArray()
         f.cmbWakuTate.SelectedIndex = 1
         f.cmbWakuYoko.SelectedIndex = 2
         f.btnMake.PerformClick()
@@ -118,6 +123,7 @@ Public Class TsuikaTests
         Dim c As Entity.EntityCells = Nothing
         InDesigner(Sub(d) c = G_Tsuika(1).TsuikaDetail.Single.ENT.Cells, Nothing, "追加の書式")
         Assert.True(AllDone)
+        Assert.Empty(_Misplaced)
         AssertTable(c)
     End Sub
 
