@@ -2,7 +2,7 @@ Imports PRJ_TsutiSakusei
 
 ' Issue 12 (part): the attendance record editor F_HensyuCom2, the style editor F_HensyuCom1, the
 ' certificate text templates F_HensyuCom6 and the home-contact editor F_HensyuCom5, each opened
-' from the designer with a new A4 layout.
+' from the designer with a new A4 layout; and what the base layout gives F_HensyuCom3/Com4/Gak3.
 Public Class EditorTests2
 
     Private Function OpenDesigner() As F_TsutiSakusei
@@ -142,6 +142,35 @@ Public Class EditorTests2
         f.btnSyuHensyu6.PerformClick()
         Assert.True(AllDone)
         Assert.Equal("おうちから", G_Entities(G_Gakunen).Find("修了証_家庭からの連絡").Cells.First.Text)
+        f.Close()
+    End Sub
+
+    ''' <summary>Values the editors read from a new layout's base layout: the certificate's seals, the pupil table's column shares, the blank mark.</summary>
+    <Fact>
+    Public Sub BaseLayoutGivesSealsColumnSharesAndBlankMark()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        f.tcrShoshiki.SelectedIndex = 3
+        f.chkSyuMitomein.Checked = True
+        Assert.Equal({"校長印", "担任印", "保護者印"}, G_Entities(G_Gakunen).Find("修了証_認印").Cells.Select(Function(c) c.Text).Where(Function(t) t <> ""))
+        f.tcrShoshiki.SelectedIndex = 1
+        f.rdbGakGakusyuHyoka1.Checked = True
+        Dim blnChosen As Boolean
+        WhenShown(Of F_HensyuCom4)(Sub(d)
+                                       d.chkComJidoInfoSyussekiNo.Checked = False
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        WhenShown(Of F_HensyuGak3)(Sub(d)
+                                       blnChosen = d.rdbGakBlankHyoki1.Checked OrElse d.rdbGakBlankHyoki2.Checked OrElse d.rdbGakBlankHyoki3.Checked
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnGakHensyu7.PerformClick()
+        f.btnGakHensyu2.PerformClick()
+        Assert.True(AllDone)
+        ' Without 出席番号, 年組 and 氏名 share the table's whole width.
+        Dim ENT As Entity = G_Entities(G_Gakunen).Find("学習_児童情報")
+        ENT.Cells.CalculateCellSize(ENT.Size)
+        Assert.Equal(ENT.Size.Width, ENT.Cells.TableSize(False).Width)
+        Assert.True(blnChosen)
         f.Close()
     End Sub
 
