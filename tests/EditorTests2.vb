@@ -2,12 +2,13 @@ Imports PRJ_TsutiSakusei
 
 ' Issue 12 (part): the attendance record editor F_HensyuCom2, the style editor F_HensyuCom1, the
 ' certificate text templates F_HensyuCom6 and the home-contact editor F_HensyuCom5, each opened
-' from the designer with a new A4 layout; and what the base layout gives F_HensyuCom3/Com4/Gak3.
+' from the designer with a new A4 layout; and what the base layouts give F_HensyuCom3/Com4/Gak3, and
+' the editors of the elements that A4×3 and A3×1 share with other pages.
 Public Class EditorTests2
 
-    Private Function OpenDesigner() As F_TsutiSakusei
+    Private Function OpenDesigner(Optional ByVal paper As EnumPaperType = EnumPaperType.A4_4) As F_TsutiSakusei
         NewDataRoot()
-        Dim f As New F_TsutiSakusei With {.書式区分 = EnumSyoshikiKbn.AddNew, .用紙タイプ = EnumPaperType.A4_4, .学期制 = EnumGakisei.Gakki3}
+        Dim f As New F_TsutiSakusei With {.書式区分 = EnumSyoshikiKbn.AddNew, .用紙タイプ = paper, .学期制 = EnumGakisei.Gakki3}
         f.Show()
         Application.DoEvents()
         Return f
@@ -171,6 +172,29 @@ Public Class EditorTests2
         ENT.Cells.CalculateCellSize(ENT.Size)
         Assert.Equal(ENT.Size.Width, ENT.Cells.TableSize(False).Width)
         Assert.True(blnChosen)
+        f.Close()
+    End Sub
+
+    ' The A4×3 and A3×1 base layouts hold the elements that their pages share or leave hidden, so their
+    ' editors open: 生活 年組 and 読書冊数, 修了証 出欠, 認印 and 年組.
+    <Theory>
+    <InlineData(EnumPaperType.A4_3)>
+    <InlineData(EnumPaperType.A3_1)>
+    Public Sub SharedElementEditorsOpenOnOtherPapers(ByVal paper As EnumPaperType)
+        Dim f As F_TsutiSakusei = OpenDesigner(paper)
+        Dim lstShown As New List(Of String)
+        For Each t In {Tuple.Create(f.chkSeiJidoInfo, f.btnSeiHensyu10), Tuple.Create(f.chkSeiDokusyoSatsusu, f.btnSeiHensyu9),
+                       Tuple.Create(f.chkSyuSyukketsu, f.btnSyuHensyu5), Tuple.Create(f.chkSyuMitomein, f.btnSyuHensyu7), Tuple.Create(f.chkSyuJidoInfo, f.btnSyuHensyu8)}
+            f.tcrShoshiki.SelectedIndex = If(t.Item1.Name.StartsWith("chkSei"), 2, 3)
+            t.Item1.Checked = True
+            WhenShown(Of TsutiSubForm)(Sub(d)
+                                           lstShown.Add(d.GetType.Name)
+                                           d.Close()
+                                       End Sub)
+            t.Item2.PerformClick()
+        Next
+        Assert.True(AllDone)
+        Assert.Equal({"F_HensyuCom4", "F_HensyuSei6", "F_HensyuCom2", "F_HensyuCom3", "F_HensyuCom4"}, lstShown)
         f.Close()
     End Sub
 
