@@ -88,6 +88,8 @@ Public Class TsutiTokuGakuDetailGaki
         Hyoji = prmDAT.Hyoji
         GakkiMei = prmDAT.GakkiMei
 
+        RowCount = prmDAT.RowCount
+
         RowHeight1 = prmDAT.RowHeight1
         RowHeight2 = prmDAT.RowHeight2
         RowHeight3 = prmDAT.RowHeight3
@@ -101,6 +103,8 @@ Public Class TsutiTokuGakuDetailGaki
         RowHeight11 = prmDAT.RowHeight11
         RowHeight12 = prmDAT.RowHeight12
         RowHeight13 = prmDAT.RowHeight13
+        RowHeight14 = prmDAT.RowHeight14
+        RowHeight15 = prmDAT.RowHeight15
 
     End Sub
 
@@ -127,8 +131,8 @@ Public Class TsutiTokuGakuDetailGaki
         XML.WriteProperty(prmParent, "RowHeight11", RowHeight11, -1)
         XML.WriteProperty(prmParent, "RowHeight12", RowHeight12, -1)
         XML.WriteProperty(prmParent, "RowHeight13", RowHeight13, -1)
-        XML.WriteProperty(prmParent, "RowHeight13", RowHeight14, -1)
-        XML.WriteProperty(prmParent, "RowHeight13", RowHeight15, -1)
+        XML.WriteProperty(prmParent, "RowHeight14", RowHeight14, -1)
+        XML.WriteProperty(prmParent, "RowHeight15", RowHeight15, -1)
 
     End Sub
 End Class
@@ -143,7 +147,9 @@ Public Class TsutiWaku
         MyBase.OnPaint(e)
         ' Drawn after the base paint so the blue frame lies over the label's text and background.
         ' The 4-pixel line is centred on the client rectangle's edges, so part of it is clipped.
-        e.Graphics.DrawRectangle(New Pen(Color.Blue, 4), Me.ClientRectangle)
+        Using p As New Pen(Color.Blue, 4)
+            e.Graphics.DrawRectangle(p, Me.ClientRectangle)
+        End Using
     End Sub
 End Class
 
