@@ -69,8 +69,8 @@ Partial Public Class Entity
                 DrawTategaki(gr, prmText, prmFont, Brushes.Black, New Rectangle(0, 0, prmRect.Width, prmRect.Height), fm)
             End Using
 
-            For y As Integer = 0 To prmRect.Height - (intMaxY - intMinY)
-                For x As Integer = 0 To prmRect.Width - (intMaxX - intMinX)
+            For y As Integer = 0 To prmRect.Height - (intMaxY - intMinY) - 1
+                For x As Integer = 0 To prmRect.Width - (intMaxX - intMinX) - 1
                     If BitmapMatching(b, bmp, x, y, intMinX, intMinY, intMaxX, intMaxY) Then
                         lstPoint.Add(New Point(x, y))
                     End If
@@ -154,7 +154,7 @@ Partial Public Class Entity
         ' sngH. The size never goes below 0.2.
         If prmFontControl Then
             sngFontSize = objFont.Size * 2.0F
-            objFont = New Font(objFont.Name, sngFontSize, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont)
+            ReplaceFontSize(objFont, sngFontSize)
             Do While True
                 sizeA = g.MeasureString("あ", objFont, CInt(sngW), Fm)
                 rect = New Rectangle(r.Left, r.Top, CInt(sngW - sizeA.Width * sngMargin), CInt(sngH))
@@ -162,18 +162,18 @@ Partial Public Class Entity
                 If Math.Floor(sizeText.Height) > sngH Then
                     sngFontSize -= 0.1F
                     If sngFontSize < 0.2F Then
-                        objFont = New Font(objFont.Name, 0.2F, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont)
+                        ReplaceFontSize(objFont, 0.2F)
                         Exit Do
                     End If
-                    objFont = New Font(objFont.Name, sngFontSize, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont)
+                    ReplaceFontSize(objFont, sngFontSize)
                 Else
                     Exit Do
                 End If
             Loop
             If sngFontSize < 0.2F Then
-                objFont = New Font(objFont.Name, 0.2F, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont)
+                ReplaceFontSize(objFont, 0.2F)
             Else
-                objFont = New Font(objFont.Name, sngFontSize, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont)
+                ReplaceFontSize(objFont, sngFontSize)
             End If
         End If
 
@@ -231,9 +231,17 @@ Partial Public Class Entity
 
         ' The font is divided back by the scale, so text measured at a quarter size is drawn four
         ' times larger.
-        g.DrawString(strResult, New Font(objFont.Name, objFont.Size / sngRitu, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont), Brushes.Black, r, Fm)
+        Using objDrawFont As New Font(objFont.Name, objFont.Size / sngRitu, objFont.Style, GraphicsUnit.Pixel, objFont.GdiCharSet, objFont.GdiVerticalFont)
+            g.DrawString(strResult, objDrawFont, Brushes.Black, r, Fm)
+        End Using
         Return objFont.SizeInPoints / sngRitu
     End Function
+
+    Private Shared Sub ReplaceFontSize(ByRef prmFont As Font, sngSize As Single)
+        Dim objOld As Font = prmFont
+        prmFont = New Font(objOld.Name, sngSize, objOld.Style, GraphicsUnit.Pixel, objOld.GdiCharSet, objOld.GdiVerticalFont)
+        objOld.Dispose()
+    End Sub
 
     Private Sub DrawLabel(g As Graphics, prmOffset As Point, intRatio As Integer)
         ' The text area is 2 px larger than the frame drawn at 224.
@@ -272,6 +280,7 @@ Partial Public Class Entity
             g.DrawRectangle(Pens.Gray, rect)
             g.DrawString("リンク", objFont, Brushes.Gray, rect.Left + 8, rect.Top + 8)
             g.DrawString("画像", objFont, Brushes.Gray, rect.Left + 8, rect.Top + 32)
+            objFont.Dispose()
         Else
             strFile = mdlGlobals.G_Manager.GetLinkImage()
             If String.IsNullOrEmpty(strFile) Then
@@ -355,6 +364,7 @@ Partial Public Class Entity
             objPath.AddLine(intLeft, intBottom - 8, intLeft, intTop + 8)
             objPath.CloseFigure()
             g.DrawPath(objPen, objPath)
+            objPath.Dispose()
         End Using
     End Sub
 
