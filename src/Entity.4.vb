@@ -403,8 +403,7 @@ Partial Public Class Entity
                     ExcelDrawLabel(clsExcel, prmRect)
                 Case 図形タイプ.表
                     ExcelDrawTable(clsExcel, Location)
-                Case 図形タイプ.ノーマル四角
-                Case 図形タイプ.楕円
+                Case 図形タイプ.ノーマル四角, 図形タイプ.楕円
                     ExcelDrawKeisen(clsExcel, prmRect, KeisenType)
                 Case 図形タイプ.斜線
                     ExcelDrawKeisen(clsExcel, prmRect, New TsutiKeisenType(EnumLineWeight.Normal))
