@@ -106,6 +106,9 @@ Partial Public Class Entity
 
                 End Using
 
+                monokiFont.Dispose()
+                monokiFormat.Dispose()
+
             End If
 
         Else
