@@ -325,6 +325,9 @@ Partial Public Class Entity
             Me.RowEditForm.Clear()
             Me.ColEditForm.Clear()
             Me.ColPriority.Clear()
+            Me.ColAddition.Clear()
+            Me.RowVisibleProperty.Clear()
+            Me.ColVisibleProperty.Clear()
             _RowVisible.Clear()
             _ColVisible.Clear()
 
