@@ -35,6 +35,8 @@ Partial Public Class Entity
                 ' body-measurement value, not the cell text.
                 Dim SfSize As SizeF = g.MeasureString(mdlCommon.GetShintaiSokuteiString(prmCell.ValueInfo.Field), cellFont, prmCell.CellRect.Size, Sf)
                 Dim intW_Str As Integer = Math.Ceiling(SfSize.Width)
+                cellFont.Dispose()
+                Sf.Dispose()
 
                 '表示枠の幅に文字列が収まっていれば中央揃えで表示
                 If intW_Str < prmCell.CellRect.Width - Me.Entity.Padding.Horizontal Then
@@ -141,6 +143,8 @@ Partial Public Class Entity
                                         Sf.FormatFlags = StringFormatFlags.MeasureTrailingSpaces
                                         Dim SfSize As SizeF = gra.MeasureString(mdlCommon.GetShintaiSokuteiString(inf.ValueInfo.Field), cellFont, inf.CellRect.Size, Sf)
                                         Dim intW_Str As Integer = Math.Ceiling(SfSize.Width)
+                                        cellFont.Dispose()
+                                        Sf.Dispose()
 
                                         ' Narrows the drawn rect to the text width plus half the
                                         ' unused padded width, so text aligned to its right edge
