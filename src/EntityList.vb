@@ -79,6 +79,7 @@ Public Class EntityList
         g.DrawLine(p, width, (cHeight - 28 - 17) * 2 + prmOffset.Y, width, (cHeight - 23 - 17) * 2 + prmOffset.Y)
         g.DrawLine(p, width2, 8 + prmOffset.Y, width2, 18 + prmOffset.Y)
         g.DrawLine(p, width2, (cHeight - 28 - 17) * 2 + prmOffset.Y, width2, (cHeight - 23 - 17) * 2 + prmOffset.Y)
+        p.Dispose()
     End Sub
 
     Public Sub SetOrderNo(intNen As Integer)
