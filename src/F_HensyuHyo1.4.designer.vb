@@ -155,6 +155,7 @@ Partial Class F_HensyuHyo1
         Me.chkHyoYearTargetKeisen2.UseVisualStyleBackColor = True
         Me.chkHyoYearTargetKeisen2.図形プロパティ = "YearTarget.Keisen"
         Me.chkHyoYearTargetKeisen2.図形名 = "表紙_目標"
+        Me.chkHyoYearTargetKeisen2.学年 = 2
         Me.chkHyoYearTargetKeisen2.関連コントロール1 = Me.btnHyoYearTargetStyle2
         '
         'chkHyoYearTarget2
