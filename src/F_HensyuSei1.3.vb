@@ -267,14 +267,13 @@ Partial Public Class F_HensyuSei1
         SetGakiDrawText(lblSeiGakkiNow, rdbGakkiDraw1.Checked, rdbGakkiDraw2.Checked, rdbGakkiDraw3.Checked)
 
         If rdbGakkiDraw1.Checked Then
-            ' Writes to the page for G_Gakunen, not to the grade picked in cmbSeiNen.
-            G_Page.Item(G_Gakunen).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.全学期
+            G_Page.Item(cmbSeiNen.SelectedIndex + 1).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.全学期
         ElseIf rdbGakkiDraw2.Checked Then
-            G_Page.Item(G_Gakunen).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.当該学期まで
+            G_Page.Item(cmbSeiNen.SelectedIndex + 1).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.当該学期まで
         Else
             ' Any state where neither of the first two buttons is checked falls to the split-terms
             ' type.
-            G_Page.Item(G_Gakunen).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.学期を１と２３に分ける
+            G_Page.Item(cmbSeiNen.SelectedIndex + 1).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.学期を１と２３に分ける
         End If
 
         UpdateEntity(False, G_Gakunen, False, 3, "生活_学校生活のようす", True)

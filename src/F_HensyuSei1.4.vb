@@ -253,7 +253,7 @@ Partial Public Class F_HensyuSei1
                 rdbGakkiDraw3.Visible = True
                 chkSeiGakkiNow.Visible = False
 
-                With G_Page(G_Gakunen).SEIKATSU.SeikatsuYosu.HeaderKihon
+                With G_Page(cmbSeiNen.SelectedIndex + 1).SEIKATSU.SeikatsuYosu.HeaderKihon
                     ' If the stored type matches none of the cases, the radio buttons keep their
                     ' previous state.
                     Select Case .GakkiDrawType
