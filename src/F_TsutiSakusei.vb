@@ -13,7 +13,9 @@ Partial Public Class F_TsutiSakusei
 		' and the second picture is then hidden. The header ends up as one image.
 		Using g As Graphics = Graphics.FromImage(Me.ComHimaPicture1.BackgroundImage)
 			g.DrawImage(Me.ComHimaPicture2.BackgroundImage, Me.ComHimaPicture2.Location)
-			g.DrawString(Me.Title, New System.Drawing.Font("メイリオ", 18, FontStyle.Bold), New SolidBrush(Color.White), 50, 10)
+			Using titleFont As New System.Drawing.Font("メイリオ", 18, FontStyle.Bold), titleBrush As New SolidBrush(Color.White)
+				g.DrawString(Me.Title, titleFont, titleBrush, 50, 10)
+			End Using
 		End Using
 
 		Me.ComHimaPicture2.Visible = False
