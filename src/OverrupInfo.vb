@@ -21,7 +21,7 @@ Public Class OverrupList
         If prmInfo.Entity2 IsNot Nothing Then
             For Each Ovpd In Me
                 ' Overlaps match on entity identity and both cell positions. Single items match on
-                ' Entity1 alone, against any stored item.
+                ' Entity1, against stored single items only.
                 If (Ovpd.Entity1 Is prmInfo.Entity1 AndAlso Ovpd.Entity2 Is prmInfo.Entity2) Then
                     If Ovpd.Row1 = prmInfo.Row1 AndAlso Ovpd.Col1 = prmInfo.Col1 AndAlso Ovpd.Row2 = prmInfo.Row2 AndAlso Ovpd.Col2 = prmInfo.Col2 Then
                         If Ovpd.Gaki.Contains(intGaki) = False Then Ovpd.Gaki.Add(intGaki)
@@ -32,7 +32,7 @@ Public Class OverrupList
             Next
         Else
             For Each Info In Me
-                If Info.Entity1 Is prmInfo.Entity1 Then
+                If Info.Entity1 Is prmInfo.Entity1 AndAlso Info.Entity2 Is Nothing Then
                     If Info.Gaki.Contains(intGaki) = False Then Info.Gaki.Add(intGaki)
                     blnFind = True
                     Exit For
