@@ -71,6 +71,7 @@ Public Class TsuhiLabel
         TitleKeisenType = New TsutiKeisenType(prmDAT.TitleKeisenType)
         Keisen = prmDAT.Keisen
         KeisenType = New TsutiKeisenType(prmDAT.KeisenType)
+        KintoWarituke = prmDAT.KintoWarituke
 
     End Sub
 
