@@ -26,7 +26,9 @@ Public Class TsuikaTextCell
     Public Overrides Sub PaintCell(g As System.Drawing.Graphics, r As System.Drawing.Rectangle, appearance As FarPoint.Win.Spread.Appearance, value As Object, isSelected As Boolean, isLocked As Boolean, zoomFactor As Single)
         Dim sf As System.Drawing.StringFormat = GetStringFormat(appearance)
 
-        g.FillRectangle(New System.Drawing.SolidBrush(appearance.BackColor), r)
+        Using backBrush As New System.Drawing.SolidBrush(appearance.BackColor)
+            g.FillRectangle(backBrush, r)
+        End Using
 
         ' Divided by the zoom because ScaleTransform below multiplies it back. For example, a
         ' 200x40 cell at zoom 2 becomes 100x20, which covers the same 200x40 pixels once scaled.
@@ -37,13 +39,16 @@ Public Class TsuikaTextCell
             g.ScaleTransform(zoomFactor, zoomFactor)
 
             If Not (HKintoWarituke <> -1 OrElse VKintoWarituke <> -1) Then
-                g.DrawString(value.ToString(), appearance.Font, New System.Drawing.SolidBrush(appearance.ForeColor), rectZoom, sf)
+                Using foreBrush As New System.Drawing.SolidBrush(appearance.ForeColor)
+                    g.DrawString(value.ToString(), appearance.Font, foreBrush, rectZoom, sf)
+                End Using
             Else
                 Entity.DrawKintoWarituke(g, appearance.Font, value.ToString(), rectZoom, sf, HKintoWarituke, VKintoWarituke)
             End If
 
             g.ResetTransform()
         End If
+        sf.Dispose()
 
         ' Borders are drawn even when the value is Nothing.
         DrawKeisen(g, r)
