@@ -49,10 +49,12 @@ Public Class TsutiCheckBox
             Return _OnImage
         End Get
         Set(ByVal value As System.Drawing.Bitmap)
-            If _OnImage IsNot Nothing Then _OnImage.Dispose()
             ' A copy is stored, so the caller keeps ownership of the bitmap it passed and this
             ' control disposes only its own copy.
-            _OnImage = New System.Drawing.Bitmap(value)
+            Dim wkNewImage As System.Drawing.Bitmap = Nothing
+            If value IsNot Nothing Then wkNewImage = New System.Drawing.Bitmap(value)
+            If _OnImage IsNot Nothing Then _OnImage.Dispose()
+            _OnImage = wkNewImage
 
             ' Nothing is drawn until both images are set.
             SetBackgroundImage()
@@ -65,8 +67,10 @@ Public Class TsutiCheckBox
             Return _OffImage
         End Get
         Set(ByVal value As System.Drawing.Bitmap)
+            Dim wkNewImage As System.Drawing.Bitmap = Nothing
+            If value IsNot Nothing Then wkNewImage = New System.Drawing.Bitmap(value)
             If _OffImage IsNot Nothing Then _OffImage.Dispose()
-            _OffImage = New System.Drawing.Bitmap(value)
+            _OffImage = wkNewImage
 
             SetBackgroundImage()
         End Set
@@ -400,6 +404,7 @@ Public Class TsutiCheckBox
 
     Private Sub SetBackgroundImage()
         If _OnImage Is Nothing OrElse _OffImage Is Nothing Then Exit Sub
+        If Me.Size.Width <= 0 OrElse Me.Size.Height <= 0 Then Exit Sub
 
         ' The replaced Image is disposed here, so the same image must not be shared with another
         ' control.
