@@ -87,14 +87,15 @@ Public Class TsutiFontCombo
     Public Sub SetComboBox()
         ' Clears first so repeated calls do not duplicate names. Families without a Regular style
         ' are left out.
-        Dim fcColls As New System.Drawing.Text.InstalledFontCollection
+        Using fcColls As New System.Drawing.Text.InstalledFontCollection
 
-        Me.Items.Clear()
-        For Each fc As FontFamily In fcColls.Families
-            If fc.IsStyleAvailable(FontStyle.Regular) = True Then
-                Me.Items.Add(fc.Name)
-            End If
-        Next
+            Me.Items.Clear()
+            For Each fc As FontFamily In fcColls.Families
+                If fc.IsStyleAvailable(FontStyle.Regular) = True Then
+                    Me.Items.Add(fc.Name)
+                End If
+            Next
+        End Using
     End Sub
 
     ''' <summary>
