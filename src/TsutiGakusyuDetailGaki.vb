@@ -54,6 +54,10 @@ Public Class TsutiGakusyuDetailGaki
         Next
         Me.Retsu2Type = prmDAT.Retsu2Type
         Me.GakkiMei = prmDAT.GakkiMei
+        Me.HyokaSetsumei = prmDAT.HyokaSetsumei
+        Me.HyokaSetsumeiUmu = prmDAT.HyokaSetsumeiUmu
+        Me.HyokaSetsumeiFontSize = prmDAT.HyokaSetsumeiFontSize
+        Me.HyokaSetsumeiTextAlign = prmDAT.HyokaSetsumeiTextAlign
         Me.Dankai = prmDAT.Dankai
     End Sub
 
