@@ -48,7 +48,7 @@ Public Class TsutiPages
 
                     'To redice the height of label mikata in kyouyou_syureisyou
                     If G_System.SYSTEM.PaperType = EnumPaperType.A3_1 Then
-                        If G_Page(intPage).SYURYOSYO.Pattern = EnumPattern.A OrElse G_Page(G_Gakunen).SYURYOSYO.Pattern = EnumPattern.C Then
+                        If G_Page(intPage).SYURYOSYO.Pattern = EnumPattern.A OrElse G_Page(intPage).SYURYOSYO.Pattern = EnumPattern.C Then
                             G_Page(intPage).SYURYOSYO.Mikata.FontSize = 10.0!
                         End If
                     End If
