@@ -15,8 +15,10 @@ Partial Public Class TsutiPanel
         Set(ByVal value As Panel)
             _BackgroundPanel = value
             ' The background panel's location and size at assignment time become its baseline.
-            _InitialBackgroundLocation = _BackgroundPanel.Location
-            _InitialBackgroundSize = _BackgroundPanel.Size
+            If Not _BackgroundPanel Is Nothing Then
+                _InitialBackgroundLocation = _BackgroundPanel.Location
+                _InitialBackgroundSize = _BackgroundPanel.Size
+            End If
         End Set
     End Property
     Private WithEvents _Entity1 As Entity
