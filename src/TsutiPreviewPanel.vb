@@ -186,6 +186,7 @@ Public Class TsutiPreviewPanel
 
         If _GridIamge Is Nothing Then DrawGrid(False)
 
+        If Not _DrawImage Is Nothing Then _DrawImage.Dispose()
         _DrawImage = New Bitmap(Me.Width * ZoomSize, Me.Height * ZoomSize)
         Dim r As New Rectangle(0, 0, _DrawImage.Size.Width, _DrawImage.Size.Height)
         Using g As Graphics = Graphics.FromImage(_DrawImage)
@@ -772,6 +773,7 @@ Public Class TsutiPreviewPanel
             For Each si As SelectedInfo In Me
                 Dim temp As Point = Preview.LocationHosei(New Point(si.Entity.Location.X + dltX, si.Entity.Location.Y + dltY), si.Entity.Size)
                 si.Entity.Location = temp
+                si.UpdateEntityLocation()
             Next
             Return True
         End Function
