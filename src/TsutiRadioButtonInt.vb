@@ -291,8 +291,11 @@ Public Class TsutiRadioButtonInt
             End If
             Dim newObj As Object
 
-            ' _ValueType is set only by SetInitialValue, so that must have read the property
-            ' first. For an enum type, TRUE値 3 is parsed as Enum.Parse(type, "3").
+            ' _ValueType is set only by SetInitialValue; until that has read the property, nothing
+            ' is written. For an enum type, TRUE値 3 is parsed as Enum.Parse(type, "3").
+            If _ValueType Is Nothing Then
+                Exit Sub
+            End If
             If _ValueType.Name = "Int32" Then
                 newObj = _TrueValue
             Else
