@@ -386,7 +386,7 @@ Public Class TsutiTsuikaNen
             For Each objTui As TsutiTsuikaDetail In Me(intNen).TsuikaDetail
                 ' Only table entities are checked; cells with DataId 34 or 30–33 lose their link,
                 ' and all other cells are kept.
-                If objTui.ENT.EntityType = Entity.図形タイプ.表 Then
+                If objTui.ENT IsNot Nothing AndAlso objTui.ENT.EntityType = Entity.図形タイプ.表 Then
                     Dim objValueInfo As TsutiValueInfo
                     For intRow As Integer = 0 To objTui.ENT.Cells.Rows - 1
                         For intCol As Integer = 0 To objTui.ENT.Cells.Cols - 1
