@@ -124,6 +124,7 @@ Public Class TsutiSyuBunsyo
 
         Me.WakuLine = prmDAT.WakuLine
         Me.WakuLineUmu = prmDAT.WakuLineUmu
+        Me.WakuImage = prmDAT.WakuImage
         Me.WakuImageFileName = prmDAT.WakuImageFileName
         Me.WakuImageUmu = prmDAT.WakuImageUmu
 
