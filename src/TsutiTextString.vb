@@ -27,7 +27,9 @@ Public Class TsutiTextString
                 ' The size is one pixel smaller so the right and bottom edges fall inside the
                 ' control, e.g. a 100x20 area gives a 99x19 rectangle.
                 Dim rectBorder As Rectangle = New Rectangle(Me.DisplayRectangle.Location, New Size(Me.DisplayRectangle.Width - 1, Me.DisplayRectangle.Height - 1))
-                gr.DrawRectangle(New Pen(Color.Gray), rectBorder)
+                Using borderPen As New Pen(Color.Gray)
+                    gr.DrawRectangle(borderPen, rectBorder)
+                End Using
             End Using
         End If
     End Sub
