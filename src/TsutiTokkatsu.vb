@@ -52,6 +52,9 @@ Public Partial Class TsutiTokkatsu
         TenkaiHoko = prmDAT.TenkaiHoko
         GakkiHyoji = prmDAT.GakkiHyoji
         MidashiHyoji = prmDAT.MidashiHyoji
+        HyokaHyoji = prmDAT.HyokaHyoji
+        NaiyoTextAlign = prmDAT.NaiyoTextAlign
+        NaiyoHyoji = prmDAT.NaiyoHyoji
 
         ColumnWidth = prmDAT.ColumnWidth
         ColumnWidth_Hyoka = prmDAT.ColumnWidth_Hyoka
