@@ -222,10 +222,10 @@ Public Class TsutiTsuika
     '''　【戻値】　：　なし
     ''---------------------------------------------------------------------------------------------
     Public Sub DeleteAll(intPageNo As Integer)
-        ' Items are only hidden here. They are removed from the list on the next WriteXML. Every
-        ' item on the page must already have an entity, or ENT.Visible fails.
+        ' Items are only hidden here. They are removed from the list on the next WriteXML. Items
+        ' on the page without an entity are skipped.
         For intCTL As Integer = Me.TsuikaDetail.Count - 1 To 0 Step -1
-            If Not Me.TsuikaDetail(intCTL).Page = intPageNo Then Continue For
+            If Not Me.TsuikaDetail(intCTL).Page = intPageNo OrElse Me.TsuikaDetail(intCTL).ENT Is Nothing Then Continue For
             Me.TsuikaDetail(intCTL).ENT.Visible = False
         Next
     End Sub
