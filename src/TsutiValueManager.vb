@@ -1178,9 +1178,12 @@ Public Class TsutiValueManager
                     End If
                 ElseIf prmInfo.SumType = TsutiValueInfo.EnumSumType.範囲指定なし Then
                     ' Without a range only the field's own term is totalled. A field term of 0
-                    ' makes the loop look up term 0 only.
+                    ' means the current term G_Gaki.
                     intMonthFrom = prmInfo.Gaki
-                    intMonthTo = prmInfo.Gaki
+                    If intMonthFrom = 0 Then
+                        intMonthFrom = G_Gaki
+                    End If
+                    intMonthTo = intMonthFrom
                 ElseIf prmInfo.SumType = TsutiValueInfo.EnumSumType.年間 Then
                     If G_ExecuteType = EnumExecuteType.通知表 Then
                         intMonthTo = G_Gaki
