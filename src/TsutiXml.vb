@@ -195,6 +195,7 @@ Public Class TsutiXml
 
         ' Recursing into each child element means a nested element with the same name as strTag is
         ' closed by its own call, and only the outer end tag stops this loop.
+        If rd.IsEmptyElement Then Exit Sub
         While rd.Read()
             If rd.NodeType = XmlNodeType.EndElement Then
                 If rd.Name = strTag Then Exit While
@@ -280,6 +281,11 @@ Public Class TsutiXml
             Dim pi As Reflection.PropertyInfo = objField.GetType.GetProperty("Item", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly)
             If pi Is Nothing Then pi = objField.GetType.GetProperty("Item")
             objField = pi.GetValue(objField, New Object() {intIndex})
+        End If
+
+        If rd.IsEmptyElement Then
+            SetProperty(objField, intIndex, strTag, target, String.Empty)
+            Return
         End If
 
         Try
