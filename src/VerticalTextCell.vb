@@ -69,6 +69,7 @@ Public Class VerticalTextCell
         End If
         brsBack.Dispose()
         brsFore.Dispose()
+        sfFormat.Dispose()
         ' By this point the transform has been reset, so the borders use the unscaled cell
         ' rectangle r.
         DrawKeisen(g, r)
