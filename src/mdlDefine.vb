@@ -1,11 +1,7 @@
 Public Module mdlDefine
 
     Public Const C_GridSize As Integer = 8
-    ''' <summary>
-    ''' A ReadOnly module field can be assigned only in its declaration or in the module's
-    ''' constructor; otherwise it keeps the default Color.
-    ''' </summary>
-    Public ReadOnly C_GridColor As Color
+    Public ReadOnly C_GridColor As Color = Color.LightGray
 
     Public Enum EnumGakisei
         Gakki3
