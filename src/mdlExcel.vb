@@ -237,8 +237,10 @@ Public Module mdlExcel
                             Throw
                         Finally
                             '2015/02/03 (TNo.559)続けて印刷を行うと、２つめ以降のブックが書式通りに印字されない(エクセル起動数が2個以上の場合は印刷しない場合がある)
-                            objBooks.Item(1).Save()
-                            objBooks.Item(1).Close()
+                            If objBooks.Count > 0 Then
+                                objBooks.Item(1).Save()
+                                objBooks.Item(1).Close()
+                            End If
                         End Try
 
                     Next
@@ -295,9 +297,12 @@ Public Module mdlExcel
 
             objProgress.Message = String.Empty
 
-            objProgress.MaximumValue = lstJido.Count * lstPage.Count * 2
+            objProgress.MaximumValue = lstJido.Count * lstPage.Count
 
             objProgress.Show(objForm)
+
+            Dim oExcel As ComExcel = Nothing
+            Dim blnOpen As Boolean = False
 
             Try
 
@@ -308,7 +313,7 @@ Public Module mdlExcel
                 Dim pageLst As New List(Of Integer)
 
                 'Excelシートを開く
-                Dim oExcel As New ComExcel
+                oExcel = New ComExcel
                 ' The three lists are handed over as AppParams and filled in step in the loop
                 ' below. UpdateWorkbook reads them by the same index, so they must always stay the
                 ' same length.
@@ -316,6 +321,7 @@ Public Module mdlExcel
 
                 oExcel.AppParams = New Object() {jdLst, sheetLst, pageLst}
                 oExcel.OpenBook(strSavePath, "")
+                blnOpen = True
 
                 For Each jido As JD_BASE In lstJido
 
@@ -373,9 +379,14 @@ Public Module mdlExcel
                     Case EnumPaperType.A3_1
                         oExcel.DeleteSheet(0, 1)
                 End Select
+                blnOpen = False
                 oExcel.CloseBook(True)
                 RemoveHandler oExcel.UpdateWorkbook, AddressOf UpdateWorkbook
             Catch ex As Exception
+                If oExcel IsNot Nothing Then
+                    RemoveHandler oExcel.UpdateWorkbook, AddressOf UpdateWorkbook
+                    If blnOpen Then oExcel.CloseBook(False)
+                End If
                 Throw
             End Try
 

@@ -27,6 +27,11 @@ Namespace Microsoft.Office.Interop.Excel
         Public Function Item(Index As Integer) As Workbook
             Return Books(Index - 1)
         End Function
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Books.Count
+            End Get
+        End Property
         Public Sub Close()
             Books.Clear()
         End Sub
