@@ -240,6 +240,7 @@ Partial Public Class Entity
             Next
 
         End If
+        fm.Dispose()
     End Sub
 
     Public Shared Sub DrawKintoWarituke(g As Graphics, prmFont As Font, prmText As String, prmRect As System.Drawing.Rectangle, _
@@ -376,6 +377,7 @@ Partial Public Class Entity
             Next
 
             g.Clip = rgn
+            cf.Dispose()
 
         Else
 
@@ -473,6 +475,7 @@ Partial Public Class Entity
                             strVertical.FormatFlags = StringFormatFlags.DirectionVertical Or StringFormatFlags.DirectionRightToLeft
                             Dim rect As New Rectangle(x, intDrawY, szf1.Width, szf1.Height)
                             DrawTategaki(g, strLine.Substring(j1, 1), prmFont, Brushes.Black, rect, strVertical)
+                            strVertical.Dispose()
                             intBaseY += (intBonus + al(j1).Height)
                             If intBonusReminder > 0 Then
                                 intBaseY += 1
@@ -489,6 +492,7 @@ Partial Public Class Entity
             Next
 
             g.Clip = rgn
+            cf.Dispose()
 
         End If
 
@@ -597,6 +601,7 @@ Partial Public Class Entity
                 End If
             Next
             lst.Add(strLine)
+            fm.Dispose()
 
         End If
 
