@@ -14,7 +14,10 @@ Public Class CommonTests
         LoadBaseLayout()
         G_Page(2).HYOSHI.Gako.Text = "青空小学校"
         SaveSyoshiki("保存書式", False)
-        Assert.True(ModelTests.Load(IO.Path.Combine(Path.P_XmlPass, "保存書式.xml")))
+        Dim file As String = IO.Path.Combine(Path.P_XmlPass, "保存書式.xml")
+        ' Empty values written the short way, <X />, as other XML tools write them.
+        IO.File.WriteAllText(file, Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(file), "<(\w+)( index=""\d+"")?>\s*</\1>", "<$1$2 />"))
+        Assert.True(ModelTests.Load(file))
         Assert.Equal("保存書式", G_System.SYSTEM.TsutiName)
         Assert.Equal("青空小学校", G_Page(2).HYOSHI.Gako.Text)
         Assert.Equal("○○市立○○小学校", G_Page(1).HYOSHI.Gako.Text)

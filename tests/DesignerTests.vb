@@ -270,9 +270,10 @@ Public Class DesignerTests
     End Sub
 
     ' 書式のコピー from grade 1 to grade 2, the cover only, by the button that click picks.
-    Private Sub CopyCover(ByVal d As F_TsutiSakusei, ByVal click As Func(Of F_SyoshikiCopy, Button))
+    Private Sub CopyCover(ByVal d As F_TsutiSakusei, ByVal click As Func(Of F_SyoshikiCopy, Button), Optional ByVal learning As Boolean = False)
         WhenShown(Of F_SyoshikiCopy)(Sub(f)
                                          f.chkHyoshi.Checked = True
+                                         f.chkGakusyu.Checked = learning
                                          f.BeginInvoke(New Action(AddressOf click(f).PerformClick))
                                      End Sub)
         Answer(DialogResult.Yes)
@@ -288,9 +289,11 @@ Public Class DesignerTests
         d.txtHyoGako.Text = "青空小学校"
         Raise(d.txtHyoGako, "OnValidating", New ComponentModel.CancelEventArgs)
         G_Entities(1).Find("表紙_学校名").Location = New Point(64, 400)
-        CopyCover(d, Function(f) f.btnOK)
+        G_Page(1).GAKUSYU.GakusyuYosu.DetailGakki(1).HyokaSetsumei = "Ａ：よくできる"
+        CopyCover(d, Function(f) f.btnOK, True)
         Assert.Equal("青空小学校", G_Page(2).HYOSHI.Gako.Text)
         Assert.Equal(New Point(64, 400), G_Entities(2).Find("表紙_学校名").Location)
+        Assert.Equal("Ａ：よくできる", G_Page(2).GAKUSYU.GakusyuYosu.DetailGakki(1).HyokaSetsumei)
         Assert.NotEqual("青空小学校", G_Page(3).HYOSHI.Gako.Text)
         d.Close()
     End Sub

@@ -176,6 +176,28 @@ Public Class EditorTests1
     End Sub
 
     <Fact>
+    Public Sub Sei1TermsDrawnOfAnotherGradeAreThatGrades()
+        Dim f As F_TsutiSakusei = OpenDesigner(3)
+        G_Page(1).SEIKATSU.Report = EnumReport.Nenkan
+        G_Page(2).SEIKATSU.Report = EnumReport.Nenkan
+        G_Page(1).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.全学期
+        G_Page(2).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType = EnumGakkiDrawType.当該学期まで
+        Dim shown As Boolean = False
+        WhenShown(Of F_HensyuSei1)(Sub(d)
+                                       d.cmbSeiNen.SelectedIndex = 1
+                                       shown = d.rdbGakkiDraw2.Checked
+                                       d.rdbGakkiDraw3.Checked = True
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnSeiHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.True(shown)
+        Assert.Equal(EnumGakkiDrawType.学期を１と２３に分ける, G_Page(2).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType)
+        Assert.Equal(EnumGakkiDrawType.全学期, G_Page(1).SEIKATSU.SeikatsuYosu.HeaderKihon.GakkiDrawType)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Sei6TitleShowsInPreview()
         Dim f As F_TsutiSakusei = OpenDesigner(3)
         f.chkSeiDokusyoSatsusu.Checked = True

@@ -78,6 +78,21 @@ Public Class EditorTests2
     End Sub
 
     <Fact>
+    Public Sub Hyo1TargetLineOfTheSecondGradeGoesToThatGrade()
+        Dim f As F_TsutiSakusei = OpenDesigner()
+        Dim line As Boolean = G_Page(1).HYOSHI.YearTarget.Keisen
+        WhenShown(Of F_HensyuHyo1)(Sub(h)
+                                       h.chkHyoYearTargetKeisen2.Checked = Not line
+                                       h.btnClose.PerformClick()
+                                   End Sub)
+        f.btnHyoHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.Equal(Not line, G_Page(2).HYOSHI.YearTarget.Keisen)
+        Assert.Equal(line, G_Page(1).HYOSHI.YearTarget.Keisen)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Com1BottomLineGoesToThePageAndThePreview()
         Dim f As F_TsutiSakusei = OpenDesigner()
         OpenGakoStyle(Sub(d)
