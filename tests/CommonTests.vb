@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 8: layout files (save, backup, import) and the rebuild of a preview item (mdlCommon).
+' Layout files (save, backup, import) and the rebuild of a preview item (mdlCommon).
 Public Class CommonTests
 
     Private Shared Sub LoadBaseLayout()

@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 5: the start-up loads each grade's and term's default items from the defaults DB (LoadDefault).
+' The start-up loads each grade's and term's default items from the defaults DB (LoadDefault).
 Public Class DataTests
 
     ''' <summary>Runs SQL on the defaults DB; the first column of the rows it returns.</summary>

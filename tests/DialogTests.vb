@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 3: a ComHimaSubFormA dialog of the program (F_InsatsuBlank) driven through its OK and Close.
+' A ComHimaSubFormA dialog of the program (F_InsatsuBlank) driven through its OK and Close.
 Public Class DialogTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 12 (part): the attendance record editor F_HensyuCom2, the style editor F_HensyuCom1, the
+' The attendance record editor F_HensyuCom2, the style editor F_HensyuCom1, the
 ' certificate text templates F_HensyuCom6 and the home-contact editor F_HensyuCom5, each opened
 ' from the designer with a new A4 layout; and what the base layouts give F_HensyuCom3/Com4/Gak3, and
 ' the editors of the elements that A4×3 and A3×1 share with other pages.

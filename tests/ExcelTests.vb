@@ -1,7 +1,7 @@
 Imports PRJ_TsutiSakusei
 Imports NPOI.SS.UserModel
 
-' Issue 6: the school-life item list exported to Excel from F_HensyuSei1 (opened from the designer).
+' The school-life item list exported to Excel from F_HensyuSei1 (opened from the designer).
 Public Class ExcelTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 4: the school-life item editor (F_HensyuSei1) opened from the designer: its grid shows the
+' The school-life item editor (F_HensyuSei1) opened from the designer: its grid shows the
 ' program's items, and a check-box change by the user is saved.
 Public Class GridTests
 

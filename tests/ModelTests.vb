@@ -1,6 +1,6 @@
 Imports PRJ_TsutiSakusei
 
-' Issue 7: the layout model read from a base layout, written back by its WriteXML chain, and the
+' The layout model read from a base layout, written back by its WriteXML chain, and the
 ' preview items built from it.
 Public Class ModelTests
 
