@@ -791,11 +791,11 @@ Partial Class F_HensyuHyo1
         Me.txtHyoKochoFontSize.Spin = Spin79
         Me.txtHyoKochoFontSize.TabIndex = 2
         Me.txtHyoKochoFontSize.TagSave = True
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeNamesAndPupil()
+        InitializeGradeClassAndTarget()
+        InitializeYearTargets()
+        InitializeSchoolTarget()
+        InitializeSchoolNameAndTitle()
     End Sub
 
 End Class

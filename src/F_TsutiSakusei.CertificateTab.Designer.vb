@@ -1,7 +1,7 @@
 Partial Class F_TsutiSakusei
     Inherits TsutiMainForm
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeCertificateTab()
         Me.btnSyuHensyu3.ForeColor = System.Drawing.Color.White
         Me.btnSyuHensyu3.Location = New System.Drawing.Point(392, 8)
         Me.btnSyuHensyu3.Name = "btnSyuHensyu3"

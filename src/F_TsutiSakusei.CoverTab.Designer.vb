@@ -842,10 +842,10 @@ Partial Class F_TsutiSakusei
         Me.txtHyoNendo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtHyoNendo.Ellipsis = GrapeCity.Win.Input.Interop.EllipsisMode.None
         Me.txtHyoNendo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.0!)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeCoverItems()
+        InitializeLearningTab()
+        InitializeLifeTab()
+        InitializeCertificateTab()
+        InitializeMenuAndGradeList()
     End Sub
 End Class

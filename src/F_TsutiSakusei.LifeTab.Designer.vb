@@ -5,7 +5,7 @@ Partial Class F_TsutiSakusei
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeLifeTab()
         '
         'chkSeiMitomein
         '
