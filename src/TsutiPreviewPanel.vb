@@ -122,8 +122,8 @@ Public Class TsutiPreviewPanel
 
         If Not _GridIamge Is Nothing Then _GridIamge.Dispose()
         _GridIamge = New Bitmap(Me.Width * ZoomSize, Me.Height * ZoomSize)
-        For i As Integer = 8 To (Me.Width - 1) * ZoomSize Step 8
-            For j As Integer = 8 To (Me.Height - 1) * ZoomSize Step 8
+        For i As Integer = C_GridSize To (Me.Width - 1) * ZoomSize Step C_GridSize
+            For j As Integer = C_GridSize To (Me.Height - 1) * ZoomSize Step C_GridSize
                 _GridIamge.SetPixel(i, j, C_GridColor)
             Next
         Next
@@ -154,11 +154,11 @@ Public Class TsutiPreviewPanel
                 EV1 = Ly
             Next
             Dim EH2 As Integer = 0
-            For Lx As Integer = 8 To (Me.Width - 1) * ZoomSize Step 8
+            For Lx As Integer = C_GridSize To (Me.Width - 1) * ZoomSize Step C_GridSize
                 EH2 = Lx
             Next
             Dim EV2 As Integer = 0
-            For Ly As Integer = 8 To (Me.Height - 1) * ZoomSize Step 8
+            For Ly As Integer = C_GridSize To (Me.Height - 1) * ZoomSize Step C_GridSize
                 EV2 = Ly
             Next
             Using g As Graphics = Graphics.FromImage(_GridIamge)
@@ -398,13 +398,13 @@ Public Class TsutiPreviewPanel
                 e.KeyCode = Keys.Right) Then Exit Sub
         Select Case e.KeyCode
             Case Keys.Up
-                _SelectedList.Move(0, -8)
+                _SelectedList.Move(0, -C_GridSize)
             Case Keys.Down
-                _SelectedList.Move(0, 8)
+                _SelectedList.Move(0, C_GridSize)
             Case Keys.Left
-                _SelectedList.Move(-8, 0)
+                _SelectedList.Move(-C_GridSize, 0)
             Case Keys.Right
-                _SelectedList.Move(8, 0)
+                _SelectedList.Move(C_GridSize, 0)
 
         End Select
         DrawEntity(New Point(0, 0))
@@ -560,8 +560,8 @@ Public Class TsutiPreviewPanel
     Public Function LocationHosei(prmLocation As Point, prmSize As Size) As Point
         Dim x As Integer = prmLocation.X
         Dim y As Integer = prmLocation.Y
-        x = Math.Round(x / 8) * 8
-        y = Math.Round(y / 8) * 8
+        x = Math.Round(x / C_GridSize) * C_GridSize
+        y = Math.Round(y / C_GridSize) * C_GridSize
         Dim wd As Integer
         Dim hg As Integer
         If _ZoomType = ZoomType.縮小 Then
