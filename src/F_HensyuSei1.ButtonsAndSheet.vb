@@ -92,7 +92,7 @@ Partial Public Class F_HensyuSei1
         Dim i As Integer = sprSeikatsu_Sheet1.ActiveRowIndex
 
         ' Row 1 is the first item row; row 0 is never moved, cleared or given a font size.
-        If i = 1 Then
+        If i <= 1 Then
             sprSeikatsu.Focus()
             Exit Sub
         End If
@@ -120,8 +120,8 @@ Partial Public Class F_HensyuSei1
     End Sub
 
     Private Sub btnDown_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDown.Click
-        ' The last row has nothing below it to swap with.
-        If sprSeikatsu_Sheet1.ActiveRowIndex = sprSeikatsu_Sheet1.RowCount - 1 Then
+        ' The last row has nothing below it to swap with, and the header row 0 is never moved.
+        If sprSeikatsu_Sheet1.ActiveRowIndex = sprSeikatsu_Sheet1.RowCount - 1 OrElse sprSeikatsu_Sheet1.ActiveRowIndex = 0 Then
             sprSeikatsu.Focus()
             Exit Sub
         End If

@@ -198,6 +198,31 @@ Public Class EditorTests1
     End Sub
 
     <Fact>
+    Public Sub Sei1UpAndDownOnTheHeaderRowMoveNothing()
+        Dim f As F_TsutiSakusei = OpenDesigner(3)
+        Dim was As String = String.Join("|", L_SEIKATSU_YOSU.FindListEx(1, 1).Select(Function(x) x.Komoku))
+        Dim header As Object = Nothing
+        WhenShown(Of F_HensyuSei1)(Sub(d)
+                                       header = d.sprSeikatsu_Sheet1.Cells(0, 1).Value
+                                       Try
+                                           For Each b As Button In {d.btnUp, d.btnDown}
+                                               d.sprSeikatsu_Sheet1.SetActiveCell(0, 1)
+                                               b.PerformClick()
+                                           Next
+                                           header = If(Equals(header, d.sprSeikatsu_Sheet1.Cells(0, 1).Value), Nothing, "changed")
+                                       Catch ex As Exception
+                                           header = ex
+                                       End Try
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnSeiHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.Null(header)
+        Assert.Equal(was, String.Join("|", L_SEIKATSU_YOSU.FindListEx(1, 1).Select(Function(x) x.Komoku)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Sei6TitleShowsInPreview()
         Dim f As F_TsutiSakusei = OpenDesigner(3)
         f.chkSeiDokusyoSatsusu.Checked = True
