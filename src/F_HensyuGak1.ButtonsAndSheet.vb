@@ -18,9 +18,9 @@ Partial Public Class F_HensyuGak1
         Dim saveCurrent As ComTeacher.TC_GAKUSYU_YOSU_SAVE
         Dim saveNext As ComTeacher.TC_GAKUSYU_YOSU_SAVE
 
-        ' Row 0 is the header, and data rows run from 1 to RowCount - 1, so the last row has
-        ' nothing below it to swap with.
-        If sprGakusyu_Sheet1.ActiveRowIndex = sprGakusyu_Sheet1.RowCount - 1 Then
+        ' Row 0 is the header and is never moved, and data rows run from 1 to RowCount - 1, so the
+        ' last row has nothing below it to swap with.
+        If sprGakusyu_Sheet1.ActiveRowIndex = sprGakusyu_Sheet1.RowCount - 1 OrElse sprGakusyu_Sheet1.ActiveRowIndex = 0 Then
             Me.sprGakusyu.Focus()
             Exit Sub
         End If

@@ -223,6 +223,27 @@ Public Class EditorTests1
     End Sub
 
     <Fact>
+    Public Sub Gak1DownOnTheHeaderRowMovesNothing()
+        Dim f As F_TsutiSakusei = OpenDesigner(2)
+        Dim was As String = String.Join("|", G_GAKUSYU_YOSU.FindListEx(1, 1).Select(Function(x) x.Komoku & x.KantenSort))
+        Dim failed As Exception = Nothing
+        WhenShown(Of F_HensyuGak1)(Sub(d)
+                                       Try
+                                           d.sprGakusyu_Sheet1.SetActiveCell(0, 1)
+                                           d.btnDown.PerformClick()
+                                       Catch ex As Exception
+                                           failed = ex
+                                       End Try
+                                       d.btnClose.PerformClick()
+                                   End Sub)
+        f.btnGakHensyu1.PerformClick()
+        Assert.True(AllDone)
+        Assert.Null(failed)
+        Assert.Equal(was, String.Join("|", G_GAKUSYU_YOSU.FindListEx(1, 1).Select(Function(x) x.Komoku & x.KantenSort)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Sei6TitleShowsInPreview()
         Dim f As F_TsutiSakusei = OpenDesigner(3)
         f.chkSeiDokusyoSatsusu.Checked = True
