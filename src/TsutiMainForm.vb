@@ -44,7 +44,8 @@ Public Class TsutiMainForm
                     GetControls(p, prmList)
                 Next
             ElseIf TypeOf con Is TsutiCheckBox OrElse TypeOf con Is TsutiFontSize OrElse TypeOf con Is TsutiTextString OrElse _
-                TypeOf con Is TsutiRadioButtonInt OrElse TypeOf con Is TsutiFontCombo OrElse TypeOf con Is TsutiLabel Then
+                TypeOf con Is TsutiRadioButtonInt OrElse TypeOf con Is TsutiFontCombo OrElse TypeOf con Is TsutiLabel OrElse _
+                TypeOf con Is TsutiMojiSu Then
                 prmList.Add(con)
             End If
 
